@@ -1,0 +1,27 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class BoomBoomRocket
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents StatsListView As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ValueLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SetAllToCurrentValueButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MaxValueCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents ValueInput As DevComponents.Editors.IntegerInput
+    Friend Components As System.ComponentModel.IContainer
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ResetAllBackButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MaxButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MaxAllButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RestBackButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ContextMenuBar1 As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents OptionsButton As DevComponents.DotNetBar.ButtonItem
+End Class

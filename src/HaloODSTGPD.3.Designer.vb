@@ -1,0 +1,52 @@
+Partial Class HaloODSTGPD
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Private WithEvents AAAAAe As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAf As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAg As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAh As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAi As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAj As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAk As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAl As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAm As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAn As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAo As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAp As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAq As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAr As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAs As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAt As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAu As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAv As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAw As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAx As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAy As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAz As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAA As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAB As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAC As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAD As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAE As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAF As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAG As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAH As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAI As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAJ As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAK As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAL As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAM As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAN As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAO As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAP As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAQ As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAR As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAS As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAT As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAU As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAV As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAW As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAX As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAY As DevComponents.Editors.ComboItem
+    Private WithEvents AAAAAAZ As DevComponents.Editors.ComboItem
+End Class

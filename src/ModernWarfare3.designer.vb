@@ -1,0 +1,96 @@
+Option Compare Text
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ModernWarfare3
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents ExtractSegment1Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment1Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment2Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExtractSegment0Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment0Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Segment7Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExtractSegment4Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment5Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExtractSegment5Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment4Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExtractSegment2Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment3Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExtractSegment3Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SegmentsButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SegmentsButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents InvulnerableToMeleeButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents InvulnerableToProjectileButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents InvulnerableToProjectileButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Segment0Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Segment4Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Segment5Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Segment6Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Segment1Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Segment2Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Segment3Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment6Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ToolsEditorsLoadingPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents LoadingPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ExtractSegment6Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReplaceSegment7Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExtractSegment7Button As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SuperTooltip As DevComponents.DotNetBar.SuperTooltip
+    Friend WithEvents CustomSuperTabItem As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents LowAIAccuracyButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ValueTextBox As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents SuperTabControl1 As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel4 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents LowAIAccuracyButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents EnvironmentSuperTabItem As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents UnlimitedSprintButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents GameSpeedSlider As DevComponents.DotNetBar.Controls.Slider
+    Friend WithEvents GameGravitySlider As DevComponents.DotNetBar.Controls.Slider
+    Friend WithEvents PlayerGravitySlider As DevComponents.DotNetBar.Controls.Slider
+    Friend WithEvents SetValueButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend components As System.ComponentModel.IContainer
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ValueLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SetValueButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents DvarListView As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents UnlimitedSprintButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents HoldBreathSteadyHintButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents HoldBreathSteadyHintButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents DisplaySuperTabItem As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents DisableHUDButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents HideWeaponHintsButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents HideWeaponHintsButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SearchButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SearchButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents InvulnerableToMeleeButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents SearchLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SearchTextBox As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents DisableHUDButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PlayerSuperTabItem As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents HideAmmoCounterButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SprintSpeedSlider As DevComponents.DotNetBar.Controls.Slider
+    Friend WithEvents JumpHeightSlider As DevComponents.DotNetBar.Controls.Slider
+    Friend WithEvents PlayerSpeedSlider As DevComponents.DotNetBar.Controls.Slider
+    Friend WithEvents HideAmmoCounterButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents HideActionSlotsButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents HideStanceButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents HideStanceButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents HideCrosshairButtonPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents HideCrosshairButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents HideActionSlotsButtonPanel As DevComponents.DotNetBar.PanelEx
+
+End Class

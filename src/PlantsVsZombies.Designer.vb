@@ -1,0 +1,20 @@
+Option Compare Text
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PlantsVsZombies
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LevelComboBox As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend components As System.ComponentModel.IContainer
+    Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents PointsInput As DevComponents.Editors.IntegerInput
+    Friend WithEvents MaxPointsCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX
+End Class

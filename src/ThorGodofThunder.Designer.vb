@@ -1,0 +1,20 @@
+Imports DevComponents.DotNetBar
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ThorGodofThunder
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    'Является обязательной для конструктора форм Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents ValorInput As DevComponents.Editors.IntegerInput
+    Friend WithEvents MaxValorCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+End Class

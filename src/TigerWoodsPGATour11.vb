@@ -1,0 +1,94 @@
+Option Compare Text
+Imports System.IO
+Imports PackageX.FileSystems.STFS
+Imports Xbox_360_Tools_Infinity.GamesOldModuleNamespace
+Imports PackageX.Profile
+Imports DevComponents.DotNetBar.Controls
+''' <summary>
+''' Editor for one experience value. LoadStuffFromPackage fills XPInput from PlayerStatsFilePath.
+''' Save writes XPInput, or a fixed maximum, back to the same path; when the source is a package it
+''' then puts that file back into thePackage and rebuilds it. FileFromUSB picks the branch in both
+''' methods, so it must be set before either is called.
+''' </summary>
+Public Class TigerWoodsPGATour11
+    ''' <summary>
+    ''' The toolbar is enabled first on both paths, so its buttons stay usable even when the package
+    ''' has no stats file.
+    ''' </summary>
+    Private Sub LoadStuffFromPackage()
+        Bar1.Enabled = True
+        If FileFromUSB Then
+            MainPanel.Enabled = True
+            ' The last four characters of the text Ini.ReadINIString returns for position 12 are
+            ' parsed as hexadecimal; a trailing "03E8", for example, shows as 1000 in XPInput.
+            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
+            Bar1.Enabled = True
+        Else
+            ' The entry is looked up by PlayerStatsFromPackage, and only when it exists is its
+            ' stream kept in PlayerStatsFileStream and the edit panel unlocked.
+            If Not thePackage.Files(PlayerStatsFromPackage) Is Nothing Then
+                PlayerStatsFileStream = thePackage.Files(PlayerStatsFromPackage).GetFileStream()
+                MainPanel.Enabled = True
+            Else
+                MsgBox("Your Profile doesn't contain a PGATOUR11.dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
+            End If
+            ' This read uses PlayerStatsFilePath, not the stream fetched above, and it runs even
+            ' after the missing-file message.
+            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Both branches first ask Yes/No/Cancel; No and Cancel only show a message and write nothing.
+    ''' </summary>
+    Private Sub Save()
+        If FileFromUSB Then
+            Select MsgBox("Dude, you are working on a file that is NOT using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    Dim file As String() = {PlayerStatsFilePath}
+                    ' A ticked MaxXPCheckBox overrides whatever is typed and writes &H98967F,
+                    ' which is 9,999,999.
+                    If MaxXPCheckBox.Checked = True Then
+                        ' BitConverter.GetBytes turns the value into four little-endian bytes and
+                        ' BitConverter.ToString renders them as hyphenated hex text; the result
+                        ' goes through CInt into Ini.INIWrite at position 12 with widths 4, 4 and
+                        ' the one-element path array.
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file)
+                    Else
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file)
+                    End If
+                    MsgBox("Done, all the files in the USB Device was modified")
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        Else
+            Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' The entry is fetched before the write so that its Block can be handed to
+                    ' AddFile afterwards.
+                    Dim PlayerX As FileIO.FileEntry = thePackage.Files(PlayerStatsFromPackage)
+
+                    ' Option Compare Text makes this comparison case-insensitive; for any other
+                    ' name, Yes does nothing and shows no message.
+                    If PlayerStatsFromPackage = "pgatour11.dat" Then
+                        Dim file As String() = {PlayerStatsFilePath}
+                        If MaxXPCheckBox.Checked = True Then
+                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file)
+                        Else
+                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file)
+                        End If
+                        ' The edited file replaces the package entry at the old entry's block, and
+                        ' RebuildPackage runs only after that.
+                        thePackage.AddFile(PlayerStatsFilePath, PlayerX.Block)
+                        thePackage.RebuildPackage()
+                        MsgBox("Done, all the files in the STFS Package was modified")
+                    End If
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        End If
+    End Sub
+End Class

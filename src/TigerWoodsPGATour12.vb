@@ -1,0 +1,293 @@
+Option Compare Text
+Imports System.IO
+Imports PackageX.FileSystems.STFS
+Imports Xbox_360_Tools_Infinity.GamesOldModuleNamespace
+Imports PackageX.Profile
+Imports DevComponents.DotNetBar.Controls
+''' <summary>
+''' Editor for thirteen golf stats spread over four files named by PS1 to PS4. PS1 holds XP, PS2
+''' three swing values, PS3 three putting values and PS4 six shot values. LoadStuffFromPackage reads
+''' each one into its IntegerInput, and Save writes each one back, using a fixed maximum wherever
+''' the matching Max checkbox is ticked. FileFromUSB chooses the branch on load and on save, so it
+''' must keep the same value between the two calls.
+''' </summary>
+Public Class TigerWoodsPGATour12
+    ''' <summary>
+    ''' Both branches read the same positions; only the package branch first checks that PS1 exists
+    ''' in thePackage.
+    ''' </summary>
+    Private Sub LoadStuffFromPackage()
+        Bar1.Enabled = True
+        If FileFromUSB Then
+            MainPanel.Enabled = True
+            ' Each read keeps the last four characters of the text Ini.ReadINIString returns and
+            ' parses them as hexadecimal; a trailing "0063" shows as 99.
+            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS1, 0, 16, 4), 4), 16)
+
+            ' The PS2 values sit at positions 5568, 5570 and 5572, two apart, and are read here
+            ' from the highest down; Save writes them at the same positions.
+            SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5572, 4), 4), 16)
+            TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5570, 4), 4), 16)
+            FeelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5568, 4), 4), 16)
+
+
+            ' The PS3 values sit at positions 0, 2 and 4, again two apart.
+            PuttingSwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS3, 0, 2, 4), 4), 16)
+            ChokeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS3, 0, 0, 4), 4), 16)
+            GreenReadingInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS3, 0, 4, 4), 4), 16)
+
+
+            ' The PS4 values run from position 24 to 44 in steps of four: Balance 24, PowerBoost
+            ' 28, SwingPlane 32, Fade 36, Draw 40 and Touch 44.
+            BalanceInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 24, 4), 4), 16)
+            SwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 32, 4), 4), 16)
+            PowerBoostInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 28, 4), 4), 16)
+            FadeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 36, 4), 4), 16)
+            DrawInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 40, 4), 4), 16)
+            TouchInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 44, 4), 4), 16)
+
+            Bar1.Enabled = True
+        Else
+            ' Only PS1 is checked for presence; PS2 to PS4 are read below without any check.
+            If Not thePackage.Files(PS1) Is Nothing Then
+                PlayerStatsFileStream = thePackage.Files(PS1).GetFileStream()
+                MainPanel.Enabled = True
+            Else
+                ' After this message the reads below still run against the PS paths.
+                MsgBox("Your Profile doesn't contain a XPEARNED.DAT, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
+            End If
+            ' These are the same thirteen reads as in the USB branch, at identical positions. A
+            ' change to one position must be made here, in the USB branch and in both Save
+            ' branches.
+            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS1, 0, 16, 4), 4), 16)
+
+            SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5572, 4), 4), 16)
+            TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5570, 4), 4), 16)
+            FeelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5568, 4), 4), 16)
+
+
+            PuttingSwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS3, 0, 2, 4), 4), 16)
+            ChokeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS3, 0, 0, 4), 4), 16)
+            GreenReadingInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS3, 0, 4, 4), 4), 16)
+
+
+            BalanceInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 24, 4), 4), 16)
+            SwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 32, 4), 4), 16)
+            PowerBoostInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 28, 4), 4), 16)
+            FadeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 36, 4), 4), 16)
+            DrawInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 40, 4), 4), 16)
+            TouchInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 44, 4), 4), 16)
+        End If
+    End Sub
+    ''' <summary>
+    ''' After Yes, all thirteen values are written whether or not they changed, so an untouched
+    ''' input is written back with whatever it shows. Each file path is wrapped in its own
+    ''' one-element array that is passed as the last argument of Ini.INIWrite.
+    ''' </summary>
+    Private Sub Save()
+        ' No and Cancel in either branch only show a message and write nothing.
+        If FileFromUSB Then
+            Select MsgBox("Dude, you are working on a file that is NOT using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' There are four separate arrays, one per file, and each goes only to the
+                    ' writes that target that file.
+                    Dim file1 As String() = {PS1}
+                    Dim file2 As String() = {PS2}
+                    Dim file3 As String() = {PS3}
+                    Dim file4 As String() = {PS4}
+                    ' The XP maximum is &H98967F, which is 9,999,999.
+                    If MaxXPCheckBox.Checked = True Then
+                        ' BitConverter.GetBytes gives four little-endian bytes and
+                        ' BitConverter.ToString renders them as hyphenated hex, so 99 becomes
+                        ' "63-00-00-00". That text goes through CInt into Ini.INIWrite with the
+                        ' position and the widths 4, 4.
+                        Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file1)
+                    Else
+                        Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file1)
+                    End If
+
+                    ' The three PS2 stats are capped at &H63, which is 99.
+                    If MaxSwingSpeedCheckBox.Checked = True Then
+                        Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                    Else
+                        Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingSpeedInput.Text)))), 4, 4, file2)
+                    End If
+                    If MaxTempoCheckBox.Checked = True Then
+                        Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                    Else
+                        Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TempoInput.Text)))), 4, 4, file2)
+                    End If
+                    If MaxFeelCheckBox.Checked = True Then
+                        Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                    Else
+                        Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FeelInput.Text)))), 4, 4, file2)
+                    End If
+
+                    ' The three PS3 stats are capped at &HA, which is 10.
+                    If MaxPuttingSwingPlaneCheckBox.Checked = True Then
+                        Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                    Else
+                        Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PuttingSwingPlaneInput.Text)))), 4, 4, file3)
+                    End If
+                    If MaxChokeCheckBox.Checked = True Then
+                        Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                    Else
+                        Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(ChokeInput.Text)))), 4, 4, file3)
+                    End If
+                    If MaxGreenReadingCheckBox.Checked = True Then
+                        Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                    Else
+                        Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GreenReadingInput.Text)))), 4, 4, file3)
+                    End If
+
+                    ' The six PS4 stats are capped at &H64, which is 100.
+                    If MaxSwingPlaneCheckBox.Checked = True Then
+                        Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                    Else
+                        Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingPlaneInput.Text)))), 4, 4, file4)
+                    End If
+                    If MaxPowerBoostCheckBox.Checked = True Then
+                        Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                    Else
+                        Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PowerBoostInput.Text)))), 4, 4, file4)
+                    End If
+                    If MaxBalanceCheckBox.Checked = True Then
+                        Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                    Else
+                        Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(BalanceInput.Text)))), 4, 4, file4)
+                    End If
+                    If MaxTouchCheckBox.Checked = True Then
+                        Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                    Else
+                        Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TouchInput.Text)))), 4, 4, file4)
+                    End If
+                    If MaxFadeCheckBox.Checked = True Then
+                        Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                    Else
+                        Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FadeInput.Text)))), 4, 4, file4)
+                    End If
+                    If MaxDrawCheckBox.Checked = True Then
+                        ' &H64 is already an Integer literal, so leaving out CInt here yields the
+                        ' same four bytes as the other branches.
+                        Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(&H64))), 4, 4, file4)
+                    Else
+                        Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DrawInput.Text)))), 4, 4, file4)
+                    End If
+                    ' This is reached only after all thirteen writes. If any write throws, the
+                    ' message is skipped, and the writes already done stay in the files.
+                    MsgBox("Done, all the files in the USB Device was modified")
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        Else
+            Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' All four entries are fetched before any write, because each entry's Block is
+                    ' needed by AddFile at the end.
+                    Dim PlayerX1 As FileIO.FileEntry = thePackage.Files(PS1)
+                    Dim PlayerX2 As FileIO.FileEntry = thePackage.Files(PS2)
+                    Dim PlayerX3 As FileIO.FileEntry = thePackage.Files(PS3)
+                    Dim PlayerX4 As FileIO.FileEntry = thePackage.Files(PS4)
+
+                    ' The comparison is case-insensitive under Option Compare Text, and only PS1's
+                    ' name is tested. For any other name, Yes does nothing and shows no message.
+                    If PS1 = "XPEARNED.DAT" Then
+                        Dim file1 As String() = {PS1}
+                        Dim file2 As String() = {PS2}
+                        Dim file3 As String() = {PS3}
+                        Dim file4 As String() = {PS4}
+
+                        ' Value selection, maximums and positions are the same as in the USB
+                        ' branch above.
+                        If MaxXPCheckBox.Checked = True Then
+                            Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file1)
+                        Else
+                            Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file1)
+                        End If
+
+                        ' The PS2 writes use the cap 99 and positions 5572, 5570 and 5568,
+                        ' matching the loader.
+                        If MaxSwingSpeedCheckBox.Checked = True Then
+                            Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                        Else
+                            Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingSpeedInput.Text)))), 4, 4, file2)
+                        End If
+                        If MaxTempoCheckBox.Checked = True Then
+                            Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                        Else
+                            Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TempoInput.Text)))), 4, 4, file2)
+                        End If
+                        If MaxFeelCheckBox.Checked = True Then
+                            Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                        Else
+                            Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FeelInput.Text)))), 4, 4, file2)
+                        End If
+
+                        ' The PS3 writes use the cap 10 and positions 2, 0 and 4.
+                        If MaxPuttingSwingPlaneCheckBox.Checked = True Then
+                            Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                        Else
+                            Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PuttingSwingPlaneInput.Text)))), 4, 4, file3)
+                        End If
+                        If MaxChokeCheckBox.Checked = True Then
+                            Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                        Else
+                            Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(ChokeInput.Text)))), 4, 4, file3)
+                        End If
+                        If MaxGreenReadingCheckBox.Checked = True Then
+                            Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                        Else
+                            Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GreenReadingInput.Text)))), 4, 4, file3)
+                        End If
+
+                        ' The PS4 writes use the cap 100 and positions 32, 28, 24, 44, 36 and 40.
+                        If MaxSwingPlaneCheckBox.Checked = True Then
+                            Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Else
+                            Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingPlaneInput.Text)))), 4, 4, file4)
+                        End If
+                        If MaxPowerBoostCheckBox.Checked = True Then
+                            Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Else
+                            Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PowerBoostInput.Text)))), 4, 4, file4)
+                        End If
+                        If MaxBalanceCheckBox.Checked = True Then
+                            Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Else
+                            Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(BalanceInput.Text)))), 4, 4, file4)
+                        End If
+                        If MaxTouchCheckBox.Checked = True Then
+                            Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Else
+                            Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TouchInput.Text)))), 4, 4, file4)
+                        End If
+                        If MaxFadeCheckBox.Checked = True Then
+                            Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Else
+                            Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FadeInput.Text)))), 4, 4, file4)
+                        End If
+                        If MaxDrawCheckBox.Checked = True Then
+                            Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Else
+                            Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DrawInput.Text)))), 4, 4, file4)
+                        End If
+
+                        ' Each edited file replaces its entry at the old block, and a single
+                        ' RebuildPackage follows all four AddFile calls.
+                        thePackage.AddFile(PS1, PlayerX1.Block)
+                        thePackage.AddFile(PS2, PlayerX2.Block)
+                        thePackage.AddFile(PS3, PlayerX3.Block)
+                        thePackage.AddFile(PS4, PlayerX4.Block)
+                        thePackage.RebuildPackage()
+                        MsgBox("Done, all the files in the STFS Package was modified")
+                    End If
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        End If
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Option Compare Text
+Imports System.IO
+Imports PackageX.FileSystems.STFS
+Imports Xbox_360_Tools_Infinity.GamesOldModuleNamespace
+Imports PackageX.Profile
+Imports DevComponents.DotNetBar.Controls
+''' <summary>
+''' Form with a single value editor. Its load only checks for the package entry and unlocks the
+''' panel. Its save asks for confirmation but writes nothing, whatever the answer.
+''' </summary>
+Public Class TigerWoodsPGATour13
+    Private Sub LoadStuffFromPackage()
+        Bar1.Enabled = True
+        If FileFromUSB Then
+            MainPanel.Enabled = True
+        Else
+            ' The entry named by PlayerStatsFromPackage is looked up in PlayerStatsStreamsPackage;
+            ' when present, its stream is kept and the panel unlocked.
+            If Not PlayerStatsStreamsPackage.Files(PlayerStatsFromPackage) Is Nothing Then
+                PlayerStatsFileStream = PlayerStatsStreamsPackage.Files(PlayerStatsFromPackage).GetFileStream()
+                MainPanel.Enabled = True
+            Else
+
+                MsgBox("Your Profile doesn't contain a .dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
+            End If
+            ' The toolbar is already enabled at the top of the method, so this line does not
+            ' change the outcome.
+            Bar1.Enabled = True
+        End If
+    End Sub
+    Private Sub Save()
+        If FileFromUSB Then
+            Select MsgBox("Dude, you are working on a file that is NOT using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                ' Yes has no statements in either branch, so confirming changes nothing on disk or
+                ' in the package.
+                Case MsgBoxResult.Yes
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        Else
+            Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        End If
+    End Sub
+End Class

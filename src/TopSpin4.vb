@@ -1,0 +1,154 @@
+Option Compare Text
+Imports System.IO
+Imports PackageX.FileSystems.STFS
+Imports Xbox_360_Tools_Infinity.GamesOldModuleNamespace
+Imports PackageX.Profile
+Imports DevComponents.DotNetBar.Controls
+''' <summary>
+''' Editor for level, XP and all-star votes. Level lives at position 8 of MainFilePath, and XP and
+''' votes at positions 76 and 72 of XPFilePath. LoadStuffFromPackage parses them into the inputs.
+''' Save picks typed or maximum values, writes both files and, for a package source, returns both
+''' files to thePackage and rebuilds it. The same Friend string fields carry file names, paths and
+''' chosen values, so what they hold changes meaning during Save.
+''' </summary>
+Public Class TopSpin4
+    Private Sub LoadStuffFromPackage()
+        Bar1.Enabled = True
+        If FileFromUSB Then
+            MainPanel.Enabled = True
+
+            ' The last four characters of the returned text are parsed as hexadecimal; a trailing
+            ' "0FA0" shows as 4000, which is the level maximum used in Save.
+            LevelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(MainFilePath, 0, 8, 4), 4), 16)
+            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 76, 4), 4), 16)
+            AllStarVotesInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 72, 4), 4), 16)
+
+
+            Bar1.Enabled = True
+        Else
+            ' Only MainFile is checked for presence; the reads below run either way.
+            If Not thePackage.Files(MainFile) Is Nothing Then
+                PlayerStatsFileStream = thePackage.Files(MainFile).GetFileStream()
+                MainPanel.Enabled = True
+            Else
+
+                MsgBox("Your Profile doesn't contain a .dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
+            End If
+
+            LevelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(MainFilePath, 0, 8, 4), 4), 16)
+            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 76, 4), 4), 16)
+            AllStarVotesInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 72, 4), 4), 16)
+        End If
+    End Sub
+    Private Sub Save()
+        If FileFromUSB Then
+            Select MsgBox("Dude, you are working on a file that is NOT using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' LevelFile is a String field, so the chosen number is stored as its decimal
+                    ' text and turned back into a number with CInt at the write.
+                    If MaxLevelCheckBox.Checked = True Then
+                        LevelFile = CInt(&HFA0)
+                    Else
+                        LevelFile = CInt(LevelInput.Value)
+                    End If
+
+                    If MaxXPCheckBox.Checked = True Then
+                        ' The XP maximum is &H989680, which is 10,000,000.
+                        XPFile = CInt(&H989680)
+                    Else
+                        XPFile = CInt(XPInput.Value)
+                    End If
+
+                    If MaxAllStarVotesCheckBox.Checked = True Then
+                        ' The votes maximum, &H32 (50), is put into the control itself, so the
+                        ' single read of AllStarVotesInput.Text below covers both the ticked and
+                        ' the typed case.
+                        AllStarVotesInput.Value = CInt(&H32)
+                    Else
+                        AllStarVotesInput.Text = CInt(AllStarVotesInput.Text)
+                    End If
+
+                    ' value carries the votes and value2 the XP, both taken as Integers from the
+                    ' fields set above.
+                    Dim value As Integer = CInt(AllStarVotesInput.Text)
+                    Dim value2 As Integer = CInt(XPFile)
+
+                    Dim file As String() = {MainFilePath}
+                    Dim file1 As String() = {XPFilePath}
+
+                    Ini.INIWrite(MainFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(LevelFile)))), 4, 4, file)
+                    ' value2 is integer-divided by 256 twice before conversion, so only its bits
+                    ' from 16 upward reach this write. For example, 10,000,000 \ 256 = 39062, and
+                    ' 39062 \ 256 = 152.
+                    Ini.INIWrite(XPFilePath, 0, 76, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value2 \ 256 \ 256)))) \ 256 \ 256 _
+               Mod 256, 4, 4, file1)
+                    Ini.INIWrite(XPFilePath, 0, 72, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value \ 256 \ 256 _
+                     Mod 256 \ 256 \ 256 _
+                     Mod 256)))), 4, 4, file1)
+
+                    MsgBox("Done, all the files in the USB Device was modified")
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        Else
+            Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    Dim PlayerX As FileIO.FileEntry = thePackage.Files(MainFile)
+                    ' XPFile is used here as the package entry name. It has to be read now,
+                    ' because the lines below overwrite the same field with the XP number.
+                    Dim PlayerX2 As FileIO.FileEntry = thePackage.Files(XPFile)
+                    ' The comparison is case-insensitive under Option Compare Text; for any other
+                    ' MainFile, Yes does nothing and shows no message.
+                    If MainFile = "GameGPD.dat" OrElse MainFile = "XPEarned.dat" Then
+                        ' Value selection, maximums and positions are the same as in the USB
+                        ' branch above.
+                        If MaxLevelCheckBox.Checked = True Then
+                            LevelFile = CInt(&HFA0)
+                        Else
+                            LevelFile = CInt(LevelInput.Value)
+                        End If
+                        If MaxXPCheckBox.Checked = True Then
+                            XPFile = CInt(&H989680)
+
+                        Else
+                            XPFile = CInt(XPInput.Value)
+                        End If
+
+                        If MaxAllStarVotesCheckBox.Checked = True Then
+                            AllStarVotesInput.Value = CInt(&H32)
+                        Else
+                            AllStarVotesInput.Text = CInt(AllStarVotesInput.Text)
+                        End If
+
+                        Dim value As Integer = CInt(AllStarVotesInput.Text)
+                        Dim value2 As Integer = CInt(XPFile)
+
+
+                        Dim file As String() = {MainFilePath}
+                        Dim file1 As String() = {XPFilePath}
+
+                        Ini.INIWrite(MainFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(LevelFile)))), 4, 4, file)
+                        Ini.INIWrite(XPFilePath, 0, 76, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value2 \ 256 \ 256)))) \ 256 \ 256 _
+                   Mod 256, 4, 4, file1)
+                        Ini.INIWrite(XPFilePath, 0, 72, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value \ 256 \ 256 _
+                         Mod 256 \ 256 \ 256 _
+                         Mod 256)))), 4, 4, file1)
+
+
+                        ' Both files go back at their old entries' blocks, and a single rebuild
+                        ' follows.
+                        thePackage.AddFile(MainFilePath, PlayerX.Block)
+                        thePackage.AddFile(XPFilePath, PlayerX2.Block)
+                        thePackage.RebuildPackage()
+                        MsgBox("Done, all the files in the STFS Package was modified")
+                    End If
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        End If
+    End Sub
+End Class

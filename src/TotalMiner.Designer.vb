@@ -1,0 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class TotalMiner
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Public FileFromUSB As Boolean
+    Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
+    Friend GameGPDFile As String
+    Friend GameGPDFilePath As String
+    Friend GameGPDFinalFile As String
+    Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend components As System.ComponentModel.IContainer
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents GoldInput As DevComponents.Editors.IntegerInput
+    Friend WithEvents MaxGoldCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+End Class

@@ -1,0 +1,86 @@
+Option Compare Text
+Imports System.IO
+Imports PackageX.FileSystems.STFS
+Imports Xbox_360_Tools_Infinity.GamesOldModuleNamespace
+Imports PackageX.Profile
+Imports DevComponents.DotNetBar.Controls
+''' <summary>
+''' Gold editor. The value sits at position 24 of GameGPDFilePath. LoadStuffFromPackage parses it
+''' into GoldInput. Save writes GoldInput, or the maximum, back to that path, and for a package
+''' source also returns the file to thePackage and rebuilds it.
+''' </summary>
+Public Class TotalMiner
+    Private Sub LoadStuffFromPackage()
+        Bar1.Enabled = True
+        If FileFromUSB Then
+            MainPanel.Enabled = True
+            ' The last four characters of the returned text are parsed as hexadecimal; a trailing
+            ' "2710" shows as 10000.
+            GoldInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 4), 16)
+            Bar1.Enabled = True
+        Else
+            ' Only the presence of GameGPDFile decides whether the panel unlocks; the read below
+            ' runs either way.
+            If Not thePackage.Files(GameGPDFile) Is Nothing Then
+                PlayerStatsFileStream = thePackage.Files(GameGPDFile).GetFileStream()
+                MainPanel.Enabled = True
+            Else
+                MsgBox("Your Profile doesn't contain a GameGPD.dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
+            End If
+
+            GoldInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 4), 16)
+        End If
+
+    End Sub
+    Private Sub Save()
+        If FileFromUSB Then
+            Select MsgBox("Dude, you are working on a file that is NOT using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' Maximum gold is &H174876E7, which is 390,624,999. Both this and the typed
+                    ' value pass through the String field GameGPDFinalFile as decimal text before
+                    ' CInt converts them at the write.
+                    If MaxGoldCheckBox.Checked = True Then
+                        GameGPDFinalFile = CInt(&H174876E7)
+                    Else
+                        GameGPDFinalFile = CInt(GoldInput.Value)
+                    End If
+                    Dim file As String() = {GameGPDFilePath}
+                    ' The chosen value is split into four little-endian bytes, rendered as hex
+                    ' text by BitConverter, and written at position 24 with widths 4, 4.
+                    Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GameGPDFinalFile)))), 4, 4, file)
+                    MsgBox("Done, all the files in the USB Device was modified")
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        Else
+            Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' The entry is fetched first so that its Block is at hand for AddFile after
+                    ' the write.
+                    Dim PlayerX As FileIO.FileEntry = thePackage.Files(GameGPDFile)
+                    ' The comparison is case-insensitive under Option Compare Text; for any other
+                    ' name, Yes does nothing and shows no message.
+                    If GameGPDFile = "GameGPD.dat" Then
+                        If MaxGoldCheckBox.Checked = True Then
+                            GameGPDFinalFile = CInt(&H174876E7)
+                        Else
+                            GameGPDFinalFile = CInt(GoldInput.Value)
+                        End If
+                        Dim file As String() = {GameGPDFilePath}
+                        Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GameGPDFinalFile)))), 4, 4, file)
+                        ' The edited file replaces the entry at its old block, and the package is
+                        ' then rebuilt.
+                        thePackage.AddFile(GameGPDFilePath, PlayerX.Block)
+                        thePackage.RebuildPackage()
+                        MsgBox("Done, all the files in the STFS Package was modified")
+                    End If
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        End If
+    End Sub
+End Class

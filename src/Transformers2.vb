@@ -1,0 +1,148 @@
+Option Compare Text
+Imports System.IO
+Imports PackageX.FileSystems.STFS
+Imports Xbox_360_Tools_Infinity.GamesOldModuleNamespace
+Imports PackageX.Profile
+Imports DevComponents.DotNetBar.Controls
+''' <summary>
+''' Editor for four point totals stored at positions 8, 12, 16 and 20 of one save file, feeding
+''' AutoBotsEnergonPointsInput, AutoBotsCampaignPointsInput, DeceopticonsEnergonPointsInput and
+''' DeceopticonsCampaignPointsInput in that order. LoadStuffFromPackage parses the totals into these
+''' inputs. Save picks typed or capped values, writes all four and, for a package source, returns
+''' the file to thePackage and rebuilds it.
+''' </summary>
+Public Class Transformers2
+    Private Sub LoadStuffFromPackage()
+        Bar1.Enabled = True
+        If FileFromUSB Then
+            MainPanel.Enabled = True
+            ' The last four characters of the returned text are parsed as hexadecimal; a trailing
+            ' "0064" shows as 100.
+            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 4), 16)
+            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
+            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 4), 16)
+            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 4), 16)
+            Bar1.Enabled = True
+        Else
+            ' The entry is looked up by PlayerStatsFile, and its stream is kept only when the
+            ' entry exists.
+            If Not thePackage.Files(PlayerStatsFile) Is Nothing Then
+                PlayerStatsFileStream = thePackage.Files(PlayerStatsFile).GetFileStream()
+                MainPanel.Enabled = True
+            Else
+                ' The panel unlocks even when the entry is missing, so the inputs stay editable
+                ' after the message below.
+                MainPanel.Enabled = True
+                MsgBox("Your Profile doesn't contain a Save Game File, so there's no stats to modify.", MsgBoxStyle.Critical)
+            End If
+            ' These reads use PlayerStatsFilePath and run whether or not the entry was found.
+            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 4), 16)
+            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
+            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 4), 16)
+            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 4), 16)
+            Bar1.Enabled = True
+        End If
+    End Sub
+    Private Sub Save()
+        If FileFromUSB Then
+            Select MsgBox("Dude, you are working on a file that is NOT using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' Four Integer locals hold the chosen values, each one set from its Max
+                    ' checkbox or from its input's Value.
+                    Dim AutocPtsStr As Integer
+                    Dim AutocmpfirstpStr As Integer
+                    Dim DeceocPtsStr As Integer
+                    Dim DeceocmpPtsStr As Integer
+                    If MaxAutoBotsPointsCheckBox.Checked = True Then
+                        ' Each field has its own cap: &H746784 (7,628,676) here, then &H340553
+                        ' (3,409,235), &H747685 (7,632,517) and &H583200 (5,779,968) for the other
+                        ' three.
+                        AutocPtsStr = CInt(&H746784)
+                    Else
+                        AutocPtsStr = CInt(AutoBotsEnergonPointsInput.Value)
+                    End If
+                    If MaxAutoBotsCampaignPointsCheckBox.Checked = True Then
+                        AutocmpfirstpStr = CInt(&H340553)
+                    Else
+                        AutocmpfirstpStr = CInt(AutoBotsCampaignPointsInput.Value)
+                    End If
+                    If MaxDeceopticonsEnergonPointsCheckBox.Checked = True Then
+                        DeceocPtsStr = CInt(&H747685)
+                    Else
+                        DeceocPtsStr = CInt(DeceopticonsEnergonPointsInput.Value)
+                    End If
+                    If MaxDeceopticonsCampaignPointsCheckBox.Checked = True Then
+                        DeceocmpPtsStr = CInt(&H583200)
+                    Else
+                        DeceocmpPtsStr = CInt(DeceopticonsCampaignPointsInput.Value)
+                    End If
+
+                    Dim file As String() = {PlayerStatsFilePath}
+                    ' The writes follow position order 8, 12, 16, 20. Each value is first split
+                    ' into four little-endian bytes and rendered as hex text by BitConverter, then
+                    ' passed through CInt with widths 4, 4.
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocPtsStr)))), 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocmpfirstpStr)))), 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocPtsStr)))), 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocmpPtsStr)))), 4, 4, file)
+                    MsgBox("Done, all the files in the USB Device was modified")
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        Else
+            Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Yes
+                    ' The same four locals and caps are used as in the USB branch; they are set
+                    ' only after the name check below passes.
+                    Dim AutocPtsStr As Integer
+                    Dim AutocmpfirstpStr As Integer
+                    Dim DeceocPtsStr As Integer
+                    Dim DeceocmpPtsStr As Integer
+                    ' The entry is fetched before the writes so that its Block can be reused by
+                    ' AddFile.
+                    Dim PlayerX As FileIO.FileEntry = thePackage.Files(PlayerStatsFile)
+                    ' The comparison is case-insensitive under Option Compare Text; for any other
+                    ' save name, Yes does nothing and shows no message.
+                    If PlayerStatsFile = "Transformers 2 - Saved Game" Then
+                        If MaxAutoBotsPointsCheckBox.Checked = True Then
+                            AutocPtsStr = CInt(&H746784)
+                        Else
+                            AutocPtsStr = CInt(AutoBotsEnergonPointsInput.Value)
+                        End If
+                        If MaxAutoBotsCampaignPointsCheckBox.Checked = True Then
+                            AutocmpfirstpStr = CInt(&H340553)
+                        Else
+                            AutocmpfirstpStr = CInt(AutoBotsCampaignPointsInput.Value)
+                        End If
+                        If MaxDeceopticonsEnergonPointsCheckBox.Checked = True Then
+                            DeceocPtsStr = CInt(&H747685)
+                        Else
+                            DeceocPtsStr = CInt(DeceopticonsEnergonPointsInput.Value)
+                        End If
+                        If MaxDeceopticonsCampaignPointsCheckBox.Checked = True Then
+                            DeceocmpPtsStr = CInt(&H583200)
+                        Else
+                            DeceocmpPtsStr = CInt(DeceopticonsCampaignPointsInput.Value)
+                        End If
+
+                        Dim file As String() = {PlayerStatsFilePath}
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocPtsStr)))), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocmpfirstpStr)))), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocPtsStr)))), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocmpPtsStr)))), 4, 4, file)
+                        ' The file goes back at the old entry's block, and the package is then
+                        ' rebuilt once.
+                        thePackage.AddFile(PlayerStatsFilePath, PlayerX.Block)
+                        thePackage.RebuildPackage()
+                        MsgBox("Done, all the files in the STFS Package was modified")
+                    End If
+                Case MsgBoxResult.No
+                    MsgBox("Ok then don't save")
+                Case MsgBoxResult.Cancel
+                    MsgBox("You wussing the operation")
+            End Select
+        End If
+    End Sub
+End Class

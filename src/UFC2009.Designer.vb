@@ -1,0 +1,34 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UFC2009
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Public FileFromUSB As Boolean
+    Friend WithEvents MaxButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SetAllToCurrentValueButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MaxAllButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents OptionsButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RestBackButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ResetAllBackButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
+    Friend PlayerStatsValuesArray As String
+    Friend PlayerStatsValuesArray2 As String
+    Friend PlayerStatsDisplayStrings As String()
+    Friend PlayerStatsStreamsPackage As PackageX.FileSystems.STFS.STFSContentPackage
+    Friend PlayerStatsFileStream As IO.Stream
+    Friend PlayerStatsFromPackage As String
+    Friend WithEvents ContextMenuBar1 As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend components As System.ComponentModel.IContainer
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MaxValueCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents ValueInput As DevComponents.Editors.IntegerInput
+    Friend WithEvents ValueLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents StatsListView As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+End Class
