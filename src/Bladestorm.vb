@@ -14,7 +14,7 @@ Public Class Bladestorm
     ''' This offset is a Long, unlike the Integer Offset in BlacklightTangoDown.
     ''' </summary>
     Friend Offset As Long
-    Friend FileStream As IO.Stream
+    Friend FileStream As System.IO.Stream
     Friend FilePath As String
     Friend Package As STFSContentPackage
 End Class

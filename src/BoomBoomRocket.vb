@@ -12,6 +12,6 @@ Public Class BoomBoomRocket
     Friend GpdDir() As String
     Friend LastColumnHandle As Long
     Friend Package As PackageX.FileSystems.STFS.STFSContentPackage
-    Friend Stream As IO.Stream
+    Friend Stream As System.IO.Stream
     Friend gpdFile As PackageX.Profile.GameGPD
 End Class

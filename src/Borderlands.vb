@@ -9,7 +9,7 @@ Imports PackageX.FileSystems.STFS
 Public Class Borderlands
     Public FileFromUSB As Boolean
 
-    Friend Stream As IO.Stream
+    Friend Stream As System.IO.Stream
     ''' <summary>
     ''' Each table maps an Integer key to a Long offset, and the COPS fields mirror the KeyStats and
     ''' Settings pairs. None is created here, so all are Nothing until assigned.

@@ -118,7 +118,7 @@ Public Class GearsofWar2
                     MessageBox.Show(SaveData.Length)
                     Return (BitConverter.ToString(oReadBytes) = BitConverter.ToString(SaveData))
                 End If
-                Return (BitConverter.ToString(oWriter.BaseStream.GetBuffer) = BitConverter.ToString(SaveData))
+                Return (BitConverter.ToString(oWriter.BaseStream.ToArray) = BitConverter.ToString(SaveData))
             End Get
         End Property
     End Class

@@ -8,7 +8,7 @@ Partial Public Class HaloODSTGPD
     ''' Declares the combo-box entries for the window's drop-down lists as WithEvents fields, so
     ''' Handles clauses can bind their events.
     ''' </summary>
-    Private WithEvents AAH, AAI, AAJ, AAK, AAL, AAM, AAN, AAO, AAP, AAQ, AAR, AAS, AAT, AAU, AAV, AAW, AAX, AAY, AAZ, AAa, AAb, AAc, AAd, AAe, AAf, AAg, AAh2, AAi2, AAj2, AAk2, AAl2, AAm2, AAn2, AAo2, AAp2, AAq2, AAr2, AAs2 As DevComponents.Editors.ComboItem
+    Private WithEvents AAH, AAI, AAJ, AAK, AAL, AAM, AAN, AAO, AAP, AAQ, AAR, AAS, AAT, AAU, AAV, AAW, AAX, AAY, AAZ, AAh2, AAi2, AAj2, AAk2, AAl2, AAm2, AAn2, AAo2, AAp2, AAq2, AAr2, AAs2 As DevComponents.Editors.ComboItem
     ''' <summary>
     ''' Like any reference field, each holds Nothing until assigned.
     ''' </summary>

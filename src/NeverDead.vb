@@ -8,7 +8,7 @@ Imports PackageX
 Public Class NeverDead
 
     Public FileFromUSB As Boolean
-    Friend ND_InputStream As IO.Stream
+    Friend ND_InputStream As System.IO.Stream
     Friend CurrentFileName As String
     Friend packageOffset As Long
     Friend CurrentPackage As PackageX.FileSystems.STFS.STFSContentPackage

@@ -19,7 +19,7 @@ Public Class SaintsRow3Online
     Dim OffSetStat() As String
     Dim LenStat() As Long
     Dim PathStat As String
-    Dim SR3Stream As IO.Stream
+    Dim SR3Stream As System.IO.Stream
     Dim ProfileGPD As GameGPD
     Dim StatType As String
 

@@ -20,7 +20,7 @@ Partial Public Class WayoftheSamurai3
     ''' Inside this class, an unqualified Lines means this field and not the Lines of module Y.
     ''' </summary>
     Friend Lines() As String
-    Friend SaveStream As IO.Stream
+    Friend SaveStream As System.IO.Stream
 #End Region
 
     Friend SavePackage As PackageX.FileSystems.STFS.STFSContentPackage

@@ -8,7 +8,7 @@ Partial Public Class Yaris
     ''' </summary>
     Public FileFromUSB As Boolean
     Friend SavePackage As PackageX.FileSystems.STFS.STFSContentPackage
-    Friend SaveStream As IO.Stream
+    Friend SaveStream As System.IO.Stream
     Friend uP As Profile.GameGPD
     Friend OpenedFile As String
     ''' <summary>

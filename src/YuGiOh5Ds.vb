@@ -11,6 +11,6 @@ Partial Public Class YuGiOh5Ds
     Public FileFromUSB As Boolean
     Friend OpenedFile As String
     Friend TempString As String
-    Friend SaveStream As IO.Stream
+    Friend SaveStream As System.IO.Stream
     Friend SavePackage As PackageX.FileSystems.STFS.STFSContentPackage
 End Class

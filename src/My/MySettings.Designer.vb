@@ -39,5 +39,30 @@ Partial Friend NotInheritable Class MySettings
             Return defaultInstance
         End Get
     End Property
+
+    <Global.System.Configuration.UserScopedSettingAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Configuration.DefaultSettingValueAttribute("")> _
+    Public Property dir() As String
+        Get
+            Return CType(Me("dir"), String)
+        End Get
+        Set(ByVal value As String)
+            Me("dir") = value
+        End Set
+    End Property
 End Class
+
+<Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+ Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+ Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+Friend Module MySettingsProperty
+
+    <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+    Friend ReadOnly Property Settings() As Global.Xbox_360_Tools_Infinity.My.MySettings
+        Get
+            Return Global.Xbox_360_Tools_Infinity.My.MySettings.Default
+        End Get
+    End Property
+End Module
 End Namespace
