@@ -211,4 +211,52 @@ Partial Class Xbox360ToolsInfinity
     Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents MainSuperTabControl As DevComponents.DotNetBar.SuperTabControl
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.EditorsListView = New DevComponents.DotNetBar.Controls.ListViewEx()
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
+        Me.SuspendLayout()
+        '
+        'EditorsListView
+        '
+        Me.EditorsListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1})
+        Me.EditorsListView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.EditorsListView.FullRowSelect = True
+        Me.EditorsListView.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
+        Me.EditorsListView.Location = New System.Drawing.Point(0, 0)
+        Me.EditorsListView.MultiSelect = False
+        Me.EditorsListView.Name = "EditorsListView"
+        Me.EditorsListView.Size = New System.Drawing.Size(459, 380)
+        Me.EditorsListView.TabIndex = 0
+        Me.EditorsListView.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "Editors"
+        Me.ColumnHeader1.Width = 430
+        '
+        'Xbox360ToolsInfinity
+        '
+        Me.ClientSize = New System.Drawing.Size(459, 380)
+        Me.Controls.Add(Me.EditorsListView)
+        Me.MinimumSize = New System.Drawing.Size(FormMinimumWidth, FormMinimumHeight)
+        Me.Name = "Xbox360ToolsInfinity"
+        Me.Text = "Xbox 360 Tools Infinity"
+        Me.ResumeLayout(False)
+
+    End Sub
+
 End Class

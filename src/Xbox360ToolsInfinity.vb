@@ -575,4 +575,29 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
 
 #End Region
 
+    ''' <summary>
+    ''' Lists the editors in EditorsListView, in the order of Editors.
+    ''' </summary>
+    Private Sub Xbox360ToolsInfinity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Editors = New List(Of EditorItem)
+        Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
+        For Each Editor As EditorItem In Editors
+            EditorsListView.Items.Add(Editor.Name)
+        Next
+    End Sub
+
+    Private Sub EditorsListView_ItemActivate(ByVal sender As Object, ByVal e As EventArgs) Handles EditorsListView.ItemActivate
+        OpenEditor(Editors(EditorsListView.SelectedIndices(0)))
+    End Sub
+
+    ''' <summary>
+    ''' Shows the window of the editor.
+    ''' </summary>
+    Friend Sub OpenEditor(ByVal Editor As EditorItem)
+        Select Case Editor.ID
+            Case EditorIDs.GamerTagViewer
+                GamerTagViewer.Show()
+        End Select
+    End Sub
+
 End Class
