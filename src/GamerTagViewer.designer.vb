@@ -22,4 +22,17 @@ Partial Class GamerTagViewer
     Friend WithEvents Save2 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItem3 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents Save3 As DevComponents.DotNetBar.ButtonItem
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'GamerTagViewer
+        '
+        Me.ClientSize = New System.Drawing.Size(640, 480)
+        Me.Name = "GamerTagViewer"
+        Me.Text = "Gamer Tag Viewer"
+        Me.ResumeLayout(False)
+
+    End Sub
 End Class
