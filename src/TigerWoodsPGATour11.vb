@@ -48,13 +48,11 @@ Public Class TigerWoodsPGATour11
                     ' A ticked MaxXPCheckBox overrides whatever is typed and writes &H98967F,
                     ' which is 9,999,999.
                     If MaxXPCheckBox.Checked = True Then
-                        ' BitConverter.GetBytes turns the value into four little-endian bytes and
-                        ' BitConverter.ToString renders them as hyphenated hex text; the result
-                        ' goes through CInt into Ini.INIWrite at position 12 with widths 4, 4 and
-                        ' the one-element path array.
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file)
+                        ' The value goes through CInt into Ini.INIWrite at position 12 with widths
+                        ' 4, 4 and the one-element path array.
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(&H98967FL), 4, 4, file)
                     Else
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
                     End If
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
@@ -74,9 +72,9 @@ Public Class TigerWoodsPGATour11
                     If PlayerStatsFromPackage = "pgatour11.dat" Then
                         Dim file As String() = {PlayerStatsFilePath}
                         If MaxXPCheckBox.Checked = True Then
-                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file)
+                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(&H98967FL), 4, 4, file)
                         Else
-                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file)
+                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
                         End If
                         ' The edited file replaces the package entry at the old entry's block, and
                         ' RebuildPackage runs only after that.
@@ -90,5 +88,29 @@ Public Class TigerWoodsPGATour11
                     MsgBox("You wussing the operation")
             End Select
         End If
+    End Sub
+    ''' <summary>
+    ''' Asks whether the save is a STFS package, then for the file: a package is opened into
+    ''' thePackage and its pgatour11.dat taken out to PlayerStatsFilePath; a plain file is read where
+    ''' it is.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        FileFromUSB = MsgBox("Is your save a STFS package?" & ControlChars.NewLine & "Choose No for a plain file from a USB Device.", MsgBoxStyle.YesNo) = MsgBoxResult.No
+        Dim OpenFileDialog1 As New OpenFileDialog
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            If FileFromUSB Then
+                PlayerStatsFilePath = OpenFileDialog1.FileName
+            Else
+                thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
+                PlayerStatsFromPackage = "pgatour11.dat"
+                PlayerStatsFilePath = Path.Combine(Path.GetTempPath, PlayerStatsFromPackage)
+                File.WriteAllBytes(PlayerStatsFilePath, thePackage.ExtractFile(PlayerStatsFromPackage))
+            End If
+            LoadStuffFromPackage()
+        End If
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
     End Sub
 End Class

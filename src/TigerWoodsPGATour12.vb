@@ -97,81 +97,79 @@ Public Class TigerWoodsPGATour12
                     Dim file4 As String() = {PS4}
                     ' The XP maximum is &H98967F, which is 9,999,999.
                     If MaxXPCheckBox.Checked = True Then
-                        ' BitConverter.GetBytes gives four little-endian bytes and
-                        ' BitConverter.ToString renders them as hyphenated hex, so 99 becomes
-                        ' "63-00-00-00". That text goes through CInt into Ini.INIWrite with the
-                        ' position and the widths 4, 4.
-                        Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file1)
+                        ' The value goes through CInt into Ini.INIWrite with the position and the
+                        ' widths 4, 4.
+                        Ini.INIWrite(PS1, 0, 16, CInt(&H98967FL), 4, 4, file1)
                     Else
-                        Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file1)
+                        Ini.INIWrite(PS1, 0, 16, CInt(XPInput.Text), 4, 4, file1)
                     End If
 
                     ' The three PS2 stats are capped at &H63, which is 99.
                     If MaxSwingSpeedCheckBox.Checked = True Then
-                        Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                        Ini.INIWrite(PS2, 0, 5572, CInt(&H63), 4, 4, file2)
                     Else
-                        Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingSpeedInput.Text)))), 4, 4, file2)
+                        Ini.INIWrite(PS2, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
                     End If
                     If MaxTempoCheckBox.Checked = True Then
-                        Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                        Ini.INIWrite(PS2, 0, 5570, CInt(&H63), 4, 4, file2)
                     Else
-                        Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TempoInput.Text)))), 4, 4, file2)
+                        Ini.INIWrite(PS2, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
                     End If
                     If MaxFeelCheckBox.Checked = True Then
-                        Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                        Ini.INIWrite(PS2, 0, 5568, CInt(&H63), 4, 4, file2)
                     Else
-                        Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FeelInput.Text)))), 4, 4, file2)
+                        Ini.INIWrite(PS2, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
                     End If
 
-                    ' The three PS3 stats are capped at &HA, which is 10.
-                    If MaxPuttingSwingPlaneCheckBox.Checked = True Then
-                        Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                    ' The three PS3 stats are capped at &HA, which is 10. They are written from the
+                    ' highest position down, as each write zeroes the two bytes before its value.
+                    If MaxGreenReadingCheckBox.Checked = True Then
+                        Ini.INIWrite(PS3, 0, 4, CInt(&HA), 4, 4, file3)
                     Else
-                        Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PuttingSwingPlaneInput.Text)))), 4, 4, file3)
+                        Ini.INIWrite(PS3, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
+                    End If
+                    If MaxPuttingSwingPlaneCheckBox.Checked = True Then
+                        Ini.INIWrite(PS3, 0, 2, CInt(&HA), 4, 4, file3)
+                    Else
+                        Ini.INIWrite(PS3, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
                     End If
                     If MaxChokeCheckBox.Checked = True Then
-                        Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                        Ini.INIWrite(PS3, 0, 0, CInt(&HA), 4, 4, file3)
                     Else
-                        Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(ChokeInput.Text)))), 4, 4, file3)
-                    End If
-                    If MaxGreenReadingCheckBox.Checked = True Then
-                        Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
-                    Else
-                        Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GreenReadingInput.Text)))), 4, 4, file3)
+                        Ini.INIWrite(PS3, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
                     End If
 
                     ' The six PS4 stats are capped at &H64, which is 100.
                     If MaxSwingPlaneCheckBox.Checked = True Then
-                        Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 32, CInt(&H64), 4, 4, file4)
                     Else
-                        Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingPlaneInput.Text)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
                     End If
                     If MaxPowerBoostCheckBox.Checked = True Then
-                        Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 28, CInt(&H64), 4, 4, file4)
                     Else
-                        Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PowerBoostInput.Text)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
                     End If
                     If MaxBalanceCheckBox.Checked = True Then
-                        Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 24, CInt(&H64), 4, 4, file4)
                     Else
-                        Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(BalanceInput.Text)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
                     End If
                     If MaxTouchCheckBox.Checked = True Then
-                        Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 44, CInt(&H64), 4, 4, file4)
                     Else
-                        Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TouchInput.Text)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
                     End If
                     If MaxFadeCheckBox.Checked = True Then
-                        Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 36, CInt(&H64), 4, 4, file4)
                     Else
-                        Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FadeInput.Text)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
                     End If
                     If MaxDrawCheckBox.Checked = True Then
-                        ' &H64 is already an Integer literal, so leaving out CInt here yields the
-                        ' same four bytes as the other branches.
-                        Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(&H64))), 4, 4, file4)
+                        ' &H64 is already an Integer literal, so it needs no CInt here.
+                        Ini.INIWrite(PS4, 0, 40, &H64, 4, 4, file4)
                     Else
-                        Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DrawInput.Text)))), 4, 4, file4)
+                        Ini.INIWrite(PS4, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
                     End If
                     ' This is reached only after all thirteen writes. If any write throws, the
                     ' message is skipped, and the writes already done stay in the files.
@@ -202,76 +200,76 @@ Public Class TigerWoodsPGATour12
                         ' Value selection, maximums and positions are the same as in the USB
                         ' branch above.
                         If MaxXPCheckBox.Checked = True Then
-                            Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H98967FL)))), 4, 4, file1)
+                            Ini.INIWrite(PS1, 0, 16, CInt(&H98967FL), 4, 4, file1)
                         Else
-                            Ini.INIWrite(PS1, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(XPInput.Text)))), 4, 4, file1)
+                            Ini.INIWrite(PS1, 0, 16, CInt(XPInput.Text), 4, 4, file1)
                         End If
 
                         ' The PS2 writes use the cap 99 and positions 5572, 5570 and 5568,
                         ' matching the loader.
                         If MaxSwingSpeedCheckBox.Checked = True Then
-                            Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                            Ini.INIWrite(PS2, 0, 5572, CInt(&H63), 4, 4, file2)
                         Else
-                            Ini.INIWrite(PS2, 0, 5572, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingSpeedInput.Text)))), 4, 4, file2)
+                            Ini.INIWrite(PS2, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
                         End If
                         If MaxTempoCheckBox.Checked = True Then
-                            Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                            Ini.INIWrite(PS2, 0, 5570, CInt(&H63), 4, 4, file2)
                         Else
-                            Ini.INIWrite(PS2, 0, 5570, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TempoInput.Text)))), 4, 4, file2)
+                            Ini.INIWrite(PS2, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
                         End If
                         If MaxFeelCheckBox.Checked = True Then
-                            Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H63)))), 4, 4, file2)
+                            Ini.INIWrite(PS2, 0, 5568, CInt(&H63), 4, 4, file2)
                         Else
-                            Ini.INIWrite(PS2, 0, 5568, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FeelInput.Text)))), 4, 4, file2)
+                            Ini.INIWrite(PS2, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
                         End If
 
-                        ' The PS3 writes use the cap 10 and positions 2, 0 and 4.
-                        If MaxPuttingSwingPlaneCheckBox.Checked = True Then
-                            Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                        ' The PS3 writes use the cap 10 and positions 4, 2 and 0.
+                        If MaxGreenReadingCheckBox.Checked = True Then
+                            Ini.INIWrite(PS3, 0, 4, CInt(&HA), 4, 4, file3)
                         Else
-                            Ini.INIWrite(PS3, 0, 2, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PuttingSwingPlaneInput.Text)))), 4, 4, file3)
+                            Ini.INIWrite(PS3, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
+                        End If
+                        If MaxPuttingSwingPlaneCheckBox.Checked = True Then
+                            Ini.INIWrite(PS3, 0, 2, CInt(&HA), 4, 4, file3)
+                        Else
+                            Ini.INIWrite(PS3, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
                         End If
                         If MaxChokeCheckBox.Checked = True Then
-                            Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
+                            Ini.INIWrite(PS3, 0, 0, CInt(&HA), 4, 4, file3)
                         Else
-                            Ini.INIWrite(PS3, 0, 0, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(ChokeInput.Text)))), 4, 4, file3)
-                        End If
-                        If MaxGreenReadingCheckBox.Checked = True Then
-                            Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&HA)))), 4, 4, file3)
-                        Else
-                            Ini.INIWrite(PS3, 0, 4, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GreenReadingInput.Text)))), 4, 4, file3)
+                            Ini.INIWrite(PS3, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
                         End If
 
                         ' The PS4 writes use the cap 100 and positions 32, 28, 24, 44, 36 and 40.
                         If MaxSwingPlaneCheckBox.Checked = True Then
-                            Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 32, CInt(&H64), 4, 4, file4)
                         Else
-                            Ini.INIWrite(PS4, 0, 32, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(SwingPlaneInput.Text)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
                         End If
                         If MaxPowerBoostCheckBox.Checked = True Then
-                            Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 28, CInt(&H64), 4, 4, file4)
                         Else
-                            Ini.INIWrite(PS4, 0, 28, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(PowerBoostInput.Text)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
                         End If
                         If MaxBalanceCheckBox.Checked = True Then
-                            Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 24, CInt(&H64), 4, 4, file4)
                         Else
-                            Ini.INIWrite(PS4, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(BalanceInput.Text)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
                         End If
                         If MaxTouchCheckBox.Checked = True Then
-                            Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 44, CInt(&H64), 4, 4, file4)
                         Else
-                            Ini.INIWrite(PS4, 0, 44, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(TouchInput.Text)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
                         End If
                         If MaxFadeCheckBox.Checked = True Then
-                            Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 36, CInt(&H64), 4, 4, file4)
                         Else
-                            Ini.INIWrite(PS4, 0, 36, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(FadeInput.Text)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
                         End If
                         If MaxDrawCheckBox.Checked = True Then
-                            Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(&H64)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 40, CInt(&H64), 4, 4, file4)
                         Else
-                            Ini.INIWrite(PS4, 0, 40, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DrawInput.Text)))), 4, 4, file4)
+                            Ini.INIWrite(PS4, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
                         End If
 
                         ' Each edited file replaces its entry at the old block, and a single
@@ -289,5 +287,44 @@ Public Class TigerWoodsPGATour12
                     MsgBox("You wussing the operation")
             End Select
         End If
+    End Sub
+    ''' <summary>
+    ''' Asks whether the save is a STFS package, then for its four files. Plain files are chosen one
+    ''' after the other into PS1 to PS4. From a package PS1 is XPEARNED.DAT and PS2 to PS4 are the
+    ''' names typed; as the code reads and puts back each file by that name, each is taken out under
+    ''' its name into the current folder.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        FileFromUSB = MsgBox("Is your save a STFS package?" & ControlChars.NewLine & "Choose No for a plain file from a USB Device.", MsgBoxStyle.YesNo) = MsgBoxResult.No
+        Dim OpenFileDialog1 As New OpenFileDialog
+        If FileFromUSB Then
+            OpenFileDialog1.Title = "Open the XP file"
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            PS1 = OpenFileDialog1.FileName
+            OpenFileDialog1.Title = "Open the swing stats file"
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            PS2 = OpenFileDialog1.FileName
+            OpenFileDialog1.Title = "Open the putting stats file"
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            PS3 = OpenFileDialog1.FileName
+            OpenFileDialog1.Title = "Open the shot stats file"
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            PS4 = OpenFileDialog1.FileName
+        Else
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
+            PS1 = "XPEARNED.DAT"
+            PS2 = InputBox("Name of the swing stats file in the package:")
+            PS3 = InputBox("Name of the putting stats file in the package:")
+            PS4 = InputBox("Name of the shot stats file in the package:")
+            For Each Name As String In {PS1, PS2, PS3, PS4}
+                File.WriteAllBytes(Name, thePackage.ExtractFile(Name))
+            Next
+        End If
+        LoadStuffFromPackage()
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
     End Sub
 End Class

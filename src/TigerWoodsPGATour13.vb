@@ -49,4 +49,23 @@ Public Class TigerWoodsPGATour13
             End Select
         End If
     End Sub
+    ''' <summary>
+    ''' Asks whether the save is a STFS package, then for the file. A package is opened into
+    ''' PlayerStatsStreamsPackage, and as the code names no file in it, the name is asked for.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        FileFromUSB = MsgBox("Is your save a STFS package?" & ControlChars.NewLine & "Choose No for a plain file from a USB Device.", MsgBoxStyle.YesNo) = MsgBoxResult.No
+        Dim OpenFileDialog1 As New OpenFileDialog
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            If Not FileFromUSB Then
+                PlayerStatsStreamsPackage = New STFSContentPackage(OpenFileDialog1.FileName)
+                PlayerStatsFromPackage = InputBox("Name of the stats file in the package:")
+            End If
+            LoadStuffFromPackage()
+        End If
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
+    End Sub
 End Class

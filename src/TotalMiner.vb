@@ -45,9 +45,8 @@ Public Class TotalMiner
                         GameGPDFinalFile = CInt(GoldInput.Value)
                     End If
                     Dim file As String() = {GameGPDFilePath}
-                    ' The chosen value is split into four little-endian bytes, rendered as hex
-                    ' text by BitConverter, and written at position 24 with widths 4, 4.
-                    Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GameGPDFinalFile)))), 4, 4, file)
+                    ' The chosen value is written at position 24 with widths 4, 4.
+                    Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(GameGPDFinalFile), 4, 4, file)
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
                     MsgBox("Ok then don't save")
@@ -69,7 +68,7 @@ Public Class TotalMiner
                             GameGPDFinalFile = CInt(GoldInput.Value)
                         End If
                         Dim file As String() = {GameGPDFilePath}
-                        Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(GameGPDFinalFile)))), 4, 4, file)
+                        Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(GameGPDFinalFile), 4, 4, file)
                         ' The edited file replaces the entry at its old block, and the package is
                         ' then rebuilt.
                         thePackage.AddFile(GameGPDFilePath, PlayerX.Block)
@@ -82,5 +81,28 @@ Public Class TotalMiner
                     MsgBox("You wussing the operation")
             End Select
         End If
+    End Sub
+    ''' <summary>
+    ''' Asks whether the save is a STFS package, then for the file: a package is opened into
+    ''' thePackage and its GameGPD.dat taken out to GameGPDFilePath; a plain file is read where it is.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        FileFromUSB = MsgBox("Is your save a STFS package?" & ControlChars.NewLine & "Choose No for a plain file from a USB Device.", MsgBoxStyle.YesNo) = MsgBoxResult.No
+        Dim OpenFileDialog1 As New OpenFileDialog
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            If FileFromUSB Then
+                GameGPDFilePath = OpenFileDialog1.FileName
+            Else
+                thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
+                GameGPDFile = "GameGPD.dat"
+                GameGPDFilePath = Path.Combine(Path.GetTempPath, GameGPDFile)
+                File.WriteAllBytes(GameGPDFilePath, thePackage.ExtractFile(GameGPDFile))
+            End If
+            LoadStuffFromPackage()
+        End If
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
     End Sub
 End Class

@@ -581,6 +581,10 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
     Private Sub Xbox360ToolsInfinity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Editors = New List(Of EditorItem)
         Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
+        Editors.Add(New EditorItem With {.Name = "Total Miner"})
+        Editors.Add(New EditorItem With {.Name = "Tiger Woods PGA Tour 11", .ID = EditorIDs.TigerWoods11})
+        Editors.Add(New EditorItem With {.Name = "Tiger Woods PGA Tour 12", .ID = EditorIDs.TigerWoods12})
+        Editors.Add(New EditorItem With {.Name = "Tiger Woods PGA Tour 13", .ID = EditorIDs.TigerWoodsPGATOUR13})
         For Each Editor As EditorItem In Editors
             EditorsListView.Items.Add(Editor.Name)
         Next
@@ -597,6 +601,14 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         Select Case Editor.ID
             Case EditorIDs.GamerTagViewer
                 GamerTagViewer.Show()
+            Case EditorIDs.TigerWoods11
+                TigerWoodsPGATour11.Show()
+            Case EditorIDs.TigerWoods12
+                TigerWoodsPGATour12.Show()
+            Case EditorIDs.TigerWoodsPGATOUR13
+                TigerWoodsPGATour13.Show()
+            Case Else
+                If Editor.Name = "Total Miner" Then TotalMiner.Show()
         End Select
     End Sub
 
