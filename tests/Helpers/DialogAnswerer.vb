@@ -13,7 +13,7 @@ Public Class DialogAnswerer
     Private WithEvents Ticker As New Timer With {.Interval = 50}
     Public ReadOnly Texts As New List(Of String)
 
-    ''' <summary>Each answer is a DialogResult for a message box, or a path for a file dialog.</summary>
+    ''' <summary>Each answer is a DialogResult for a message box, a path for a file dialog, or the text for an InputBox.</summary>
     Public Sub New(ParamArray xAnswers As Object())
         For Each Answer In xAnswers
             Answers.Enqueue(Answer)
@@ -29,6 +29,9 @@ Public Class DialogAnswerer
                 Dialog.DialogResult = If(Answers.Count > 0, CType(Answers.Dequeue, DialogResult), DialogResult.OK)
             ElseIf Dialog.Modal AndAlso Dialog.GetType.Assembly Is GetType(Form).Assembly AndAlso Kind.Contains("Dialog") Then
                 AnswerFileDialog(Dialog, CStr(If(Answers.Count > 0, Answers.Dequeue, Nothing)))
+            ElseIf Dialog.Modal AndAlso Dialog.AcceptButton IsNot Nothing AndAlso Dialog.Controls.OfType(Of TextBox).Any Then
+                Dialog.Controls.OfType(Of TextBox).First.Text = CStr(Answers.Dequeue)
+                Dialog.AcceptButton.PerformClick()
             End If
         Next
     End Sub
@@ -47,7 +50,7 @@ Public Class DialogAnswerer
 
     Private Shared Function FindFileDialog(Dialog As Form) As FileDialog
         For Each Field In Dialog.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            If GetType(FileDialog).IsAssignableFrom(Field.FieldType) Then Return CType(Field.GetValue(Dialog), FileDialog)
+            If TypeOf Field.GetValue(Dialog) Is FileDialog Then Return CType(Field.GetValue(Dialog), FileDialog)
         Next
         Return Nothing
     End Function
