@@ -16,6 +16,10 @@ Partial Public Class SaintsRow1
     Public FileFromUSB As Boolean
     Dim TheFile As String = ""
     ''' <summary>
+    ''' The save where it was opened from (the device); DoLoadPMU points TheFile at a working copy.
+    ''' </summary>
+    Dim PMUFile As String = ""
+    ''' <summary>
     ''' Set False when the form loads and True once a chosen file's header matches.
     ''' </summary>
     Dim ValidFile As Boolean
@@ -787,5 +791,99 @@ Err:
         knife = knifeComboItem.Text
         molotov = molotovComboItem.Text
     End Sub
+
+    ''' <summary>
+    ''' Copies the save from where it was opened to a working copy and points TheFile at that copy,
+    ''' so that Save edits the copy and the opened file changes only through DoSavePMU.
+    ''' </summary>
+    Sub DoLoadPMU()
+        PMUFile = TheFile
+        TheFile = IO.Path.GetTempFileName()
+        IO.File.Copy(PMUFile, TheFile, True)
+    End Sub
+    ''' <summary>
+    ''' Puts the saved working copy back in place of the file it was opened from.
+    ''' </summary>
+    Sub DoSavePMU()
+        IO.File.Copy(TheFile, PMUFile, True)
+    End Sub
+    ''' <summary>
+    ''' The weapon item of PistolComboBox whose code is this one, the code being given least-significant
+    ''' byte first as LoadSave hands it over; Nothing when no item has it.
+    ''' </summary>
+    Function GetWeaponComboItemInList(ByVal Code As Byte()) As DevComponents.Editors.ComboItem
+        For Each Item As DevComponents.Editors.ComboItem In PistolComboBox.Items
+            Dim ItemCode As Byte() = GetWeaponHexCode(Item.Text)
+            Array.Reverse(ItemCode)
+            If BitConverter.ToUInt32(ItemCode, 0) = BitConverter.ToUInt32(Code, 0) Then
+                Return Item
+            End If
+        Next
+        Return Nothing
+    End Function
+    ''' <summary>
+    ''' The code of the weapon item with this text: the SCRC32 checksum of the game's name for it (the
+    ''' field LoadSaintsRowItems puts the text under), most-significant byte first, the order the save
+    ''' holds it in.
+    ''' </summary>
+    Function GetWeaponHexCode(ByVal WeaponText As String) As Byte()
+        LoadSaintsRowItems()
+        Dim Name As String = ""
+        Select Case WeaponText
+            Case baseball_bat
+                Name = "baseball_bat"
+            Case knife
+                Name = "knife"
+            Case pimpcane
+                Name = "pimpcane"
+            Case mac10
+                Name = "mac10"
+            Case desert_eagle_gold
+                Name = "desert_eagle_gold"
+            Case tec9
+                Name = "tec9"
+            Case pump_action_shotgun
+                Name = "pump_action_shotgun"
+            Case tec9b
+                Name = "tec9b"
+            Case desert_eagle
+                Name = "desert_eagle"
+            Case nightstick
+                Name = "nightstick"
+            Case tire_iron
+                Name = "tire_iron"
+            Case beretta
+                Name = "beretta"
+            Case magnum
+                Name = "magnum"
+            Case glock
+                Name = "glock"
+            Case sniper_rifle
+                Name = "sniper_rifle"
+            Case m16
+                Name = "m16"
+            Case rpg_laser
+                Name = "rpg_laser"
+            Case grenade
+                Name = "grenade"
+            Case rpg_launcher
+                Name = "rpg_launcher"
+            Case ak47
+                Name = "ak47"
+            Case pipe_bomb
+                Name = "pipe_bomb"
+            Case spas_12
+                Name = "spas_12"
+            Case spas_12_late
+                Name = "spas_12_late"
+            Case twelve_gauge
+                Name = "twelve_gauge"
+            Case molotov
+                Name = "molotov"
+        End Select
+        Dim Code As Byte() = BitConverter.GetBytes(SCRC32.Checksum(Name))
+        Array.Reverse(Code)
+        Return Code
+    End Function
 
 End Class

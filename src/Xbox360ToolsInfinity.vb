@@ -581,6 +581,7 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
     Private Sub Xbox360ToolsInfinity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Editors = New List(Of EditorItem)
         Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
+        Editors.Add(New EditorItem With {.Name = "Saints Row", .ID = EditorIDs.SaintsRow})
         For Each Editor As EditorItem In Editors
             EditorsListView.Items.Add(Editor.Name)
         Next
@@ -597,6 +598,8 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         Select Case Editor.ID
             Case EditorIDs.GamerTagViewer
                 GamerTagViewer.Show()
+            Case EditorIDs.SaintsRow
+                SaintsRow1.Show()
         End Select
     End Sub
 
