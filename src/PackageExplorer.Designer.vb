@@ -386,4 +386,28 @@ Partial Class PackageExplorer
     Friend WithEvents ComboItem91 As DevComponents.Editors.ComboItem
     Friend WithEvents ComboItem92 As DevComponents.Editors.ComboItem
     Friend WithEvents ComboItem93 As DevComponents.Editors.ComboItem
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.FileContentsListView = New DevComponents.DotNetBar.Controls.ListViewEx()
+        Me.SuspendLayout()
+        '
+        'FileContentsListView
+        '
+        Me.FileContentsListView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FileContentsListView.Location = New System.Drawing.Point(0, 0)
+        Me.FileContentsListView.Name = "FileContentsListView"
+        Me.FileContentsListView.Size = New System.Drawing.Size(400, 300)
+        Me.FileContentsListView.TabIndex = 0
+        Me.FileContentsListView.View = System.Windows.Forms.View.List
+        '
+        'PackageExplorer
+        '
+        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.Controls.Add(Me.FileContentsListView)
+        Me.Name = "PackageExplorer"
+        Me.Text = "Package Explorer"
+        Me.ResumeLayout(False)
+
+    End Sub
 End Class

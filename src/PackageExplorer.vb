@@ -64,6 +64,18 @@ Public Class PackageExplorer
     Friend Exts As ImageList
     Friend ISTITLEUPDATE As Dictionary(Of Integer, String)
 
+    ''' <summary>
+    ''' Opens the package at PackagePath, over the form that asked for it, and lists its files.
+    ''' </summary>
+    Public Sub New(ByVal PackagePath As String, ByVal Owner As Form)
+        InitializeComponent()
+        Me.Owner = Owner
+        Package = New PackageX.FileSystems.STFS.STFSContentPackage(PackagePath)
+        For Each Entry As PackageX.STFS.FileEntry In Package.Entries.OfType(Of PackageX.STFS.FileEntry)()
+            FileContentsListView.Items.Add(Entry.Name)
+        Next
+    End Sub
+
 #Region " GPD Loaders "
 
     ''' <summary>

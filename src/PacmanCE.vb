@@ -17,6 +17,7 @@ Public Class PacmanCE
     Public FileFromUSB As Boolean
     Friend PlayerPath As String
     Friend AppPath As String
+    Friend Player As STFSPackage
 
     Private Structure el
         Friend extra1 As Integer

@@ -582,6 +582,7 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         Editors = New List(Of EditorItem)
         Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
         Editors.Add(New EditorItem With {.Name = "Saints Row", .ID = EditorIDs.SaintsRow})
+        Editors.Add(New EditorItem With {.Name = "Pac-Man CE", .ID = EditorIDs.PacmanCE})
         For Each Editor As EditorItem In Editors
             EditorsListView.Items.Add(Editor.Name)
         Next
@@ -600,6 +601,12 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
                 GamerTagViewer.Show()
             Case EditorIDs.SaintsRow
                 SaintsRow1.Show()
+            Case EditorIDs.PacmanCE
+                Dim OpenDialog As New OpenFileDialog
+                If OpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    PacmanCE.PlayerPath = OpenDialog.FileName
+                    PacmanCE.Show()
+                End If
         End Select
     End Sub
 

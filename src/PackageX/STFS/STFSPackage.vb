@@ -22,7 +22,7 @@ Namespace Global.PackageX.STFS
         ''' <summary>
         ''' The file table's entries in its order, so an entry's Folder indexes this list.
         ''' </summary>
-        Private Entries As New List(Of ItemEntry)
+        Friend Entries As New List(Of ItemEntry)
 
         Public Sub New(ByVal IO As PackageX.IO.Xbox360IO)
             Me.IO = IO
