@@ -593,7 +593,8 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
     End Sub
 
     ''' <summary>
-    ''' Shows the window of the editor.
+    ''' Shows the window of the editor; for an editor that opens a save given to it, asks for that
+    ''' save first.
     ''' </summary>
     Friend Sub OpenEditor(ByVal Editor As EditorItem)
         Select Case Editor.ID
