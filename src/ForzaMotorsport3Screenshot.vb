@@ -83,15 +83,15 @@ Public Class ForzaMotorsport3Screenshot
             MessageBox.Show("The package doesn't exist.", "Error")
             Exit Sub
         Else
+            LoadFM3Screenshots()
         End If
 
 
     End Sub
     Private Sub SaveProfileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        ' Never assigned, so it stays 0 and every lookup below uses key 0; a map without that key
-        ' throws KeyNotFoundException.
-        Dim SelectedFM3Screenshot As Integer
+        ' The selected node's Name, its key in dicSaveNames; 0, the first, while none is selected.
+        Dim SelectedFM3Screenshot As Integer = ImagesListBox.SelectedNode?.Name
         Dim ofdSaveImage As New SaveFileDialog
 
         ofdSaveImage.FileName = "Forza Motorsport 3 " & dicSaveNames(SelectedFM3Screenshot) & " Screenshot.png"
@@ -127,17 +127,19 @@ Public Class ForzaMotorsport3Screenshot
         Next
     End Sub
     Private Sub SaveImageButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveImageButton.Click
-
+        SaveProfileButton_Click(sender, e)
     End Sub
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
-
+        If OpenFM3Package() Then
+            ImagesListBox.Nodes.Clear()
+            LoadFM3Screenshots()
+        End If
     End Sub
-    Private Sub ImagesListBox_SelectionChanged(ByVal sender As Object, ByVal e As DevComponents.AdvTree.AdvTreeNodeEventArgs)
+    Private Sub ImagesListBox_SelectionChanged(ByVal sender As Object, ByVal e As DevComponents.AdvTree.AdvTreeNodeEventArgs) Handles ImagesListBox.AfterNodeSelect
 
         For Each strImageName As String In dicSaveNames.Values
 
-            ' Each pass replaces the preview, so the image left showing is the last value
-            ' enumerated, whatever node was selected.
+            If strImageName <> e.Node.Text Then Continue For
             Dim mmsRaw As New IO.MemoryStream(myFM3Ext.ExtractFile(strImageName))
             imgSelectedImage = Image.FromStream(mmsRaw)
             ScreenShotImage.Image = imgSelectedImage
@@ -148,5 +150,25 @@ Public Class ForzaMotorsport3Screenshot
         Dim pkg As New PackageOpenedOptions_UI(Nothing, False, "")
         pkg.ShowDialog()
     End Sub
+    ''' <summary>
+    ''' Asks for a package and opens a working copy of it in the temp folder: strFM3PackagePath,
+    ''' myFM3Ext and dicSaveNames (every file of the package, keyed 0, 1, ...) are set for that
+    ''' copy, and the copy opened before is deleted. False when the person cancels.
+    ''' </summary>
+    Friend Function OpenFM3Package() As Boolean
+        Dim ofdOpenPackage As New OpenFileDialog
+        ofdOpenPackage.Title = "Open Forza Motorsport 3 Screenshots"
+        If ofdOpenPackage.ShowDialog <> Windows.Forms.DialogResult.OK Then Return False
+
+        If strFM3PackagePath <> Nothing Then File.Delete(strFM3PackagePath)
+        strFM3PackagePath = Path.GetTempFileName
+        File.Copy(ofdOpenPackage.FileName, strFM3PackagePath, True)
+        myFM3Ext = New STFSContentPackage(strFM3PackagePath)
+        dicSaveNames = New Dictionary(Of Integer, String)
+        For Each strFileName As String In myFM3Ext.FileNames
+            dicSaveNames.Add(dicSaveNames.Count, strFileName)
+        Next
+        Return True
+    End Function
 
 End Class

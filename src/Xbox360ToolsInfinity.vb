@@ -582,6 +582,7 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         Editors = New List(Of EditorItem)
         Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
         Editors.Add(New EditorItem With {.Name = "Saints Row", .ID = EditorIDs.SaintsRow})
+        Editors.Add(New EditorItem With {.Name = "Forza Motorsport 3 Screenshots", .ID = EditorIDs.ForzaMotorsport3Screenshot})
         For Each Editor As EditorItem In Editors
             EditorsListView.Items.Add(Editor.Name)
         Next
@@ -600,6 +601,8 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
                 GamerTagViewer.Show()
             Case EditorIDs.SaintsRow
                 SaintsRow1.Show()
+            Case EditorIDs.ForzaMotorsport3Screenshot
+                If ForzaMotorsport3Screenshot.OpenFM3Package() Then ForzaMotorsport3Screenshot.Show()
         End Select
     End Sub
 

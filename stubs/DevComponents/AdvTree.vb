@@ -4,6 +4,13 @@ Namespace DevComponents.AdvTree
 
     Public Class AdvTree
         Inherits TreeView
+
+        Public Event AfterNodeSelect As EventHandler(Of AdvTreeNodeEventArgs)
+
+        Protected Overrides Sub OnAfterSelect(ByVal e As TreeViewEventArgs)
+            MyBase.OnAfterSelect(e)
+            RaiseEvent AfterNodeSelect(Me, New AdvTreeNodeEventArgs With {.Node = CType(e.Node, Node)})
+        End Sub
     End Class
 
     Public Class Node
@@ -26,6 +33,8 @@ Namespace DevComponents.AdvTree
 
     Public Class AdvTreeNodeEventArgs
         Inherits EventArgs
+
+        Public Property Node As Node
     End Class
 
 End Namespace

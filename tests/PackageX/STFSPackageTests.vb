@@ -13,7 +13,7 @@ Public Class STFSPackageTests
     ''' <summary>
     ''' Unpacks a package of tests/Data to a temporary file and gives its path.
     ''' </summary>
-    Private Shared Function Fixture(ByVal Name As String) As String
+    Friend Shared Function Fixture(ByVal Name As String) As String
         Dim Target As String = Path.GetTempFileName()
         Using Packed As New Compression.GZipStream(File.OpenRead(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", Name)), Compression.CompressionMode.Decompress),
               Unpacked As FileStream = File.Create(Target)

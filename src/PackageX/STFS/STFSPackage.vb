@@ -65,6 +65,15 @@ Namespace Global.PackageX.STFS
             End Get
         End Property
 
+        ''' <summary>
+        ''' The names of the package's files, in the order of its file table.
+        ''' </summary>
+        Public ReadOnly Property FileNames As String()
+            Get
+                Return Entries.OfType(Of FileEntry)().Select(Function(File) File.Name).ToArray()
+            End Get
+        End Property
+
         Public Function ExtractFile(ByVal Name As String) As Byte()
             Return Files(Name).ReadBytes()
         End Function
