@@ -71,8 +71,8 @@ Public Class PackageExplorer
         InitializeComponent()
         Me.Owner = Owner
         Package = New PackageX.FileSystems.STFS.STFSContentPackage(PackagePath)
-        For Each Entry As PackageX.STFS.FileEntry In Package.Entries.OfType(Of PackageX.STFS.FileEntry)()
-            FileContentsListView.Items.Add(Entry.Name)
+        For Each FileName As String In Package.FileNames
+            FileContentsListView.Items.Add(FileName)
         Next
     End Sub
 

@@ -583,6 +583,7 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
         Editors.Add(New EditorItem With {.Name = "Saints Row", .ID = EditorIDs.SaintsRow})
         Editors.Add(New EditorItem With {.Name = "Pac-Man CE", .ID = EditorIDs.PacmanCE})
+        Editors.Add(New EditorItem With {.Name = "Forza Motorsport 3 Screenshots", .ID = EditorIDs.ForzaMotorsport3Screenshot})
         For Each Editor As EditorItem In Editors
             EditorsListView.Items.Add(Editor.Name)
         Next
@@ -608,6 +609,8 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
                     PacmanCE.PlayerPath = OpenDialog.FileName
                     PacmanCE.Show()
                 End If
+            Case EditorIDs.ForzaMotorsport3Screenshot
+                If ForzaMotorsport3Screenshot.OpenFM3Package() Then ForzaMotorsport3Screenshot.Show()
         End Select
     End Sub
 

@@ -22,7 +22,7 @@ Namespace Global.PackageX.STFS
         ''' <summary>
         ''' The file table's entries in its order, so an entry's Folder indexes this list.
         ''' </summary>
-        Friend Entries As New List(Of ItemEntry)
+        Private Entries As New List(Of ItemEntry)
 
         Public Sub New(ByVal IO As PackageX.IO.Xbox360IO)
             Me.IO = IO
@@ -62,6 +62,15 @@ Namespace Global.PackageX.STFS
         Public ReadOnly Property Files(ByVal Name As String) As FileEntry
             Get
                 Return Entries.OfType(Of FileEntry)().FirstOrDefault(Function(File) File.Name = Name)
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The names of the package's files, in the order of its file table.
+        ''' </summary>
+        Public ReadOnly Property FileNames As String()
+            Get
+                Return Entries.OfType(Of FileEntry)().Select(Function(File) File.Name).ToArray()
             End Get
         End Property
 
