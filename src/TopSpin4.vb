@@ -76,15 +76,9 @@ Public Class TopSpin4
                     Dim file As String() = {MainFilePath}
                     Dim file1 As String() = {XPFilePath}
 
-                    Ini.INIWrite(MainFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(LevelFile)))), 4, 4, file)
-                    ' value2 is integer-divided by 256 twice before conversion, so only its bits
-                    ' from 16 upward reach this write. For example, 10,000,000 \ 256 = 39062, and
-                    ' 39062 \ 256 = 152.
-                    Ini.INIWrite(XPFilePath, 0, 76, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value2 \ 256 \ 256)))) \ 256 \ 256 _
-               Mod 256, 4, 4, file1)
-                    Ini.INIWrite(XPFilePath, 0, 72, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value \ 256 \ 256 _
-                     Mod 256 \ 256 \ 256 _
-                     Mod 256)))), 4, 4, file1)
+                    Ini.INIWrite(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
+                    Ini.INIWrite(XPFilePath, 0, 76, CInt(value2), 4, 4, file1)
+                    Ini.INIWrite(XPFilePath, 0, 72, CInt(value), 4, 4, file1)
 
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
@@ -129,12 +123,9 @@ Public Class TopSpin4
                         Dim file As String() = {MainFilePath}
                         Dim file1 As String() = {XPFilePath}
 
-                        Ini.INIWrite(MainFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(LevelFile)))), 4, 4, file)
-                        Ini.INIWrite(XPFilePath, 0, 76, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value2 \ 256 \ 256)))) \ 256 \ 256 _
-                   Mod 256, 4, 4, file1)
-                        Ini.INIWrite(XPFilePath, 0, 72, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(value \ 256 \ 256 _
-                         Mod 256 \ 256 \ 256 _
-                         Mod 256)))), 4, 4, file1)
+                        Ini.INIWrite(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
+                        Ini.INIWrite(XPFilePath, 0, 76, CInt(value2), 4, 4, file1)
+                        Ini.INIWrite(XPFilePath, 0, 72, CInt(value), 4, 4, file1)
 
 
                         ' Both files go back at their old entries' blocks, and a single rebuild
@@ -150,5 +141,33 @@ Public Class TopSpin4
                     MsgBox("You wussing the operation")
             End Select
         End If
+    End Sub
+    ''' <summary>
+    ''' A package (told by its magic) opens into thePackage, and its XPEarned.dat and the file the
+    ''' person names for the XP are taken out to the temp folder; a plain file is the main file,
+    ''' and the person then chooses the XP file.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            If FileFromUSB Then
+                MainFilePath = OpenFileDialog1.FileName
+                OpenFileDialog1.ShowDialog()
+                XPFilePath = OpenFileDialog1.FileName
+            Else
+                thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
+                MainFile = "XPEarned.dat"
+                XPFile = InputBox("Name of the file in the package that holds the XP and All-Star Votes:")
+                MainFilePath = Path.Combine(Path.GetTempPath(), MainFile)
+                XPFilePath = Path.Combine(Path.GetTempPath(), XPFile)
+                File.WriteAllBytes(MainFilePath, thePackage.ExtractFile(MainFile))
+                File.WriteAllBytes(XPFilePath, thePackage.ExtractFile(XPFile))
+            End If
+            LoadStuffFromPackage()
+        End If
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
     End Sub
 End Class

@@ -78,13 +78,11 @@ Public Class Transformers2
                     End If
 
                     Dim file As String() = {PlayerStatsFilePath}
-                    ' The writes follow position order 8, 12, 16, 20. Each value is first split
-                    ' into four little-endian bytes and rendered as hex text by BitConverter, then
-                    ' passed through CInt with widths 4, 4.
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocPtsStr)))), 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocmpfirstpStr)))), 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocPtsStr)))), 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocmpPtsStr)))), 4, 4, file)
+                    ' The writes follow position order 8, 12, 16, 20, each with widths 4, 4.
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(AutocPtsStr), 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(AutocmpfirstpStr), 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(DeceocPtsStr), 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(DeceocmpPtsStr), 4, 4, file)
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
                     MsgBox("Ok then don't save")
@@ -128,10 +126,10 @@ Public Class Transformers2
                         End If
 
                         Dim file As String() = {PlayerStatsFilePath}
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocPtsStr)))), 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(AutocmpfirstpStr)))), 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocPtsStr)))), 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(BitConverter.ToString(BitConverter.GetBytes(CInt(DeceocmpPtsStr)))), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(AutocPtsStr), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(AutocmpfirstpStr), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(DeceocPtsStr), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(DeceocmpPtsStr), 4, 4, file)
                         ' The file goes back at the old entry's block, and the package is then
                         ' rebuilt once.
                         thePackage.AddFile(PlayerStatsFilePath, PlayerX.Block)
@@ -144,5 +142,27 @@ Public Class Transformers2
                     MsgBox("You wussing the operation")
             End Select
         End If
+    End Sub
+    ''' <summary>
+    ''' A package (told by its magic) opens into thePackage, and its save game is taken out to the
+    ''' temp folder; a plain file is read where it is.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            If FileFromUSB Then
+                PlayerStatsFilePath = OpenFileDialog1.FileName
+            Else
+                thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
+                PlayerStatsFile = "Transformers 2 - Saved Game"
+                PlayerStatsFilePath = Path.Combine(Path.GetTempPath(), PlayerStatsFile)
+                File.WriteAllBytes(PlayerStatsFilePath, thePackage.ExtractFile(PlayerStatsFile))
+            End If
+            LoadStuffFromPackage()
+        End If
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
     End Sub
 End Class

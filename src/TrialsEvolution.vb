@@ -56,4 +56,26 @@ Public Class TrialsEvolution
             End Select
         End If
     End Sub
+    ''' <summary>
+    ''' A package (told by its magic) opens into PlayerStatsStreamsPackage, and its GameGPD.dat is
+    ''' taken out to the temp folder; a plain file is used where it is.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            If FileFromUSB Then
+                PlayerStatsFilePath = OpenFileDialog1.FileName
+            Else
+                PlayerStatsStreamsPackage = New STFSContentPackage(OpenFileDialog1.FileName)
+                PlayerStatsFromPackage = "GameGPD.dat"
+                PlayerStatsFilePath = Path.Combine(Path.GetTempPath(), PlayerStatsFromPackage)
+                File.WriteAllBytes(PlayerStatsFilePath, PlayerStatsStreamsPackage.ExtractFile(PlayerStatsFromPackage))
+            End If
+            LoadStuffFromPackage()
+        End If
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
+    End Sub
 End Class

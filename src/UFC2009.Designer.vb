@@ -31,4 +31,83 @@ Partial Class UFC2009
     Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents StatsListView As DevComponents.DotNetBar.Controls.ListViewEx
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Bar1 = New DevComponents.DotNetBar.Bar()
+        Me.OpenFileButton = New DevComponents.DotNetBar.ButtonItem()
+        Me.SaveFileButton = New DevComponents.DotNetBar.ButtonItem()
+        Me.MainPanel = New DevComponents.DotNetBar.PanelEx()
+        Me.StatsListView = New DevComponents.DotNetBar.Controls.ListViewEx()
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.Bar1.SuspendLayout()
+        Me.MainPanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Bar1
+        '
+        Me.Bar1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFileButton, Me.SaveFileButton})
+        Me.Bar1.Location = New System.Drawing.Point(0, 0)
+        Me.Bar1.Name = "Bar1"
+        Me.Bar1.Size = New System.Drawing.Size(360, 25)
+        Me.Bar1.TabIndex = 0
+        Me.Bar1.Text = "Bar1"
+        '
+        'OpenFileButton
+        '
+        Me.OpenFileButton.Name = "OpenFileButton"
+        Me.OpenFileButton.Text = "Open"
+        '
+        'SaveFileButton
+        '
+        Me.SaveFileButton.Name = "SaveFileButton"
+        Me.SaveFileButton.Text = "Save"
+        '
+        'MainPanel
+        '
+        Me.MainPanel.Controls.Add(Me.StatsListView)
+        Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainPanel.Enabled = False
+        Me.MainPanel.Location = New System.Drawing.Point(0, 25)
+        Me.MainPanel.Name = "MainPanel"
+        Me.MainPanel.Size = New System.Drawing.Size(360, 115)
+        Me.MainPanel.TabIndex = 1
+        '
+        'StatsListView
+        '
+        Me.StatsListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1})
+        Me.StatsListView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StatsListView.Location = New System.Drawing.Point(0, 0)
+        Me.StatsListView.Name = "StatsListView"
+        Me.StatsListView.Size = New System.Drawing.Size(360, 115)
+        Me.StatsListView.TabIndex = 0
+        Me.StatsListView.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "Stats"
+        Me.ColumnHeader1.Width = 330
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = ""
+        '
+        'UFC2009
+        '
+        Me.ClientSize = New System.Drawing.Size(360, 140)
+        Me.Controls.Add(Me.MainPanel)
+        Me.Controls.Add(Me.Bar1)
+        Me.Name = "UFC2009"
+        Me.Text = "UFC 2009"
+        Me.Bar1.ResumeLayout(False)
+        Me.Bar1.PerformLayout()
+        Me.MainPanel.ResumeLayout(False)
+        Me.MainPanel.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
 End Class

@@ -58,4 +58,22 @@ Public Class UFC2009
         ' more message box.
         MsgBox("")
     End Sub
+    ''' <summary>
+    ''' A package (told by its magic) opens into PlayerStatsStreamsPackage, to look for its
+    ''' CAREER-UFC2.SAV; a plain file needs nothing more.
+    ''' </summary>
+    Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            If Not FileFromUSB Then
+                PlayerStatsStreamsPackage = New STFSContentPackage(OpenFileDialog1.FileName)
+                PlayerStatsFromPackage = "CAREER-UFC2.SAV"
+            End If
+            LoadStuffFromPackage()
+        End If
+    End Sub
+
+    Private Sub SaveFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Save()
+    End Sub
 End Class

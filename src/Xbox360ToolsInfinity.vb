@@ -581,6 +581,10 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
     Private Sub Xbox360ToolsInfinity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Editors = New List(Of EditorItem)
         Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
+        Editors.Add(New EditorItem With {.Name = "Top Spin 4", .ID = EditorIDs.TopSpin4})
+        Editors.Add(New EditorItem With {.Name = "Transformers 2", .ID = EditorIDs.TransformersRevengeoftheFallen})
+        Editors.Add(New EditorItem With {.Name = "Trials Evolution", .ID = EditorIDs.TrialsEvolution})
+        Editors.Add(New EditorItem With {.Name = "UFC 2009"})
         For Each Editor As EditorItem In Editors
             EditorsListView.Items.Add(Editor.Name)
         Next
@@ -597,6 +601,14 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         Select Case Editor.ID
             Case EditorIDs.GamerTagViewer
                 GamerTagViewer.Show()
+            Case EditorIDs.TopSpin4
+                TopSpin4.Show()
+            Case EditorIDs.TransformersRevengeoftheFallen
+                Transformers2.Show()
+            Case EditorIDs.TrialsEvolution
+                TrialsEvolution.Show()
+            Case Else
+                If Editor.Name = "UFC 2009" Then UFC2009.Show()
         End Select
     End Sub
 
