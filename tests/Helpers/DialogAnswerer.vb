@@ -47,7 +47,7 @@ Public Class DialogAnswerer
 
     Private Shared Function FindFileDialog(Dialog As Form) As FileDialog
         For Each Field In Dialog.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            If GetType(FileDialog).IsAssignableFrom(Field.FieldType) Then Return CType(Field.GetValue(Dialog), FileDialog)
+            If TypeOf Field.GetValue(Dialog) Is FileDialog Then Return CType(Field.GetValue(Dialog), FileDialog)
         Next
         Return Nothing
     End Function
