@@ -13,7 +13,7 @@ Public Class DialogAnswerer
     Private WithEvents Ticker As New Timer With {.Interval = 50}
     Public ReadOnly Texts As New List(Of String)
 
-    ''' <summary>Each answer is a DialogResult for a message box, or a path for a file dialog.</summary>
+    ''' <summary>Each answer is a DialogResult for a message box, a path for a file dialog, or the text for an InputBox.</summary>
     Public Sub New(ParamArray xAnswers As Object())
         For Each Answer In xAnswers
             Answers.Enqueue(Answer)
@@ -28,7 +28,19 @@ Public Class DialogAnswerer
                 Texts.Add(CStr(Dialog.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)))
                 Dialog.DialogResult = If(Answers.Count > 0, CType(Answers.Dequeue, DialogResult), DialogResult.OK)
             ElseIf Dialog.Modal AndAlso Dialog.GetType.Assembly Is GetType(Form).Assembly AndAlso Kind.Contains("Dialog") Then
-                AnswerFileDialog(Dialog, CStr(If(Answers.Count > 0, Answers.Dequeue, Nothing)))
+                ' Mono's file view makes thumbnails of the folder's images on a thread that holds a lock
+                ' while it waits for this thread, and closing the dialog takes that lock: answer while
+                ' the lock is free, and hold it until the dialog is answered.
+                Dim Thumbnails As Object = ThumbnailLock(Dialog)
+                If Not Threading.Monitor.TryEnter(Thumbnails) Then Continue For
+                Try
+                    AnswerFileDialog(Dialog, CStr(If(Answers.Count > 0, Answers.Dequeue, Nothing)))
+                Finally
+                    Threading.Monitor.Exit(Thumbnails)
+                End Try
+            ElseIf Dialog.Modal AndAlso Dialog.AcceptButton IsNot Nothing AndAlso Dialog.Controls.OfType(Of TextBox).Any Then
+                Dialog.Controls.OfType(Of TextBox).First.Text = CStr(Answers.Dequeue)
+                Dialog.AcceptButton.PerformClick()
             End If
         Next
     End Sub
@@ -44,6 +56,14 @@ Public Class DialogAnswerer
         Dim OpenSave = GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance)
         CType(OpenSave.GetValue(Owner), Button).PerformClick()
     End Sub
+
+    Private Shared Function ThumbnailLock(Dialog As Form) As Object
+        Dim Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim Owner As FileDialog = FindFileDialog(Dialog)
+        Dim View As Object = If(Owner Is Nothing, Nothing, GetType(FileDialog).GetField("mwfFileView", Flags).GetValue(Owner))
+        Dim Creator As Object = If(View Is Nothing, Nothing, View.GetType.GetField("thumbCreator", Flags).GetValue(View))
+        Return If(Creator Is Nothing, New Object, Creator.GetType.GetField("lockobject", Flags).GetValue(Creator))
+    End Function
 
     Private Shared Function FindFileDialog(Dialog As Form) As FileDialog
         For Each Field In Dialog.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
