@@ -157,11 +157,11 @@ Public Class TopSpin4
             Else
                 thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 MainFile = "XPEarned.dat"
-                XPFile = InputBox("Name of the file in the package that holds the XP and All-Star Votes:")
+                XPFile = InputBox("Name of the XP file in the package:")
                 MainFilePath = Path.Combine(Path.GetTempPath(), MainFile)
                 XPFilePath = Path.Combine(Path.GetTempPath(), XPFile)
-                File.WriteAllBytes(MainFilePath, thePackage.ExtractFile(MainFile))
-                File.WriteAllBytes(XPFilePath, thePackage.ExtractFile(XPFile))
+                If Not thePackage.Files(MainFile) Is Nothing Then File.WriteAllBytes(MainFilePath, thePackage.ExtractFile(MainFile))
+                If Not thePackage.Files(XPFile) Is Nothing Then File.WriteAllBytes(XPFilePath, thePackage.ExtractFile(XPFile))
             End If
             LoadStuffFromPackage()
         End If

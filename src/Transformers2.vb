@@ -156,7 +156,7 @@ Public Class Transformers2
                 thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 PlayerStatsFile = "Transformers 2 - Saved Game"
                 PlayerStatsFilePath = Path.Combine(Path.GetTempPath(), PlayerStatsFile)
-                File.WriteAllBytes(PlayerStatsFilePath, thePackage.ExtractFile(PlayerStatsFile))
+                If Not thePackage.Files(PlayerStatsFile) Is Nothing Then File.WriteAllBytes(PlayerStatsFilePath, thePackage.ExtractFile(PlayerStatsFile))
             End If
             LoadStuffFromPackage()
         End If

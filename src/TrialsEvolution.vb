@@ -69,7 +69,7 @@ Public Class TrialsEvolution
                 PlayerStatsStreamsPackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 PlayerStatsFromPackage = "GameGPD.dat"
                 PlayerStatsFilePath = Path.Combine(Path.GetTempPath(), PlayerStatsFromPackage)
-                File.WriteAllBytes(PlayerStatsFilePath, PlayerStatsStreamsPackage.ExtractFile(PlayerStatsFromPackage))
+                If Not PlayerStatsStreamsPackage.Files(PlayerStatsFromPackage) Is Nothing Then File.WriteAllBytes(PlayerStatsFilePath, PlayerStatsStreamsPackage.ExtractFile(PlayerStatsFromPackage))
             End If
             LoadStuffFromPackage()
         End If
