@@ -584,6 +584,10 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         Editors.Add(New EditorItem With {.Name = "Saints Row", .ID = EditorIDs.SaintsRow})
         Editors.Add(New EditorItem With {.Name = "Pac-Man CE", .ID = EditorIDs.PacmanCE})
         Editors.Add(New EditorItem With {.Name = "Forza Motorsport 3 Screenshots", .ID = EditorIDs.ForzaMotorsport3Screenshot})
+        Editors.Add(New EditorItem With {.Name = "Top Spin 4", .ID = EditorIDs.TopSpin4})
+        Editors.Add(New EditorItem With {.Name = "Transformers 2", .ID = EditorIDs.TransformersRevengeoftheFallen})
+        Editors.Add(New EditorItem With {.Name = "Trials Evolution", .ID = EditorIDs.TrialsEvolution})
+        Editors.Add(New EditorItem With {.Name = "UFC 2009"})
         For Each Editor As EditorItem In Editors
             EditorsListView.Items.Add(Editor.Name)
         Next
@@ -611,6 +615,14 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
                 End If
             Case EditorIDs.ForzaMotorsport3Screenshot
                 If ForzaMotorsport3Screenshot.OpenFM3Package() Then ForzaMotorsport3Screenshot.Show()
+            Case EditorIDs.TopSpin4
+                TopSpin4.Show()
+            Case EditorIDs.TransformersRevengeoftheFallen
+                Transformers2.Show()
+            Case EditorIDs.TrialsEvolution
+                TrialsEvolution.Show()
+            Case Else
+                If Editor.Name = "UFC 2009" Then UFC2009.Show()
         End Select
     End Sub
 
