@@ -581,6 +581,13 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
     Private Sub Xbox360ToolsInfinity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Editors = New List(Of EditorItem)
         Editors.Add(New EditorItem With {.Name = "Gamer Tag Viewer", .ID = EditorIDs.GamerTagViewer})
+        Editors.Add(New EditorItem With {.Name = "Saints Row", .ID = EditorIDs.SaintsRow})
+        Editors.Add(New EditorItem With {.Name = "Pac-Man CE", .ID = EditorIDs.PacmanCE})
+        Editors.Add(New EditorItem With {.Name = "Forza Motorsport 3 Screenshots", .ID = EditorIDs.ForzaMotorsport3Screenshot})
+        Editors.Add(New EditorItem With {.Name = "Top Spin 4", .ID = EditorIDs.TopSpin4})
+        Editors.Add(New EditorItem With {.Name = "Transformers 2", .ID = EditorIDs.TransformersRevengeoftheFallen})
+        Editors.Add(New EditorItem With {.Name = "Trials Evolution", .ID = EditorIDs.TrialsEvolution})
+        Editors.Add(New EditorItem With {.Name = "UFC 2009"})
         Editors.Add(New EditorItem With {.Name = "Total Miner"})
         Editors.Add(New EditorItem With {.Name = "Tiger Woods PGA Tour 11", .ID = EditorIDs.TigerWoods11})
         Editors.Add(New EditorItem With {.Name = "Tiger Woods PGA Tour 12", .ID = EditorIDs.TigerWoods12})
@@ -595,12 +602,29 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
     End Sub
 
     ''' <summary>
-    ''' Shows the window of the editor.
+    ''' Shows the window of the editor; for an editor that opens a save given to it, asks for that
+    ''' save first.
     ''' </summary>
     Friend Sub OpenEditor(ByVal Editor As EditorItem)
         Select Case Editor.ID
             Case EditorIDs.GamerTagViewer
                 GamerTagViewer.Show()
+            Case EditorIDs.SaintsRow
+                SaintsRow1.Show()
+            Case EditorIDs.PacmanCE
+                Dim OpenDialog As New OpenFileDialog
+                If OpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    PacmanCE.PlayerPath = OpenDialog.FileName
+                    PacmanCE.Show()
+                End If
+            Case EditorIDs.ForzaMotorsport3Screenshot
+                If ForzaMotorsport3Screenshot.OpenFM3Package() Then ForzaMotorsport3Screenshot.Show()
+            Case EditorIDs.TopSpin4
+                TopSpin4.Show()
+            Case EditorIDs.TransformersRevengeoftheFallen
+                Transformers2.Show()
+            Case EditorIDs.TrialsEvolution
+                TrialsEvolution.Show()
             Case EditorIDs.TigerWoods11
                 TigerWoodsPGATour11.Show()
             Case EditorIDs.TigerWoods12
@@ -608,6 +632,7 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
             Case EditorIDs.TigerWoodsPGATOUR13
                 TigerWoodsPGATour13.Show()
             Case Else
+                If Editor.Name = "UFC 2009" Then UFC2009.Show()
                 If Editor.Name = "Total Miner" Then TotalMiner.Show()
         End Select
     End Sub
