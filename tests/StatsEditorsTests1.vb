@@ -13,7 +13,11 @@ Imports PackageX.FileSystems.STFS
 Public Class StatsEditorsTests1
     Implements IDisposable
 
-    Private ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath, Path.GetRandomFileName)).FullName
+    ''' <summary>
+    ''' The saves' folder; it is kept, as Mono's file dialog opens where the last file chosen was, and
+    ''' a removed folder there stops it.
+    ''' </summary>
+    Private ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath, "StatsEditorsTests1")).FullName
     Private ReadOnly OldDir As String = Environment.CurrentDirectory
     Private ReadOnly Package As String = Path.Combine(Dir, "save.bin")
     Private ReadOnly Main As New Xbox360ToolsInfinity
@@ -33,7 +37,7 @@ Public Class StatsEditorsTests1
             Shown.Close()
         Next
         Environment.CurrentDirectory = OldDir
-        Directory.Delete(Dir, True)
+        Array.ForEach(Directory.GetFiles(Dir), AddressOf File.Delete)
     End Sub
 
     Private Function ShowEditor(Of T As Form)(Name As String) As T
@@ -50,14 +54,15 @@ Public Class StatsEditorsTests1
     End Function
 
     ''' <summary>A plain save of Size bytes with each value in the two bytes read for its position.</summary>
-    Private Function Stats(Name As String, Size As Integer, ParamArray PositionsAndValues As Integer()) As String
+    Private Function Stats(Size As Integer, ParamArray PositionsAndValues As Integer()) As String
         Dim Data(Size - 1) As Byte
         For i As Integer = 0 To PositionsAndValues.Length - 1 Step 2
             Data(PositionsAndValues(i) + 2) = CByte(PositionsAndValues(i + 1) \ 256)
             Data(PositionsAndValues(i) + 3) = CByte(PositionsAndValues(i + 1) Mod 256)
         Next
-        File.WriteAllBytes(Path.Combine(Dir, Name), Data)
-        Return Path.Combine(Dir, Name)
+        Dim FileName As String = Path.Combine(Dir, Path.GetRandomFileName)
+        File.WriteAllBytes(FileName, Data)
+        Return FileName
     End Function
 
     ''' <summary>The four bytes at Position of the file at a full path, or of the one named in the package, as hex.</summary>
@@ -69,7 +74,7 @@ Public Class StatsEditorsTests1
     <Fact>
     Public Sub TotalMinerShowsAndSavesTheGold()
         Dim Editor = ShowEditor(Of TotalMiner)("Total Miner")
-        Dim Plain = Stats("gold.dat", 28, 24, 10000)
+        Dim Plain = Stats(28, 24, 10000)
         Click(Editor.OpenFileButton, DialogResult.No, Plain)
         Assert.Equal(10000, Editor.GoldInput.Value)
         Editor.GoldInput.Text = "23456"
@@ -86,7 +91,7 @@ Public Class StatsEditorsTests1
     <Fact>
     Public Sub TigerWoods11ShowsAndSavesTheXP()
         Dim Editor = ShowEditor(Of TigerWoodsPGATour11)("Tiger Woods PGA Tour 11")
-        Dim Plain = Stats("xp.dat", 16, 12, 300)
+        Dim Plain = Stats(16, 12, 300)
         Click(Editor.OpenFileButton, DialogResult.No, Plain)
         Assert.Equal(300, Editor.XPInput.Value)
         Editor.XPInput.Text = "1234"
@@ -107,8 +112,8 @@ Public Class StatsEditorsTests1
         Dim Inputs = {Editor.XPInput, Editor.SwingSpeedInput, Editor.TempoInput, Editor.FeelInput, Editor.PuttingSwingPlaneInput, Editor.ChokeInput, Editor.GreenReadingInput,
                       Editor.BalanceInput, Editor.PowerBoostInput, Editor.SwingPlaneInput, Editor.FadeInput, Editor.DrawInput, Editor.TouchInput}
         Dim Shown As Func(Of Integer()) = Function() Inputs.Select(Function(Box) Box.Value).ToArray
-        Dim Plain As Object() = {DialogResult.No, Stats("XP", 20, 16, 2000), Stats("SWING", 5576, 5568, 50, 5570, 60, 5572, 70),
-                                 Stats("PUTTING", 8, 0, 3, 2, 4, 4, 5), Stats("SHOTS", 48, 24, 11, 28, 12, 32, 13, 36, 14, 40, 15, 44, 16)}
+        Dim Plain As Object() = {DialogResult.No, Stats(20, 16, 2000), Stats(5576, 5568, 50, 5570, 60, 5572, 70),
+                                 Stats(8, 0, 3, 2, 4, 4, 5), Stats(48, 24, 11, 28, 12, 32, 13, 36, 14, 40, 15, 44, 16)}
         Click(Editor.OpenFileButton, Plain)
         Assert.Equal({2000, 70, 60, 50, 4, 3, 5, 11, 12, 13, 14, 15, 16}, Shown())
         For Each Box In Inputs
@@ -135,7 +140,7 @@ Public Class StatsEditorsTests1
     <Fact>
     Public Sub TigerWoods13LoadsAndConfirmsOnly()
         Dim Editor = ShowEditor(Of TigerWoodsPGATour13)("Tiger Woods PGA Tour 13")
-        Dim Plain = Stats("stats.dat", 8, 0, 1)
+        Dim Plain = Stats(8, 0, 1)
         Click(Editor.OpenFileButton, DialogResult.No, Plain)
         Assert.True(Editor.MainPanel.Enabled)
         Assert.Single(Click(Editor.SaveFileButton, DialogResult.Yes))
@@ -151,7 +156,7 @@ Public Class StatsEditorsTests1
     <Fact>
     Public Sub NoAndCancelWriteNothing()
         Dim Editor = ShowEditor(Of TotalMiner)("Total Miner")
-        Dim Plain = Stats("gold.dat", 28, 24, 10000)
+        Dim Plain = Stats(28, 24, 10000)
         Click(Editor.OpenFileButton, DialogResult.No, Plain)
         Editor.GoldInput.Text = "1"
         Assert.Equal("Ok then don't save", Click(Editor.SaveFileButton, DialogResult.No).Last)
