@@ -295,11 +295,11 @@ Public Class TigerWoodsPGATour12
     ''' its name into the current folder.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
-        FileFromUSB = MsgBox("Is your save a STFS package?" & ControlChars.NewLine & "Choose No for a plain file from a USB Device.", MsgBoxStyle.YesNo) = MsgBoxResult.No
         Dim OpenFileDialog1 As New OpenFileDialog
+        OpenFileDialog1.Title = "Open the XP file or the package"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
         If FileFromUSB Then
-            OpenFileDialog1.Title = "Open the XP file"
-            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             PS1 = OpenFileDialog1.FileName
             OpenFileDialog1.Title = "Open the swing stats file"
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
@@ -311,7 +311,6 @@ Public Class TigerWoodsPGATour12
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             PS4 = OpenFileDialog1.FileName
         Else
-            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
             PS1 = "XPEARNED.DAT"
             PS2 = InputBox("Name of the swing stats file in the package:")

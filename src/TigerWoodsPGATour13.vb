@@ -54,9 +54,9 @@ Public Class TigerWoodsPGATour13
     ''' PlayerStatsStreamsPackage, and as the code names no file in it, the name is asked for.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
-        FileFromUSB = MsgBox("Is your save a STFS package?" & ControlChars.NewLine & "Choose No for a plain file from a USB Device.", MsgBoxStyle.YesNo) = MsgBoxResult.No
         Dim OpenFileDialog1 As New OpenFileDialog
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
             If Not FileFromUSB Then
                 PlayerStatsStreamsPackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 PlayerStatsFromPackage = InputBox("Name of the stats file in the package:")

@@ -87,9 +87,9 @@ Public Class TotalMiner
     ''' thePackage and its GameGPD.dat taken out to GameGPDFilePath; a plain file is read where it is.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
-        FileFromUSB = MsgBox("Is your save a STFS package?" & ControlChars.NewLine & "Choose No for a plain file from a USB Device.", MsgBoxStyle.YesNo) = MsgBoxResult.No
         Dim OpenFileDialog1 As New OpenFileDialog
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
             If FileFromUSB Then
                 GameGPDFilePath = OpenFileDialog1.FileName
             Else

@@ -75,13 +75,13 @@ Public Class StatsEditorsTests1
     Public Sub TotalMinerShowsAndSavesTheGold()
         Dim Editor = ShowEditor(Of TotalMiner)("Total Miner")
         Dim Plain = Stats(28, 24, 10000)
-        Click(Editor.OpenFileButton, DialogResult.No, Plain)
+        Click(Editor.OpenFileButton, Plain)
         Assert.Equal(10000, Editor.GoldInput.Value)
         Editor.GoldInput.Text = "23456"
         Assert.Equal("Done, all the files in the USB Device was modified", Click(Editor.SaveFileButton, DialogResult.Yes).Last)
         Assert.Equal("00005BA0", Held(Plain, 24))
 
-        Click(Editor.OpenFileButton, DialogResult.Yes, Package)
+        Click(Editor.OpenFileButton, Package)
         Assert.Equal(500, Editor.GoldInput.Value)
         Editor.MaxGoldCheckBox.Checked = True
         Assert.Equal("Done, all the files in the STFS Package was modified", Click(Editor.SaveFileButton, DialogResult.Yes).Last)
@@ -92,13 +92,13 @@ Public Class StatsEditorsTests1
     Public Sub TigerWoods11ShowsAndSavesTheXP()
         Dim Editor = ShowEditor(Of TigerWoodsPGATour11)("Tiger Woods PGA Tour 11")
         Dim Plain = Stats(16, 12, 300)
-        Click(Editor.OpenFileButton, DialogResult.No, Plain)
+        Click(Editor.OpenFileButton, Plain)
         Assert.Equal(300, Editor.XPInput.Value)
         Editor.XPInput.Text = "1234"
         Click(Editor.SaveFileButton, DialogResult.Yes)
         Assert.Equal("000004D2", Held(Plain, 12))
 
-        Click(Editor.OpenFileButton, DialogResult.Yes, Package)
+        Click(Editor.OpenFileButton, Package)
         Assert.Equal(1000, Editor.XPInput.Value)
         Editor.MaxXPCheckBox.Checked = True
         Click(Editor.SaveFileButton, DialogResult.Yes)
@@ -112,7 +112,7 @@ Public Class StatsEditorsTests1
         Dim Inputs = {Editor.XPInput, Editor.SwingSpeedInput, Editor.TempoInput, Editor.FeelInput, Editor.PuttingSwingPlaneInput, Editor.ChokeInput, Editor.GreenReadingInput,
                       Editor.BalanceInput, Editor.PowerBoostInput, Editor.SwingPlaneInput, Editor.FadeInput, Editor.DrawInput, Editor.TouchInput}
         Dim Shown As Func(Of Integer()) = Function() Inputs.Select(Function(Box) Box.Value).ToArray
-        Dim Plain As Object() = {DialogResult.No, Stats(20, 16, 2000), Stats(5576, 5568, 50, 5570, 60, 5572, 70),
+        Dim Plain As Object() = {Stats(20, 16, 2000), Stats(5576, 5568, 50, 5570, 60, 5572, 70),
                                  Stats(8, 0, 3, 2, 4, 4, 5), Stats(48, 24, 11, 28, 12, 32, 13, 36, 14, 40, 15, 44, 16)}
         Click(Editor.OpenFileButton, Plain)
         Assert.Equal({2000, 70, 60, 50, 4, 3, 5, 11, 12, 13, 14, 15, 16}, Shown())
@@ -123,7 +123,7 @@ Public Class StatsEditorsTests1
         Click(Editor.OpenFileButton, Plain)
         Assert.Equal({2001, 71, 61, 51, 5, 4, 6, 12, 13, 14, 15, 16, 17}, Shown())
 
-        Dim FromPackage As Object() = {DialogResult.Yes, Package, "SWING.DAT", "PUTTING.DAT", "SHOTS.DAT"}
+        Dim FromPackage As Object() = {Package, "SWING.DAT", "PUTTING.DAT", "SHOTS.DAT"}
         Click(Editor.OpenFileButton, FromPackage)
         Assert.Equal({2000, 70, 60, 50, 4, 3, 5, 11, 12, 13, 14, 15, 16}, Shown())
         For Each Max In {Editor.MaxXPCheckBox, Editor.MaxSwingSpeedCheckBox, Editor.MaxTempoCheckBox, Editor.MaxFeelCheckBox, Editor.MaxPuttingSwingPlaneCheckBox, Editor.MaxChokeCheckBox,
@@ -141,12 +141,12 @@ Public Class StatsEditorsTests1
     Public Sub TigerWoods13LoadsAndConfirmsOnly()
         Dim Editor = ShowEditor(Of TigerWoodsPGATour13)("Tiger Woods PGA Tour 13")
         Dim Plain = Stats(8, 0, 1)
-        Click(Editor.OpenFileButton, DialogResult.No, Plain)
+        Click(Editor.OpenFileButton, Plain)
         Assert.True(Editor.MainPanel.Enabled)
         Assert.Single(Click(Editor.SaveFileButton, DialogResult.Yes))
 
         Dim Before As Byte() = File.ReadAllBytes(Package)
-        Click(Editor.OpenFileButton, DialogResult.Yes, Package, "XPEARNED.DAT")
+        Click(Editor.OpenFileButton, Package, "XPEARNED.DAT")
         Assert.NotNull(Editor.PlayerStatsFileStream)
         Assert.Single(Click(Editor.SaveFileButton, DialogResult.Yes))
         Assert.Equal(Before, File.ReadAllBytes(Package))
@@ -157,13 +157,13 @@ Public Class StatsEditorsTests1
     Public Sub NoAndCancelWriteNothing()
         Dim Editor = ShowEditor(Of TotalMiner)("Total Miner")
         Dim Plain = Stats(28, 24, 10000)
-        Click(Editor.OpenFileButton, DialogResult.No, Plain)
+        Click(Editor.OpenFileButton, Plain)
         Editor.GoldInput.Text = "1"
         Assert.Equal("Ok then don't save", Click(Editor.SaveFileButton, DialogResult.No).Last)
         Assert.Equal("00002710", Held(Plain, 24))
 
         Dim Before As Byte() = File.ReadAllBytes(Package)
-        Click(Editor.OpenFileButton, DialogResult.Yes, Package)
+        Click(Editor.OpenFileButton, Package)
         Editor.GoldInput.Text = "1"
         Assert.Equal("You wussing the operation", Click(Editor.SaveFileButton, DialogResult.Cancel).Last)
         Assert.Equal("000001F4", Held(Editor.GameGPDFilePath, 24))
