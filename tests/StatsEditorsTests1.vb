@@ -1,5 +1,4 @@
 Option Compare Text
-Imports System.IO.Compression
 Imports PackageX.FileSystems.STFS
 
 ''' <summary>
@@ -25,10 +24,7 @@ Public Class StatsEditorsTests1
     ''' <summary>Tiger Woods 12 takes the files out of a package into the current folder: Dir.</summary>
     Public Sub New()
         Environment.CurrentDirectory = Dir
-        Using Packed As New GZipStream(File.OpenRead(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "stats-editors-1.bin.gz")), CompressionMode.Decompress),
-              Unpacked As FileStream = File.Create(Package)
-            Packed.CopyTo(Unpacked)
-        End Using
+        File.Copy(STFSPackageTests.Fixture("stats-editors-1.bin.gz"), Package, True)
         Main.Show()
     End Sub
 

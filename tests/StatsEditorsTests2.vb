@@ -37,16 +37,6 @@ Public Class StatsEditorsTests2
         Return BitConverter.ToInt32(Data.Skip(Position).Take(4).Reverse().ToArray(), 0)
     End Function
 
-    ''' <summary>A committed package of tests/Data, unpacked to the temp folder.</summary>
-    Private Shared Function CopyOfPackage(Optional Name As String = "stats-editors2.bin.gz") As String
-        Dim FilePath = Path.GetTempFileName()
-        Using Packed As New Compression.GZipStream(File.OpenRead(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", Name)), Compression.CompressionMode.Decompress),
-              Unpacked As FileStream = File.Create(FilePath)
-            Packed.CopyTo(Unpacked)
-        End Using
-        Return FilePath
-    End Function
-
     ''' <summary>Opens with the answers given, then saves with Yes; gives back what the dialogs said.</summary>
     Private Shared Function OpenAndSave(OpenButton As ToolStripItem, SaveButton As ToolStripItem, Prepare As Action, ParamArray OpenAnswers As Object()) As List(Of String)
         Using Answerer As New DialogAnswerer(OpenAnswers)
@@ -75,7 +65,7 @@ Public Class StatsEditorsTests2
         Assert.Equal({12, 10000000}, {ValueAt(File.ReadAllBytes(XPFile), 72), ValueAt(File.ReadAllBytes(XPFile), 76)})
         Editor.Close()
 
-        Dim Package = CopyOfPackage()
+        Dim Package = STFSPackageTests.Fixture("stats-editors2.bin.gz")
         Editor = OpenEditor(Of TopSpin4)("Top Spin 4")
         Texts = OpenAndSave(Editor.OpenFileButton, Editor.SaveFileButton, Sub()
             Shown.Clear()
@@ -94,7 +84,7 @@ Public Class StatsEditorsTests2
     <Fact>
     Public Sub Transformers2ShowsAndSavesTheFourPoints()
         For Each FromPackage In {False, True}
-            Dim SaveFile = If(FromPackage, CopyOfPackage(), MakeFile(24, 8, 100, 12, 200, 16, 300, 20, 400))
+            Dim SaveFile = If(FromPackage, STFSPackageTests.Fixture("stats-editors2.bin.gz"), MakeFile(24, 8, 100, 12, 200, 16, 300, 20, 400))
             Dim Editor = OpenEditor(Of Transformers2)("Transformers 2")
             Dim Shown As New List(Of Integer)
             Dim Texts = OpenAndSave(Editor.OpenFileButton, Editor.SaveFileButton, Sub()
@@ -113,7 +103,7 @@ Public Class StatsEditorsTests2
     <Fact>
     Public Sub TrialsEvolutionLoadsAndSavesOnlyThePackageBack()
         For Each FromPackage In {False, True}
-            Dim SaveFile = If(FromPackage, CopyOfPackage(), MakeFile(16, 0, 7))
+            Dim SaveFile = If(FromPackage, STFSPackageTests.Fixture("stats-editors2.bin.gz"), MakeFile(16, 0, 7))
             Dim Before = File.ReadAllBytes(SaveFile)
             Dim Editor = OpenEditor(Of TrialsEvolution)("Trials Evolution")
             Dim Texts = OpenAndSave(Editor.OpenFileButton, Editor.SaveFileButton, Sub() Assert.True(Editor.MainPanel.Enabled), SaveFile)
@@ -130,7 +120,7 @@ Public Class StatsEditorsTests2
     <Fact>
     Public Sub UFC2009ListsTheStatsOfAPackageAndOnlyConfirms()
         For Each FromPackage In {False, True}
-            Dim SaveFile = If(FromPackage, CopyOfPackage(), MakeFile(16))
+            Dim SaveFile = If(FromPackage, STFSPackageTests.Fixture("stats-editors2.bin.gz"), MakeFile(16))
             Dim Before = File.ReadAllBytes(SaveFile)
             Dim Editor = OpenEditor(Of UFC2009)("UFC 2009")
             Dim Texts = OpenAndSave(Editor.OpenFileButton, Editor.SaveFileButton, Sub() Assert.True(Editor.MainPanel.Enabled), SaveFile)
@@ -144,14 +134,14 @@ Public Class StatsEditorsTests2
     <Fact>
     Public Sub APackageWithoutTheSaveSaysSo()
         Dim Trials = OpenEditor(Of TrialsEvolution)("Trials Evolution")
-        Using Answerer As New DialogAnswerer(CopyOfPackage("stfs-con.bin.gz"))
+        Using Answerer As New DialogAnswerer(STFSPackageTests.Fixture("stfs-con.bin.gz"))
             Trials.OpenFileButton.PerformClick()
             Assert.Equal({"Your Profile doesn't contain a GameGPD.dat, so there's no Player Stats to edit."}, Answerer.Texts)
         End Using
         Assert.False(Trials.MainPanel.Enabled)
         Trials.Close()
         Dim UFC = OpenEditor(Of UFC2009)("UFC 2009")
-        Using Answerer As New DialogAnswerer(CopyOfPackage("stfs-con.bin.gz"))
+        Using Answerer As New DialogAnswerer(STFSPackageTests.Fixture("stfs-con.bin.gz"))
             UFC.OpenFileButton.PerformClick()
             Assert.Equal({"Your Profile doesn't contain a CAREER-UFC2.SAV, so there's no Player Stats to edit."}, Answerer.Texts)
         End Using
@@ -163,7 +153,7 @@ Public Class StatsEditorsTests2
     Public Sub NoAndCancelWriteNothing()
         For Each Answer In {DialogResult.No, DialogResult.Cancel}
             For Each FromPackage In {False, True}
-                Dim SaveFile = If(FromPackage, CopyOfPackage(), MakeFile(24, 8, 100))
+                Dim SaveFile = If(FromPackage, STFSPackageTests.Fixture("stats-editors2.bin.gz"), MakeFile(24, 8, 100))
                 Dim Before = File.ReadAllBytes(SaveFile)
                 Dim Editor = OpenEditor(Of Transformers2)("Transformers 2")
                 Using Answerer As New DialogAnswerer(SaveFile)
