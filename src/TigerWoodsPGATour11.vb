@@ -90,7 +90,7 @@ Public Class TigerWoodsPGATour11
         End If
     End Sub
     ''' <summary>
-    ''' Asks whether the save is a STFS package, then for the file: a package is opened into
+    ''' Asks for the save: a package (told by its magic) is opened into
     ''' thePackage and its pgatour11.dat taken out to PlayerStatsFilePath; a plain file is read where
     ''' it is.
     ''' </summary>

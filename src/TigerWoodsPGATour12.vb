@@ -289,7 +289,7 @@ Public Class TigerWoodsPGATour12
         End If
     End Sub
     ''' <summary>
-    ''' Asks whether the save is a STFS package, then for its four files. Plain files are chosen one
+    ''' Asks for the save, a package (told by its magic) or the first of four plain files, chosen one
     ''' after the other into PS1 to PS4. From a package PS1 is XPEARNED.DAT and PS2 to PS4 are the
     ''' names typed; as the code reads and puts back each file by that name, each is taken out under
     ''' its name into the current folder.

@@ -50,7 +50,7 @@ Public Class TigerWoodsPGATour13
         End If
     End Sub
     ''' <summary>
-    ''' Asks whether the save is a STFS package, then for the file. A package is opened into
+    ''' Asks for the save. A package (told by its magic) is opened into
     ''' PlayerStatsStreamsPackage, and as the code names no file in it, the name is asked for.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click

@@ -83,7 +83,7 @@ Public Class TotalMiner
         End If
     End Sub
     ''' <summary>
-    ''' Asks whether the save is a STFS package, then for the file: a package is opened into
+    ''' Asks for the save: a package (told by its magic) is opened into
     ''' thePackage and its GameGPD.dat taken out to GameGPDFilePath; a plain file is read where it is.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
