@@ -91,8 +91,8 @@ Public Class TigerWoodsPGATour11
     End Sub
     ''' <summary>
     ''' Asks for the save: a package (told by its magic) is opened into
-    ''' thePackage and its pgatour11.dat taken out to PlayerStatsFilePath; a plain file is read where
-    ''' it is.
+    ''' thePackage and its pgatour11.dat taken out to PlayerStatsFilePath, an empty file where it has
+    ''' none; a plain file is read where it is.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         Dim OpenFileDialog1 As New OpenFileDialog
@@ -104,7 +104,7 @@ Public Class TigerWoodsPGATour11
                 thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 PlayerStatsFromPackage = "pgatour11.dat"
                 PlayerStatsFilePath = Path.Combine(Path.GetTempPath, PlayerStatsFromPackage)
-                File.WriteAllBytes(PlayerStatsFilePath, thePackage.ExtractFile(PlayerStatsFromPackage))
+                File.WriteAllBytes(PlayerStatsFilePath, If(thePackage.Files(PlayerStatsFromPackage) Is Nothing, New Byte() {}, thePackage.ExtractFile(PlayerStatsFromPackage)))
             End If
             LoadStuffFromPackage()
         End If

@@ -292,7 +292,7 @@ Public Class TigerWoodsPGATour12
     ''' Asks for the save, a package (told by its magic) or the first of four plain files, chosen one
     ''' after the other into PS1 to PS4. From a package PS1 is XPEARNED.DAT and PS2 to PS4 are the
     ''' names typed; as the code reads and puts back each file by that name, each is taken out under
-    ''' its name into the current folder.
+    ''' its name into the current folder, an empty file where the package has none.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         Dim OpenFileDialog1 As New OpenFileDialog
@@ -317,7 +317,7 @@ Public Class TigerWoodsPGATour12
             PS3 = InputBox("Name of the putting stats file in the package:")
             PS4 = InputBox("Name of the shot stats file in the package:")
             For Each Name As String In {PS1, PS2, PS3, PS4}
-                File.WriteAllBytes(Name, thePackage.ExtractFile(Name))
+                File.WriteAllBytes(Name, If(thePackage.Files(Name) Is Nothing, New Byte() {}, thePackage.ExtractFile(Name)))
             Next
         End If
         LoadStuffFromPackage()

@@ -144,15 +144,15 @@ Public Class TopSpin4
     End Sub
     ''' <summary>
     ''' A package (told by its magic) opens into thePackage, and its XPEarned.dat and the file the
-    ''' person names for the XP are taken out to the temp folder; a plain file is the main file,
-    ''' and the person then chooses the XP file.
+    ''' person names for the XP are taken out to the temp folder, an empty file for each it lacks; a
+    ''' plain file is the main file, and the person then chooses the XP file, or cancels the Open.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
             If FileFromUSB Then
                 MainFilePath = OpenFileDialog1.FileName
-                OpenFileDialog1.ShowDialog()
+                If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
                 XPFilePath = OpenFileDialog1.FileName
             Else
                 thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
@@ -160,8 +160,8 @@ Public Class TopSpin4
                 XPFile = InputBox("Name of the XP file in the package:")
                 MainFilePath = Path.Combine(Path.GetTempPath(), MainFile)
                 XPFilePath = Path.Combine(Path.GetTempPath(), XPFile)
-                If Not thePackage.Files(MainFile) Is Nothing Then File.WriteAllBytes(MainFilePath, thePackage.ExtractFile(MainFile))
-                If Not thePackage.Files(XPFile) Is Nothing Then File.WriteAllBytes(XPFilePath, thePackage.ExtractFile(XPFile))
+                File.WriteAllBytes(MainFilePath, If(thePackage.Files(MainFile) Is Nothing, New Byte() {}, thePackage.ExtractFile(MainFile)))
+                File.WriteAllBytes(XPFilePath, If(thePackage.Files(XPFile) Is Nothing, New Byte() {}, thePackage.ExtractFile(XPFile)))
             End If
             LoadStuffFromPackage()
         End If

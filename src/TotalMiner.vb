@@ -84,7 +84,8 @@ Public Class TotalMiner
     End Sub
     ''' <summary>
     ''' Asks for the save: a package (told by its magic) is opened into
-    ''' thePackage and its GameGPD.dat taken out to GameGPDFilePath; a plain file is read where it is.
+    ''' thePackage and its GameGPD.dat taken out to GameGPDFilePath, an empty file where it has none; a
+    ''' plain file is read where it is.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         Dim OpenFileDialog1 As New OpenFileDialog
@@ -96,7 +97,7 @@ Public Class TotalMiner
                 thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 GameGPDFile = "GameGPD.dat"
                 GameGPDFilePath = Path.Combine(Path.GetTempPath, GameGPDFile)
-                File.WriteAllBytes(GameGPDFilePath, thePackage.ExtractFile(GameGPDFile))
+                File.WriteAllBytes(GameGPDFilePath, If(thePackage.Files(GameGPDFile) Is Nothing, New Byte() {}, thePackage.ExtractFile(GameGPDFile)))
             End If
             LoadStuffFromPackage()
         End If

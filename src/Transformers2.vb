@@ -145,7 +145,7 @@ Public Class Transformers2
     End Sub
     ''' <summary>
     ''' A package (told by its magic) opens into thePackage, and its save game is taken out to the
-    ''' temp folder; a plain file is read where it is.
+    ''' temp folder, an empty file where it has none; a plain file is read where it is.
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -156,7 +156,7 @@ Public Class Transformers2
                 thePackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 PlayerStatsFile = "Transformers 2 - Saved Game"
                 PlayerStatsFilePath = Path.Combine(Path.GetTempPath(), PlayerStatsFile)
-                If Not thePackage.Files(PlayerStatsFile) Is Nothing Then File.WriteAllBytes(PlayerStatsFilePath, thePackage.ExtractFile(PlayerStatsFile))
+                File.WriteAllBytes(PlayerStatsFilePath, If(thePackage.Files(PlayerStatsFile) Is Nothing, New Byte() {}, thePackage.ExtractFile(PlayerStatsFile)))
             End If
             LoadStuffFromPackage()
         End If

@@ -150,6 +150,59 @@ Public Class StatsEditorsTests2
     End Sub
 
     <Fact>
+    Public Sub TheOtherEditorsGivenAPackageWithoutTheSaveSaySoAndShowZero()
+        Dim Package = STFSPackageTests.Fixture("stfs-con.bin.gz"), OldDir = Environment.CurrentDirectory
+        Dim Message As String = "Your Profile doesn't contain a {0}, so there's no Player Stats to edit."
+        ' Tiger Woods 12 takes the files out of a package into the current folder.
+        Environment.CurrentDirectory = Path.GetTempPath
+        Try
+            Dim Miner = OpenEditor(Of TotalMiner)("Total Miner")
+            Using Answerer As New DialogAnswerer(Package)
+                Miner.OpenFileButton.PerformClick()
+                Assert.Equal({String.Format(Message, "GameGPD.dat")}, Answerer.Texts)
+            End Using
+            Assert.Equal({False, 0}, {Miner.MainPanel.Enabled, Miner.GoldInput.Value})
+            Miner.Close()
+            Dim Tiger11 = OpenEditor(Of TigerWoodsPGATour11)("Tiger Woods PGA Tour 11")
+            Using Answerer As New DialogAnswerer(Package)
+                Tiger11.OpenFileButton.PerformClick()
+                Assert.Equal({String.Format(Message, "PGATOUR11.dat")}, Answerer.Texts)
+            End Using
+            Assert.Equal({False, 0}, {Tiger11.MainPanel.Enabled, Tiger11.XPInput.Value})
+            Tiger11.Close()
+            Dim Tiger12 = OpenEditor(Of TigerWoodsPGATour12)("Tiger Woods PGA Tour 12")
+            Using Answerer As New DialogAnswerer(Package, "SWING.DAT", "PUTTING.DAT", "SHOTS.DAT")
+                Tiger12.OpenFileButton.PerformClick()
+                Assert.Equal({String.Format(Message, "XPEARNED.DAT")}, Answerer.Texts)
+            End Using
+            Assert.Equal({False, 0, 0, 0, 0}, {Tiger12.MainPanel.Enabled, Tiger12.XPInput.Value, Tiger12.SwingSpeedInput.Value, Tiger12.ChokeInput.Value, Tiger12.TouchInput.Value})
+            Tiger12.Close()
+            Dim TopSpin = OpenEditor(Of TopSpin4)("Top Spin 4")
+            ' A plain file whose XP file is not chosen opens nothing.
+            Using Answerer As New DialogAnswerer(MakeFile(16, 8, 25), Nothing)
+                TopSpin.OpenFileButton.PerformClick()
+            End Using
+            Assert.False(TopSpin.MainPanel.Enabled)
+            Using Answerer As New DialogAnswerer(Package, "Stats.dat")
+                TopSpin.OpenFileButton.PerformClick()
+                Assert.Equal({String.Format(Message, ".dat")}, Answerer.Texts)
+            End Using
+            Assert.Equal({False, 0, 0, 0}, {TopSpin.MainPanel.Enabled, TopSpin.LevelInput.Value, TopSpin.XPInput.Value, TopSpin.AllStarVotesInput.Value})
+            TopSpin.Close()
+            ' Transformers 2 unlocks its panel even so, as its code says.
+            Dim Transformers = OpenEditor(Of Transformers2)("Transformers 2")
+            Using Answerer As New DialogAnswerer(Package)
+                Transformers.OpenFileButton.PerformClick()
+                Assert.Equal({"Your Profile doesn't contain a Save Game File, so there's no stats to modify."}, Answerer.Texts)
+            End Using
+            Assert.Equal({0, 0, 0, 0}, {Transformers.AutoBotsEnergonPointsInput.Value, Transformers.AutoBotsCampaignPointsInput.Value, Transformers.DeceopticonsEnergonPointsInput.Value, Transformers.DeceopticonsCampaignPointsInput.Value})
+            Transformers.Close()
+        Finally
+            Environment.CurrentDirectory = OldDir
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NoAndCancelWriteNothing()
         For Each Answer In {DialogResult.No, DialogResult.Cancel}
             For Each FromPackage In {False, True}
