@@ -97,7 +97,7 @@ Public Class TigerWoodsPGATour11
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         Dim OpenFileDialog1 As New OpenFileDialog
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            FileFromUSB = Not STFSPackage.IsPackageMagic(File.ReadAllBytes(OpenFileDialog1.FileName))
             If FileFromUSB Then
                 PlayerStatsFilePath = OpenFileDialog1.FileName
             Else

@@ -298,7 +298,7 @@ Public Class TigerWoodsPGATour12
         Dim OpenFileDialog1 As New OpenFileDialog
         OpenFileDialog1.Title = "Open the XP file or the package"
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+        FileFromUSB = Not STFSPackage.IsPackageMagic(File.ReadAllBytes(OpenFileDialog1.FileName))
         If FileFromUSB Then
             PS1 = OpenFileDialog1.FileName
             OpenFileDialog1.Title = "Open the swing stats file"

@@ -56,7 +56,7 @@ Public Class TigerWoodsPGATour13
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         Dim OpenFileDialog1 As New OpenFileDialog
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            FileFromUSB = Not STFSPackage.IsPackageMagic(File.ReadAllBytes(OpenFileDialog1.FileName))
             If Not FileFromUSB Then
                 PlayerStatsStreamsPackage = New STFSContentPackage(OpenFileDialog1.FileName)
                 PlayerStatsFromPackage = InputBox("Name of the stats file in the package:")

@@ -149,7 +149,7 @@ Public Class TopSpin4
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            FileFromUSB = Not STFSPackage.IsPackageMagic(File.ReadAllBytes(OpenFileDialog1.FileName))
             If FileFromUSB Then
                 MainFilePath = OpenFileDialog1.FileName
                 If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub

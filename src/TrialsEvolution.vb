@@ -62,7 +62,7 @@ Public Class TrialsEvolution
     ''' </summary>
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            FileFromUSB = Not {"CON ", "LIVE", "PIRS"}.Contains(System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(OpenFileDialog1.FileName), 0, 4))
+            FileFromUSB = Not STFSPackage.IsPackageMagic(File.ReadAllBytes(OpenFileDialog1.FileName))
             If FileFromUSB Then
                 PlayerStatsFilePath = OpenFileDialog1.FileName
             Else

@@ -27,7 +27,7 @@ Namespace Global.PackageX.STFS
         Public Sub New(ByVal IO As PackageX.IO.Xbox360IO)
             Me.IO = IO
             Dim Magic As PackageMagic = CType(ReadNumber(IO.ReadBytes(0, 4), 0, 4), PackageMagic)
-            If Magic <> PackageMagic.CON AndAlso Magic <> PackageMagic.LIVE AndAlso Magic <> PackageMagic.PIRS Then
+            If Not IsPackageMagic(IO.ReadBytes(0, 4)) Then
                 Throw New System.IO.InvalidDataException("This file is not an STFS package.")
             End If
             Header = IO.ReadBytes(0, (ReadNumber(IO.ReadBytes(&H340, 4), 0, 4) + &HFFF) And &HF000)
@@ -202,6 +202,14 @@ Namespace Global.PackageX.STFS
         ''' <summary>
         ''' The Count-byte number at At, big-endian unless LittleEndian.
         ''' </summary>
+        ''' <summary>
+        ''' Whether the first four bytes are a package's magic: CON, LIVE or PIRS.
+        ''' </summary>
+        Public Shared Function IsPackageMagic(ByVal Bytes As Byte()) As Boolean
+            Dim Magic As PackageMagic = CType(ReadNumber(Bytes, 0, 4), PackageMagic)
+            Return Magic = PackageMagic.CON OrElse Magic = PackageMagic.LIVE OrElse Magic = PackageMagic.PIRS
+        End Function
+
         Private Shared Function ReadNumber(ByVal Bytes As Byte(), ByVal At As Integer, ByVal Count As Integer, Optional ByVal LittleEndian As Boolean = False) As Long
             Dim Value As Long = 0
             For i As Integer = 0 To Count - 1
