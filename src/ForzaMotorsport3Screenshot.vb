@@ -28,8 +28,12 @@ Public Class ForzaMotorsport3Screenshot
 
         ' Only the first dropped path is tested. Path.GetExtension gives an empty string for a
         ' name without an extension, and VB's = counts that as equal to Nothing, so only
-        ' extensionless files get Copy.
+        ' extensionless files get Copy. Data that holds no files, such as text, gets None.
         Dim strFileName As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
+        If strFileName Is Nothing Then
+            e.Effect = DragDropEffects.None
+            Exit Sub
+        End If
         Dim sExt As String = Path.GetExtension(strFileName(0))
         If sExt = Nothing Then
             e.Effect = DragDropEffects.Copy
@@ -41,6 +45,10 @@ Public Class ForzaMotorsport3Screenshot
     Private Sub ForzaMotorsportRFP_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragOver
 
         Dim strFileName As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
+        If strFileName Is Nothing Then
+            e.Effect = DragDropEffects.None
+            Exit Sub
+        End If
         Dim sExt As String = Path.GetExtension(strFileName(0))
         If sExt = Nothing Then
             e.Effect = DragDropEffects.Copy
@@ -115,6 +123,7 @@ Public Class ForzaMotorsport3Screenshot
             ' Decoding throws on an entry that is not a readable image, ending the loop before
             ' that entry's node is added.
             Dim ScreenShotCheck As Bitmap = Image.FromStream(New IO.MemoryStream(myFM3Ext.ExtractFile(strScreenshot)))
+            ScreenShotCheck.Dispose()
             ImagesListBox.SuspendLayout()
             Dim fmsFM3Images As New Global.DevComponents.AdvTree.Node
             fmsFM3Images.Text = strScreenshot
@@ -141,6 +150,7 @@ Public Class ForzaMotorsport3Screenshot
 
             If strImageName <> e.Node.Text Then Continue For
             Dim mmsRaw As New IO.MemoryStream(myFM3Ext.ExtractFile(strImageName))
+            imgSelectedImage?.Dispose()
             imgSelectedImage = Image.FromStream(mmsRaw)
             ScreenShotImage.Image = imgSelectedImage
 

@@ -26,11 +26,10 @@ Public Class GearsofWar2
             Get
                 Dim oWriter As New PackageX.PackageXX.WriterX(New IO.MemoryStream)
                 Dim iCount As Integer = 0
-                ' Checkpoints must not be Nothing here. For each checkpoint, EndOfFile is written
-                ' before FirstPartOfFile, and this order defines the image compared at the end.
+                ' Checkpoints must not be Nothing here. Each checkpoint is written in its file's
+                ' order: FirstPartOfFile, the players, then EndOfFile.
                 For Each oCheckpoint As Checkpoint In Checkpoints
                     iCount += 1
-                    oWriter.WriteBytes(oCheckpoint.EndOfFile)
                     oWriter.WriteBytes(oCheckpoint.FirstPartOfFile)
                     ' BitConverter gives host-order bytes, which are reversed before writing. For
                     ' example, three players gives 03 00 00 00, reversed to 00 00 00 03. Every
@@ -106,6 +105,7 @@ Public Class GearsofWar2
                         End If
                         oWriter.WriteBytes(Player.EndOfPlayerBlock)
                     Next
+                    oWriter.WriteBytes(oCheckpoint.EndOfFile)
                 Next
 
                 If Me.FilePath = xFilePath Then

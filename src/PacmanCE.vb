@@ -40,6 +40,7 @@ Public Class PacmanCE
 
 
     Private Sub Open_Click(sender As Object, e As EventArgs) Handles Open.Click 'opens the file
+        Dim oms As FileStream = Nothing
         Try
             If FileFromUSB = True Then 'Checks if the file is from USB
                 Dim stfs = New CloseIO.STFSCLOSEIO(PlayerPath)
@@ -70,7 +71,7 @@ Public Class PacmanCE
             ' otherwise only the first file returned is read.
             Dim extms As String() = Directory.GetFiles(My.Settings.dir & "Data\TempFolder\game\Accounts")
             Dim ext As String = extms(0)
-            Dim oms As New FileStream(ext, FileMode.Open)
+            oms = New FileStream(ext, FileMode.Open)
             Dim check As Boolean = False
             Dim read As Integer = 0
             ' Scans forward from 0x89 for the first byte equal to 128, then skips 0x77 bytes past
@@ -107,11 +108,11 @@ Public Class PacmanCE
             ChampionshipInput.Value = Pacman4
             Challange1Input.Value = Pacman5
             Challange2Input.Value = Pacman6
-            ChampionshipInput.Value = Pacman7
 
         Catch ex As Exception
-            ' Any failure in extraction, backup or reading lands here, and the recursive delete
-            ' removes the whole extracted package along with TempFolder.
+            ' Any failure in extraction, backup or reading lands here; the Accounts file is closed,
+            ' and the recursive delete removes the whole extracted package along with TempFolder.
+            oms?.Close()
             MsgBox(ex.Message, MsgBoxStyle.ApplicationModal)
             If Directory.Exists(My.Settings.dir & "Data\TempFolder") Then
                 Directory.Delete(My.Settings.dir & "Data\TempFolder\", True)

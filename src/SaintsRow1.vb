@@ -160,6 +160,7 @@ Partial Public Class SaintsRow1
                 ' A header mismatch shows this message and then leaves through Err like any other
                 ' failure.
                 Dim Msg As String = "This file is invalid, sorry."
+                FileToCheck.Close()
                 MsgBox(Msg, , "XT")
                 GoTo Err
             End If
@@ -199,14 +200,14 @@ Err:
             Dim Money(&H4) As Byte
             ' Money is four bytes read as a little-endian Int32; bytes 40 42 0F 00, for example,
             ' give 1000000.
-            Array.Copy(Filedata, &HA22, Money, &H0, &H4)
+            Array.Copy(Filedata, &HA20, Money, &H0, &H4)
             MoneyInput.Value = BitConverter.ToInt32(Money, 0)
 
             Dim Respect(&H3) As Byte
             Array.Copy(Filedata, &H8EA, Respect, &H0, &H4)
-            ' The respect box is ticked only when the first byte at &H8EA is &H81; any other value
-            ' clears it.
-            If Respect(0) = &H81 Then
+            ' The respect box is ticked only when the first byte at &H8EA is &H19, as Save's
+            ' infinite-respect pattern leaves it; any other value clears it.
+            If Respect(0) = &H19 Then
                 InfiniteRespectCheckBox.Checked = True
             Else
                 InfiniteRespectCheckBox.Checked = False
@@ -400,6 +401,7 @@ Err:
             ThrownComboBox.SelectedIndex = PistolComboBox.Items.IndexOf(GetWeaponComboItemInList(bg))
 
         Else
+            FileStream.Close()
             MessageBox.Show("This file is invalid or corrupt, sorry.", "XT", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
@@ -408,6 +410,7 @@ Err:
         FileStream.Dispose()
         Exit Sub
 Err:
+        FileStream?.Close()
         MessageBox.Show("There was a problem loading your Saints Row 1 Xbox 360 Save", "Xbox Tools", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
     End Sub
@@ -552,13 +555,13 @@ Err:
             Dim DPad() As Byte = {DPad1ComboBox.SelectedIndex}
             ' Each slot's selected index is narrowed to one byte. An empty selection (-1) or an
             ' index above 255 overflows and jumps to Err before anything reaches the disk.
-            Array.Copy(DPad, 0, FileData, &H1B0B2, 1)
+            Array.Copy(DPad, 0, FileData, &H1B0B1, 1)
             Dim DPad2() As Byte = {DPad2ComboBox.SelectedIndex}
-            Array.Copy(DPad2, 0, FileData, &H1B0B4, 1)
+            Array.Copy(DPad2, 0, FileData, &H1B0B3, 1)
             Dim DPad3() As Byte = {DPad3ComboBox.SelectedIndex}
-            Array.Copy(DPad3, 0, FileData, &H1B0B6, 1)
+            Array.Copy(DPad3, 0, FileData, &H1B0B5, 1)
             Dim DPad4() As Byte = {DPad4ComboBox.SelectedIndex}
-            Array.Copy(DPad4, 0, FileData, &H1B0B8, 1)
+            Array.Copy(DPad4, 0, FileData, &H1B0B7, 1)
 
             'Melee
             Dim Melee() As Byte = GetWeaponHexCode(MeleeComboBox.SelectedItem.Text)
@@ -610,11 +613,13 @@ Err:
             Bar1.Text = "Finished Saving."
         Else
             ' On a header mismatch, nothing is written.
+            FileStream.Close()
             MessageBox.Show("This file is invalid or corrupt, sorry.", "XT", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
         Exit Sub
 Err:
+        FileStream?.Close()
         MessageBox.Show("A problem has occured in saving the file.", "Infinity", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
     End Sub

@@ -19,9 +19,9 @@ Public Class TigerWoodsPGATour11
         Bar1.Enabled = True
         If FileFromUSB Then
             MainPanel.Enabled = True
-            ' The last four characters of the text Ini.ReadINIString returns for position 12 are
-            ' parsed as hexadecimal; a trailing "03E8", for example, shows as 1000 in XPInput.
-            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
+            ' The text Ini.ReadINIString returns for the four bytes at position 12 is parsed as
+            ' hexadecimal; "000003E8", for example, shows as 1000 in XPInput.
+            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
             Bar1.Enabled = True
         Else
             ' The entry is looked up by PlayerStatsFromPackage, and only when it exists is its
@@ -34,7 +34,7 @@ Public Class TigerWoodsPGATour11
             End If
             ' This read uses PlayerStatsFilePath, not the stream fetched above, and it runs even
             ' after the missing-file message.
-            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
+            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
         End If
     End Sub
     ''' <summary>
@@ -68,8 +68,8 @@ Public Class TigerWoodsPGATour11
                     Dim PlayerX As FileIO.FileEntry = thePackage.Files(PlayerStatsFromPackage)
 
                     ' Option Compare Text makes this comparison case-insensitive; for any other
-                    ' name, Yes does nothing and shows no message.
-                    If PlayerStatsFromPackage = "pgatour11.dat" Then
+                    ' name, or a package without the entry, Yes does nothing and shows no message.
+                    If PlayerStatsFromPackage = "pgatour11.dat" AndAlso Not PlayerX Is Nothing Then
                         Dim file As String() = {PlayerStatsFilePath}
                         If MaxXPCheckBox.Checked = True Then
                             Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(&H98967FL), 4, 4, file)

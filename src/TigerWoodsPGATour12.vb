@@ -20,12 +20,13 @@ Public Class TigerWoodsPGATour12
         Bar1.Enabled = True
         If FileFromUSB Then
             MainPanel.Enabled = True
-            ' Each read keeps the last four characters of the text Ini.ReadINIString returns and
-            ' parses them as hexadecimal; a trailing "0063" shows as 99.
-            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS1, 0, 16, 4), 4), 16)
+            ' The text Ini.ReadINIString returns is parsed as hexadecimal, whole for XP and the PS4
+            ' values, which are four bytes each; "00000063" shows as 99.
+            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(PS1, 0, 16, 4), 16)
 
             ' The PS2 values sit at positions 5568, 5570 and 5572, two apart, and are read here
-            ' from the highest down; Save writes them at the same positions.
+            ' from the highest down, each from the last four characters of the text; Save writes
+            ' them at the same positions.
             SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5572, 4), 4), 16)
             TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5570, 4), 4), 16)
             FeelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5568, 4), 4), 16)
@@ -39,12 +40,12 @@ Public Class TigerWoodsPGATour12
 
             ' The PS4 values run from position 24 to 44 in steps of four: Balance 24, PowerBoost
             ' 28, SwingPlane 32, Fade 36, Draw 40 and Touch 44.
-            BalanceInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 24, 4), 4), 16)
-            SwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 32, 4), 4), 16)
-            PowerBoostInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 28, 4), 4), 16)
-            FadeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 36, 4), 4), 16)
-            DrawInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 40, 4), 4), 16)
-            TouchInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 44, 4), 4), 16)
+            BalanceInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 24, 4), 16)
+            SwingPlaneInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 32, 4), 16)
+            PowerBoostInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 28, 4), 16)
+            FadeInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 36, 4), 16)
+            DrawInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 40, 4), 16)
+            TouchInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 44, 4), 16)
 
             Bar1.Enabled = True
         Else
@@ -59,7 +60,7 @@ Public Class TigerWoodsPGATour12
             ' These are the same thirteen reads as in the USB branch, at identical positions. A
             ' change to one position must be made here, in the USB branch and in both Save
             ' branches.
-            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS1, 0, 16, 4), 4), 16)
+            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(PS1, 0, 16, 4), 16)
 
             SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5572, 4), 4), 16)
             TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS2, 0, 5570, 4), 4), 16)
@@ -71,12 +72,12 @@ Public Class TigerWoodsPGATour12
             GreenReadingInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS3, 0, 4, 4), 4), 16)
 
 
-            BalanceInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 24, 4), 4), 16)
-            SwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 32, 4), 4), 16)
-            PowerBoostInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 28, 4), 4), 16)
-            FadeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 36, 4), 4), 16)
-            DrawInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 40, 4), 4), 16)
-            TouchInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PS4, 0, 44, 4), 4), 16)
+            BalanceInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 24, 4), 16)
+            SwingPlaneInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 32, 4), 16)
+            PowerBoostInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 28, 4), 16)
+            FadeInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 36, 4), 16)
+            DrawInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 40, 4), 16)
+            TouchInput.Text = Convert.ToInt32(Ini.ReadINIString(PS4, 0, 44, 4), 16)
         End If
     End Sub
     ''' <summary>
@@ -190,8 +191,9 @@ Public Class TigerWoodsPGATour12
                     Dim PlayerX4 As FileIO.FileEntry = thePackage.Files(PS4)
 
                     ' The comparison is case-insensitive under Option Compare Text, and only PS1's
-                    ' name is tested. For any other name, Yes does nothing and shows no message.
-                    If PS1 = "XPEARNED.DAT" Then
+                    ' name is tested. For any other name, or a package without one of the four
+                    ' entries, Yes does nothing and shows no message.
+                    If PS1 = "XPEARNED.DAT" AndAlso Not PlayerX1 Is Nothing AndAlso Not PlayerX2 Is Nothing AndAlso Not PlayerX3 Is Nothing AndAlso Not PlayerX4 Is Nothing Then
                         Dim file1 As String() = {PS1}
                         Dim file2 As String() = {PS2}
                         Dim file3 As String() = {PS3}

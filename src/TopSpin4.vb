@@ -17,11 +17,11 @@ Public Class TopSpin4
         If FileFromUSB Then
             MainPanel.Enabled = True
 
-            ' The last four characters of the returned text are parsed as hexadecimal; a trailing
-            ' "0FA0" shows as 4000, which is the level maximum used in Save.
-            LevelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(MainFilePath, 0, 8, 4), 4), 16)
-            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 76, 4), 4), 16)
-            AllStarVotesInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 72, 4), 4), 16)
+            ' The whole four-byte value in the returned text is parsed as hexadecimal; "00000FA0"
+            ' shows as 4000, which is the level maximum used in Save.
+            LevelInput.Text = Convert.ToInt32(Ini.ReadINIString(MainFilePath, 0, 8, 4), 16)
+            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 76, 4), 16)
+            AllStarVotesInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 72, 4), 16)
 
 
             Bar1.Enabled = True
@@ -35,9 +35,9 @@ Public Class TopSpin4
                 MsgBox("Your Profile doesn't contain a .dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
 
-            LevelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(MainFilePath, 0, 8, 4), 4), 16)
-            XPInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 76, 4), 4), 16)
-            AllStarVotesInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(XPFilePath, 0, 72, 4), 4), 16)
+            LevelInput.Text = Convert.ToInt32(Ini.ReadINIString(MainFilePath, 0, 8, 4), 16)
+            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 76, 4), 16)
+            AllStarVotesInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 72, 4), 16)
         End If
     End Sub
     Private Sub Save()
@@ -90,12 +90,13 @@ Public Class TopSpin4
             Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     Dim PlayerX As FileIO.FileEntry = thePackage.Files(MainFile)
-                    ' XPFile is used here as the package entry name. It has to be read now,
-                    ' because the lines below overwrite the same field with the XP number.
-                    Dim PlayerX2 As FileIO.FileEntry = thePackage.Files(XPFile)
+                    ' The XP entry is looked up by the name of XPFilePath, as the lines below
+                    ' overwrite XPFile, which held that name, with the XP number.
+                    Dim PlayerX2 As FileIO.FileEntry = thePackage.Files(Path.GetFileName(XPFilePath))
                     ' The comparison is case-insensitive under Option Compare Text; for any other
-                    ' MainFile, Yes does nothing and shows no message.
-                    If MainFile = "GameGPD.dat" OrElse MainFile = "XPEarned.dat" Then
+                    ' MainFile, or a package without either entry, Yes does nothing and shows no
+                    ' message.
+                    If (MainFile = "GameGPD.dat" OrElse MainFile = "XPEarned.dat") AndAlso Not PlayerX Is Nothing AndAlso Not PlayerX2 Is Nothing Then
                         ' Value selection, maximums and positions are the same as in the USB
                         ' branch above.
                         If MaxLevelCheckBox.Checked = True Then

@@ -14,9 +14,9 @@ Public Class TotalMiner
         Bar1.Enabled = True
         If FileFromUSB Then
             MainPanel.Enabled = True
-            ' The last four characters of the returned text are parsed as hexadecimal; a trailing
-            ' "2710" shows as 10000.
-            GoldInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 4), 16)
+            ' The whole four-byte value in the returned text is parsed as hexadecimal; "00002710"
+            ' shows as 10000.
+            GoldInput.Text = Convert.ToInt32(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 16)
             Bar1.Enabled = True
         Else
             ' Only the presence of GameGPDFile decides whether the panel unlocks; the read below
@@ -28,7 +28,7 @@ Public Class TotalMiner
                 MsgBox("Your Profile doesn't contain a GameGPD.dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
 
-            GoldInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 4), 16)
+            GoldInput.Text = Convert.ToInt32(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 16)
         End If
 
     End Sub
@@ -60,8 +60,8 @@ Public Class TotalMiner
                     ' the write.
                     Dim PlayerX As FileIO.FileEntry = thePackage.Files(GameGPDFile)
                     ' The comparison is case-insensitive under Option Compare Text; for any other
-                    ' name, Yes does nothing and shows no message.
-                    If GameGPDFile = "GameGPD.dat" Then
+                    ' name, or a package without the entry, Yes does nothing and shows no message.
+                    If GameGPDFile = "GameGPD.dat" AndAlso Not PlayerX Is Nothing Then
                         If MaxGoldCheckBox.Checked = True Then
                             GameGPDFinalFile = CInt(&H174876E7)
                         Else

@@ -16,12 +16,12 @@ Public Class Transformers2
         Bar1.Enabled = True
         If FileFromUSB Then
             MainPanel.Enabled = True
-            ' The last four characters of the returned text are parsed as hexadecimal; a trailing
-            ' "0064" shows as 100.
-            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 4), 16)
-            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
-            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 4), 16)
-            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 4), 16)
+            ' The whole four-byte value in the returned text is parsed as hexadecimal; "00000064"
+            ' shows as 100.
+            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 16)
+            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
+            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 16)
+            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 16)
             Bar1.Enabled = True
         Else
             ' The entry is looked up by PlayerStatsFile, and its stream is kept only when the
@@ -36,10 +36,10 @@ Public Class Transformers2
                 MsgBox("Your Profile doesn't contain a Save Game File, so there's no stats to modify.", MsgBoxStyle.Critical)
             End If
             ' These reads use PlayerStatsFilePath and run whether or not the entry was found.
-            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 4), 16)
-            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 4), 16)
-            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 4), 16)
-            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 4), 16)
+            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 16)
+            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
+            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 16)
+            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 16)
             Bar1.Enabled = True
         End If
     End Sub
@@ -102,8 +102,8 @@ Public Class Transformers2
                     ' AddFile.
                     Dim PlayerX As FileIO.FileEntry = thePackage.Files(PlayerStatsFile)
                     ' The comparison is case-insensitive under Option Compare Text; for any other
-                    ' save name, Yes does nothing and shows no message.
-                    If PlayerStatsFile = "Transformers 2 - Saved Game" Then
+                    ' save name, or a package without the save, Yes does nothing and shows no message.
+                    If PlayerStatsFile = "Transformers 2 - Saved Game" AndAlso Not PlayerX Is Nothing Then
                         If MaxAutoBotsPointsCheckBox.Checked = True Then
                             AutocPtsStr = CInt(&H746784)
                         Else

@@ -45,10 +45,13 @@ Public Class TrialsEvolution
             Select MsgBox("Dude, you are working on a file that IS using a STFS package." & ControlChars.NewLine & "Are you sure you want to save your changes?", MsgBoxStyle.YesNoCancel)
                 Case MsgBoxResult.Yes
                     ' The entry's Block is read first, then PlayerStatsFilePath is added at that
-                    ' block and the package rebuilt. No success message follows.
+                    ' block and the package rebuilt; a package without the entry is left as it is.
+                    ' No success message follows.
                     Dim PlayerX As FileIO.FileEntry = PlayerStatsStreamsPackage.Files(PlayerStatsFromPackage)
-                    PlayerStatsStreamsPackage.AddFile(PlayerStatsFilePath, PlayerX.Block)
-                    PlayerStatsStreamsPackage.RebuildPackage()
+                    If Not PlayerX Is Nothing Then
+                        PlayerStatsStreamsPackage.AddFile(PlayerStatsFilePath, PlayerX.Block)
+                        PlayerStatsStreamsPackage.RebuildPackage()
+                    End If
                 Case MsgBoxResult.No
                     MsgBox("Ok then don't save")
                 Case MsgBoxResult.Cancel

@@ -71,6 +71,9 @@ Public Class ForzaMotorsport3ScreenshotTests
                 GetType(Form).GetMethod(Drag, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Editor, {e})
                 Assert.Equal(If(Name.EndsWith(".png"), DragDropEffects.None, DragDropEffects.Copy), e.Effect)
             Next
+            Dim Text As New DragEventArgs(New DataObject(DataFormats.Text, "Screenshots"), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
+            GetType(Form).GetMethod(Drag, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Editor, {Text})
+            Assert.Equal(DragDropEffects.None, Text.Effect)
         Next
         Editor.Dispose()
     End Sub

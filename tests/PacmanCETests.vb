@@ -32,8 +32,7 @@ Public Class PacmanCETests
     Public Sub OpenExtractsAndBacksUpThePackageAndShowsTheValues()
         Dim Folder As String = OpenFromMainWindow("pacman.bin.gz")
         Dim Editor = App.Forms.PacmanCE
-        ' ChampionshipInput is given the fourth value, then the seventh.
-        Assert.Equal({1, 22, 333, 7777777, 55555, 666666}, {Editor.Extra1Input.Value, Editor.Extra2Input.Value, Editor.Extra3Input.Value,
+        Assert.Equal({1, 22, 333, 4444, 55555, 666666}, {Editor.Extra1Input.Value, Editor.Extra2Input.Value, Editor.Extra3Input.Value,
                      Editor.ChampionshipInput.Value, Editor.Challange1Input.Value, Editor.Challange2Input.Value})
         Assert.Equal(File.ReadAllBytes(Editor.PlayerPath), File.ReadAllBytes(Path.Combine(Folder, "backups", "game (backup)")))
         Assert.Equal("Pac-Man CE save", File.ReadAllText(Path.Combine(Folder, "Data", "TempFolder", "game", "save.dat")))

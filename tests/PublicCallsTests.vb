@@ -19,13 +19,13 @@ Public Class PublicCallsTests
     End Function
 
     Private Shared Function Expected() As Byte()
-        Dim Bytes As New List(Of Byte) From {&HBB, &HAA, 0, 0, 0, 1}
+        Dim Bytes As New List(Of Byte) From {&HAA, 0, 0, 0, 1}
         Bytes.AddRange({0, 0, 0, 1, 0, 0, 0, 1, 1, 0, 0, 0, 2, 2, 3})
         Bytes.AddRange({0, 0, 0, 0, 0, 0, 0, 2, 4, 5, 0, 0, 0, 1, 6, 7})
         Bytes.AddRange({&H3F, &H80, 0, 0, &H40, 0, 0, 0, &H40, &H40, 0, 0, 8})
         Bytes.AddRange({0, 0, 0, 12})
         Bytes.AddRange(System.Text.Encoding.BigEndianUnicode.GetBytes("Lancer"))
-        Bytes.AddRange({0, 0, 0, 5, 9, 1, &HEE})
+        Bytes.AddRange({0, 0, 0, 5, 9, 1, &HEE, &HBB})
         Return Bytes.ToArray
     End Function
 

@@ -9,14 +9,14 @@ Option Compare Text
 Public Class SaintsRow1Tests
 
     ''' <summary>
-    ''' A save with the header, money 5000 at &amp;HA22, infinite respect, the six ammo records in
+    ''' A save with the header, money 5000 at &amp;HA20, infinite respect (&amp;H19 at &amp;H8EA), the six ammo records in
     ''' their order (counts 100 to 105), D-pad slots 1 to 4 and the seven weapons.
     ''' </summary>
     Private Shared Function MakeSave(Optional Header As Integer = &H58398201) As String
         Dim Data(&H1B0B8) As Byte
         BitConverter.GetBytes(Header).CopyTo(Data, &H4D4)
-        BitConverter.GetBytes(5000).CopyTo(Data, &HA22)
-        Data(&H8EA) = &H81
+        BitConverter.GetBytes(5000).CopyTo(Data, &HA20)
+        Data(&H8EA) = &H19
         Dim Ids As Byte() = {&H87, &H8A, &H8C, &H8E, &H8F, &H92}
         For k = 0 To 5
             Data(&H14481 + k * &H44) = 1
@@ -97,9 +97,39 @@ Public Class SaintsRow1Tests
         Assert.Equal({&HFF, &HC9, &H9A, &H3B}, After.Skip(&HA20).Take(4).Select(Function(b) CInt(b)))
         Assert.Equal({&HF2, 0, 0, 0, 0, 0, 0, 0, 0}, After.Skip(&H8E9).Take(9).Select(Function(b) CInt(b)))
         Assert.Equal({&H2C, 1}, After.Skip(&H14481 + 15).Take(2).Select(Function(b) CInt(b)))
-        Assert.Equal(5, CInt(After(&H1B0B2)))
+        Assert.Equal(5, CInt(After(&H1B0B1)))
         Assert.Equal({&H4A, &H24, &HDD, &HF3}, After.Skip(&H19E63).Take(4).Select(Function(b) CInt(b)))
         Assert.Equal({&H24, &H9, &H5A, &H1C}, After.Skip(&H1A2B3).Take(4).Select(Function(b) CInt(b)))
+        Editor.Close()
+        File.Delete(Path)
+    End Sub
+
+    ''' <summary>
+    ''' A D-pad slot past the list stops the load, and Save stops while a box is empty; once all are
+    ''' chosen, Save writes the file, which neither stop has left open.
+    ''' </summary>
+    <Fact>
+    Public Sub AfterAFailedLoadAndAFailedSaveTheNextSaveWrites()
+        Dim Path As String = MakeSave()
+        Dim Data As Byte() = File.ReadAllBytes(Path)
+        Data(&H1B0B1) = 200
+        File.WriteAllBytes(Path, Data)
+        Dim Texts As New List(Of String)
+        Dim Editor = OpenFromMainWindow(Path, Texts)
+        Assert.Equal({"There was a problem loading your Saints Row 1 Xbox 360 Save"}, Texts)
+        Using Answerer As New DialogAnswerer
+            Editor.SaveFileButton.PerformClick()
+            Assert.Equal({"A problem has occured in saving the file."}, Answerer.Texts)
+        End Using
+        For Each Box In {Editor.DPad1ComboBox, Editor.DPad2ComboBox, Editor.DPad3ComboBox, Editor.DPad4ComboBox, Editor.MeleeComboBox, Editor.PistolComboBox,
+                         Editor.RifleComboBox, Editor.SMGComboBox, Editor.ShotGunComboBox, Editor.SpecialComboBox, Editor.ThrownComboBox}
+            Box.SelectedIndex = 2
+        Next
+        Using New DialogAnswerer(DialogResult.Yes)
+            Editor.SaveFileButton.PerformClick()
+        End Using
+        Data = File.ReadAllBytes(Path)
+        Assert.Equal({2, 2, 2, 2}, {CInt(Data(&H1B0B1)), CInt(Data(&H1B0B3)), CInt(Data(&H1B0B5)), CInt(Data(&H1B0B7))})
         Editor.Close()
         File.Delete(Path)
     End Sub

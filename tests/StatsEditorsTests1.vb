@@ -99,6 +99,8 @@ Public Class StatsEditorsTests1
         Editor.MaxXPCheckBox.Checked = True
         Click(Editor.SaveFileButton, DialogResult.Yes)
         Assert.Equal("0098967F", Held("pgatour11.dat", 12))
+        Click(Editor.OpenFileButton, Package)
+        Assert.Equal(&H98967F, Editor.XPInput.Value)
     End Sub
 
     ''' <summary>Read back by opening the saves again, the thirteen values as typed, then the Max ones.</summary>
@@ -128,7 +130,7 @@ Public Class StatsEditorsTests1
         Next
         Assert.Equal("Done, all the files in the STFS Package was modified", Click(Editor.SaveFileButton, DialogResult.Yes).Last)
         Click(Editor.OpenFileButton, FromPackage)
-        Assert.Equal({&H967F, 99, 99, 99, 10, 10, 10, 100, 100, 100, 100, 100, 100}, Shown())
+        Assert.Equal({&H98967F, 99, 99, 99, 10, 10, 10, 100, 100, 100, 100, 100, 100}, Shown())
         Assert.Equal("0098967F", Held("XPEARNED.DAT", 16))
     End Sub
 

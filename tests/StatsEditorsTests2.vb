@@ -49,6 +49,16 @@ Public Class StatsEditorsTests2
         End Using
     End Function
 
+    ''' <summary>Saves with Yes a package that lacks the editor's save: the package is left as it was.</summary>
+    Private Shared Sub YesLeavesThePackage(SaveButton As ToolStripItem, Package As String)
+        Dim Before = File.ReadAllBytes(Package)
+        Using Answerer As New DialogAnswerer(DialogResult.Yes)
+            SaveButton.PerformClick()
+            Assert.Equal({String.Format(Question, "IS")}, Answerer.Texts)
+        End Using
+        Assert.Equal(Before, File.ReadAllBytes(Package))
+    End Sub
+
     <Fact>
     Public Sub TopSpin4ShowsAndSavesLevelXPAndVotes()
         Dim MainFile = MakeFile(16, 8, 25), XPFile = MakeFile(80, 72, 12, 76, 5000)
@@ -78,6 +88,11 @@ Public Class StatsEditorsTests2
         Dim Saved As New STFSContentPackage(Package)
         Assert.Equal(4000, ValueAt(Saved.ExtractFile("XPEarned.dat"), 8))
         Assert.Equal({40, 5000}, {ValueAt(Saved.ExtractFile("Stats.dat"), 72), ValueAt(Saved.ExtractFile("Stats.dat"), 76)})
+        ' A second save finds the XP file again.
+        Using Answerer As New DialogAnswerer(DialogResult.Yes)
+            Editor.SaveFileButton.PerformClick()
+            Assert.Equal("Done, all the files in the STFS Package was modified", Answerer.Texts.Last)
+        End Using
         Editor.Close()
     End Sub
 
@@ -139,6 +154,7 @@ Public Class StatsEditorsTests2
             Assert.Equal({"Your Profile doesn't contain a GameGPD.dat, so there's no Player Stats to edit."}, Answerer.Texts)
         End Using
         Assert.False(Trials.MainPanel.Enabled)
+        YesLeavesThePackage(Trials.SaveFileButton, Trials.OpenFileDialog1.FileName)
         Trials.Close()
         Dim UFC = OpenEditor(Of UFC2009)("UFC 2009")
         Using Answerer As New DialogAnswerer(STFSPackageTests.Fixture("stfs-con.bin.gz"))
@@ -162,6 +178,7 @@ Public Class StatsEditorsTests2
                 Assert.Equal({String.Format(Message, "GameGPD.dat")}, Answerer.Texts)
             End Using
             Assert.Equal({False, 0}, {Miner.MainPanel.Enabled, Miner.GoldInput.Value})
+            YesLeavesThePackage(Miner.SaveFileButton, Package)
             Miner.Close()
             Dim Tiger11 = OpenEditor(Of TigerWoodsPGATour11)("Tiger Woods PGA Tour 11")
             Using Answerer As New DialogAnswerer(Package)
@@ -169,6 +186,7 @@ Public Class StatsEditorsTests2
                 Assert.Equal({String.Format(Message, "PGATOUR11.dat")}, Answerer.Texts)
             End Using
             Assert.Equal({False, 0}, {Tiger11.MainPanel.Enabled, Tiger11.XPInput.Value})
+            YesLeavesThePackage(Tiger11.SaveFileButton, Package)
             Tiger11.Close()
             Dim Tiger12 = OpenEditor(Of TigerWoodsPGATour12)("Tiger Woods PGA Tour 12")
             Using Answerer As New DialogAnswerer(Package, "SWING.DAT", "PUTTING.DAT", "SHOTS.DAT")
@@ -176,6 +194,7 @@ Public Class StatsEditorsTests2
                 Assert.Equal({String.Format(Message, "XPEARNED.DAT")}, Answerer.Texts)
             End Using
             Assert.Equal({False, 0, 0, 0, 0}, {Tiger12.MainPanel.Enabled, Tiger12.XPInput.Value, Tiger12.SwingSpeedInput.Value, Tiger12.ChokeInput.Value, Tiger12.TouchInput.Value})
+            YesLeavesThePackage(Tiger12.SaveFileButton, Package)
             Tiger12.Close()
             Dim TopSpin = OpenEditor(Of TopSpin4)("Top Spin 4")
             ' A plain file whose XP file is not chosen opens nothing.
@@ -188,6 +207,7 @@ Public Class StatsEditorsTests2
                 Assert.Equal({String.Format(Message, ".dat")}, Answerer.Texts)
             End Using
             Assert.Equal({False, 0, 0, 0}, {TopSpin.MainPanel.Enabled, TopSpin.LevelInput.Value, TopSpin.XPInput.Value, TopSpin.AllStarVotesInput.Value})
+            YesLeavesThePackage(TopSpin.SaveFileButton, Package)
             TopSpin.Close()
             ' Transformers 2 unlocks its panel even so, as its code says.
             Dim Transformers = OpenEditor(Of Transformers2)("Transformers 2")
@@ -196,6 +216,7 @@ Public Class StatsEditorsTests2
                 Assert.Equal({"Your Profile doesn't contain a Save Game File, so there's no stats to modify."}, Answerer.Texts)
             End Using
             Assert.Equal({0, 0, 0, 0}, {Transformers.AutoBotsEnergonPointsInput.Value, Transformers.AutoBotsCampaignPointsInput.Value, Transformers.DeceopticonsEnergonPointsInput.Value, Transformers.DeceopticonsCampaignPointsInput.Value})
+            YesLeavesThePackage(Transformers.SaveFileButton, Package)
             Transformers.Close()
         Finally
             Environment.CurrentDirectory = OldDir
