@@ -200,9 +200,6 @@ Namespace Global.PackageX.STFS
         End Function
 
         ''' <summary>
-        ''' The Count-byte number at At, big-endian unless LittleEndian.
-        ''' </summary>
-        ''' <summary>
         ''' Whether the first four bytes are a package's magic: CON, LIVE or PIRS.
         ''' </summary>
         Public Shared Function IsPackageMagic(ByVal Bytes As Byte()) As Boolean
@@ -210,6 +207,9 @@ Namespace Global.PackageX.STFS
             Return Magic = PackageMagic.CON OrElse Magic = PackageMagic.LIVE OrElse Magic = PackageMagic.PIRS
         End Function
 
+        ''' <summary>
+        ''' The Count-byte number at At, big-endian unless LittleEndian.
+        ''' </summary>
         Private Shared Function ReadNumber(ByVal Bytes As Byte(), ByVal At As Integer, ByVal Count As Integer, Optional ByVal LittleEndian As Boolean = False) As Long
             Dim Value As Long = 0
             For i As Integer = 0 To Count - 1
