@@ -218,7 +218,7 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
     ''' NewEditorIDs.
     ''' </summary>
     Public Enum EditorIDs As Integer
-#Region " Editor IDs - FIXED "
+#Region " Editor IDs "
         ''' <summary>
         ''' Every member has an explicit value, so reordering the declarations changes no number. VB
         ''' also compiles a repeated value without error, which would leave two names for one
@@ -555,7 +555,7 @@ Partial Public Class Xbox360ToolsInfinity : Inherits DevComponents.DotNetBar.Off
         ViralVideo = &H600000
     End Enum
 
-#Region " File Enums - FIXED "
+#Region " File Enums "
 
     ''' <summary>
     ''' Backed by Long, so the members do not convert implicitly to or from ContentTypes or
