@@ -17,7 +17,7 @@ Namespace Global.PackageX.STFS
         ''' 1 where a CON package keeps two copies of each hash table, else 0.
         ''' </summary>
         Private Shift As Integer
-        Private TableBlocks As X()
+        Private TableBlocks As DataBlock()
         Private Table As Byte()
         ''' <summary>
         ''' The file table's entries in its order, so an entry's Folder indexes this list.
@@ -104,10 +104,10 @@ Namespace Global.PackageX.STFS
             Dim Data As Byte() = System.IO.File.ReadAllBytes(FilePath)
             Dim Count As Integer = (Data.Length + &HFFF) \ &H1000
             Dim Used As List(Of Integer) = Chains().SelectMany(Function(Chained) Chained).Select(Function(Part) Part.Number).ToList()
-            Dim Blocks As List(Of X) = Entry.Blocks.Take(Count).ToList()
+            Dim Blocks As List(Of DataBlock) = Entry.Blocks.Take(Count).ToList()
             Dim Number As Integer = 0
             While Blocks.Count < Count
-                If Not Used.Contains(Number) Then Blocks.Add(New X With {.Number = Number, .Offset = Offset(Number)})
+                If Not Used.Contains(Number) Then Blocks.Add(New DataBlock With {.Number = Number, .Offset = Offset(Number)})
                 Number += 1
             End While
             For i As Integer = 0 To Count - 1
@@ -136,7 +136,7 @@ Namespace Global.PackageX.STFS
         ''' the first hash table), and flushes the package. There are no keys, so nothing is signed.
         ''' </summary>
         Public Sub RebuildPackage()
-            Dim Chained As List(Of X()) = Chains()
+            Dim Chained As List(Of DataBlock()) = Chains()
             Dim Total As Integer = Math.Max(ReadNumber(Header, &H395, 4) + ReadNumber(Header, &H399, 4), Chained.SelectMany(Function(Blocks) Blocks).Max(Function(Part) Part.Number + 1))
             Dim Used As Integer = Chained.Sum(Function(Blocks) Blocks.Length)
             Dim Hashes(&HFFF) As Byte
@@ -146,7 +146,7 @@ Namespace Global.PackageX.STFS
                 Hashes(Number * &H18 + &H14) = CByte(BlockStatus.Free) << 6
                 WriteNumber(Hashes, Number * &H18 + &H15, 3, &HFFFFFF)
             Next
-            For Each Blocks As X() In Chained
+            For Each Blocks As DataBlock() In Chained
                 For i As Integer = 0 To Blocks.Length - 1
                     Hashes(Blocks(i).Number * &H18 + &H14) = CByte(BlockStatus.Used) << 6
                     WriteNumber(Hashes, Blocks(i).Number * &H18 + &H15, 3, If(i + 1 < Blocks.Length, Blocks(i + 1).Number, &HFFFFFF))
@@ -167,10 +167,10 @@ Namespace Global.PackageX.STFS
         ''' <summary>
         ''' The Count blocks from Start on, each next one taken from the hash table's next-block field.
         ''' </summary>
-        Private Function Chain(ByVal Hashes As Byte(), ByVal Start As Integer, ByVal Count As Integer) As X()
-            Dim Blocks(Count - 1) As X
+        Private Function Chain(ByVal Hashes As Byte(), ByVal Start As Integer, ByVal Count As Integer) As DataBlock()
+            Dim Blocks(Count - 1) As DataBlock
             For i As Integer = 0 To Count - 1
-                Blocks(i) = New X With {.Number = Start, .Offset = Offset(Start)}
+                Blocks(i) = New DataBlock With {.Number = Start, .Offset = Offset(Start)}
                 Start = ReadNumber(Hashes, Start * &H18 + &H15, 3)
             Next
             Return Blocks
@@ -187,7 +187,7 @@ Namespace Global.PackageX.STFS
         ''' <summary>
         ''' The blocks of the file table and of each file.
         ''' </summary>
-        Private Function Chains() As List(Of X())
+        Private Function Chains() As List(Of DataBlock())
             Return {TableBlocks}.Concat(Entries.OfType(Of FileEntry)().Select(Function(File) File.Blocks)).ToList()
         End Function
 
@@ -262,7 +262,7 @@ Namespace Global.PackageX.STFS
     ''' <summary>
     ''' A data block of the package: its number and where it sits in the package's stream.
     ''' </summary>
-    Friend Class X
+    Friend Class DataBlock
         Friend Number As Integer
         Friend Offset As Long
     End Class

@@ -17,9 +17,9 @@ Namespace Global.PackageX.STFS
         Inherits ItemEntry
 
         ''' <summary>
-        ''' Blocks is an array field of X and stays Nothing until code in the assembly assigns it.
+        ''' Blocks is an array field of DataBlock and stays Nothing until code in the assembly assigns it.
         ''' </summary>
-        Friend Blocks As X()
+        Friend Blocks As DataBlock()
         ''' <summary>
         ''' Reader holds an Xbox360IO reference for this entry and is Nothing until set.
         ''' </summary>
