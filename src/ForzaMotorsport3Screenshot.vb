@@ -24,7 +24,7 @@ Public Class ForzaMotorsport3Screenshot
     Friend dicSaveNames As Dictionary(Of Integer, String)
     Friend myFM3Ext As STFSContentPackage
     Friend imgSelectedImage As Image
-    Private Sub ForzaMotorsportRFP_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragEnter
+    Private Sub ForzaMotorsport3Screenshot_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragEnter
 
         ' Only the first dropped path is tested. Path.GetExtension gives an empty string for a
         ' name without an extension, and VB's = counts that as equal to Nothing, so only
@@ -42,7 +42,7 @@ Public Class ForzaMotorsport3Screenshot
         End If
 
     End Sub
-    Private Sub ForzaMotorsportRFP_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragOver
+    Private Sub ForzaMotorsport3Screenshot_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragOver
 
         Dim strFileName As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
         If strFileName Is Nothing Then
@@ -57,7 +57,7 @@ Public Class ForzaMotorsport3Screenshot
         End If
 
     End Sub
-    Private Sub ForzaMotorsportRFP_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragDrop
+    Private Sub ForzaMotorsport3Screenshot_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragDrop
 
         Dim strFileName As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
         Dim sExt As String = Path.GetExtension(strFileName(0))
@@ -69,7 +69,7 @@ Public Class ForzaMotorsport3Screenshot
         End If
 
     End Sub
-    Private Sub ForzaMotorsportRFP_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.FormClosed
+    Private Sub ForzaMotorsport3Screenshot_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.FormClosed
 
         ' <> Nothing is also false for an empty string, so an empty path deletes nothing.
         If strFM3PackagePath <> Nothing Then
@@ -84,7 +84,7 @@ Public Class ForzaMotorsport3Screenshot
         strFM3PackagePath = Nothing
         Me.Dispose()
     End Sub
-    Private Sub ForzaMotorsportRFP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ForzaMotorsport3Screenshot_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Only reports the problem; the form stays open with nothing loaded.
         If strFM3PackagePath Is Nothing OrElse File.Exists(strFM3PackagePath) = False Then
@@ -96,22 +96,22 @@ Public Class ForzaMotorsport3Screenshot
 
 
     End Sub
-    Private Sub SaveProfileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveSelectedScreenshot(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' The selected node's Name, its key in dicSaveNames; 0, the first, while none is selected.
         Dim SelectedFM3Screenshot As Integer = ImagesListBox.SelectedNode?.Name
-        Dim ofdSaveImage As New SaveFileDialog
+        Dim sfdSaveImage As New SaveFileDialog
 
-        ofdSaveImage.FileName = "Forza Motorsport 3 " & dicSaveNames(SelectedFM3Screenshot) & " Screenshot.png"
-        ofdSaveImage.Filter = "Screenshots (*.png)|*.png"
-        ofdSaveImage.CheckPathExists = True
-        ofdSaveImage.Title = "Save " & dicSaveNames(SelectedFM3Screenshot) & " Screenshot"
+        sfdSaveImage.FileName = "Forza Motorsport 3 " & dicSaveNames(SelectedFM3Screenshot) & " Screenshot.png"
+        sfdSaveImage.Filter = "Screenshots (*.png)|*.png"
+        sfdSaveImage.CheckPathExists = True
+        sfdSaveImage.Title = "Save " & dicSaveNames(SelectedFM3Screenshot) & " Screenshot"
 
-        If ofdSaveImage.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If sfdSaveImage.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim mmsRaw As New IO.MemoryStream(myFM3Ext.ExtractFile(dicSaveNames(SelectedFM3Screenshot)))
             Dim btitmRaw As Bitmap = Image.FromStream(mmsRaw)
 
-            btitmRaw.Save(ofdSaveImage.FileName)
+            btitmRaw.Save(sfdSaveImage.FileName)
         End If
 
     End Sub
@@ -125,18 +125,18 @@ Public Class ForzaMotorsport3Screenshot
             Dim ScreenShotCheck As Bitmap = Image.FromStream(New IO.MemoryStream(myFM3Ext.ExtractFile(strScreenshot)))
             ScreenShotCheck.Dispose()
             ImagesListBox.SuspendLayout()
-            Dim fmsFM3Images As New Global.DevComponents.AdvTree.Node
-            fmsFM3Images.Text = strScreenshot
+            Dim nodScreenshot As New Global.DevComponents.AdvTree.Node
+            nodScreenshot.Text = strScreenshot
             ' The counter is stored as a string, so the third node gets the Name "2".
-            fmsFM3Images.Name = ScreenshotIndexNumber
-            fmsFM3Images.ImageAlignment = Drawing.ContentAlignment.MiddleLeft
-            ImagesListBox.Nodes.Add(fmsFM3Images)
+            nodScreenshot.Name = ScreenshotIndexNumber
+            nodScreenshot.ImageAlignment = Drawing.ContentAlignment.MiddleLeft
+            ImagesListBox.Nodes.Add(nodScreenshot)
             ImagesListBox.ResumeLayout()
             ScreenshotIndexNumber += 1
         Next
     End Sub
     Private Sub SaveImageButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveImageButton.Click
-        SaveProfileButton_Click(sender, e)
+        SaveSelectedScreenshot(sender, e)
     End Sub
     Private Sub OpenFileButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileButton.Click
         If OpenFM3Package() Then
@@ -144,7 +144,7 @@ Public Class ForzaMotorsport3Screenshot
             LoadFM3Screenshots()
         End If
     End Sub
-    Private Sub ImagesListBox_SelectionChanged(ByVal sender As Object, ByVal e As DevComponents.AdvTree.AdvTreeNodeEventArgs) Handles ImagesListBox.AfterNodeSelect
+    Private Sub ImagesListBox_AfterNodeSelect(ByVal sender As Object, ByVal e As DevComponents.AdvTree.AdvTreeNodeEventArgs) Handles ImagesListBox.AfterNodeSelect
 
         For Each strImageName As String In dicSaveNames.Values
 
