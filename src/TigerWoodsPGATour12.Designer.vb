@@ -22,10 +22,10 @@ Partial Class TigerWoodsPGATour12
     Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
     Friend WithEvents MaxFeelCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents PanelEx7 As DevComponents.DotNetBar.PanelEx
-    Friend PS1 As String
-    Friend PS2 As String
-    Friend PS3 As String
-    Friend PS4 As String
+    Friend XPFile As String
+    Friend SwingStatsFile As String
+    Friend PuttingStatsFile As String
+    Friend ShotStatsFile As String
     Friend PS5 As String
     Friend PS6 As String
     Friend PS7 As String
