@@ -50,7 +50,7 @@ Public Class TigerWoodsPGATour11
                     If MaxXPCheckBox.Checked = True Then
                         ' The value goes through CInt into Ini.INIWrite at position 12 with widths
                         ' 4, 4 and the one-element path array.
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(&H98967FL), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, &H98967F, 4, 4, file)
                     Else
                         Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
                     End If
@@ -72,7 +72,7 @@ Public Class TigerWoodsPGATour11
                     If PlayerStatsFromPackage = "pgatour11.dat" AndAlso Not PlayerX Is Nothing Then
                         Dim file As String() = {PlayerStatsFilePath}
                         If MaxXPCheckBox.Checked = True Then
-                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(&H98967FL), 4, 4, file)
+                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, &H98967F, 4, 4, file)
                         Else
                             Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
                         End If

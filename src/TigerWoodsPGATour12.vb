@@ -100,24 +100,24 @@ Public Class TigerWoodsPGATour12
                     If MaxXPCheckBox.Checked = True Then
                         ' The value goes through CInt into Ini.INIWrite with the position and the
                         ' widths 4, 4.
-                        Ini.INIWrite(XPFile, 0, 16, CInt(&H98967FL), 4, 4, file1)
+                        Ini.INIWrite(XPFile, 0, 16, &H98967F, 4, 4, file1)
                     Else
                         Ini.INIWrite(XPFile, 0, 16, CInt(XPInput.Text), 4, 4, file1)
                     End If
 
                     ' The three SwingStatsFile stats are capped at &H63, which is 99.
                     If MaxSwingSpeedCheckBox.Checked = True Then
-                        Ini.INIWrite(SwingStatsFile, 0, 5572, CInt(&H63), 4, 4, file2)
+                        Ini.INIWrite(SwingStatsFile, 0, 5572, &H63, 4, 4, file2)
                     Else
                         Ini.INIWrite(SwingStatsFile, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
                     End If
                     If MaxTempoCheckBox.Checked = True Then
-                        Ini.INIWrite(SwingStatsFile, 0, 5570, CInt(&H63), 4, 4, file2)
+                        Ini.INIWrite(SwingStatsFile, 0, 5570, &H63, 4, 4, file2)
                     Else
                         Ini.INIWrite(SwingStatsFile, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
                     End If
                     If MaxFeelCheckBox.Checked = True Then
-                        Ini.INIWrite(SwingStatsFile, 0, 5568, CInt(&H63), 4, 4, file2)
+                        Ini.INIWrite(SwingStatsFile, 0, 5568, &H63, 4, 4, file2)
                     Else
                         Ini.INIWrite(SwingStatsFile, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
                     End If
@@ -125,44 +125,44 @@ Public Class TigerWoodsPGATour12
                     ' The three PuttingStatsFile stats are capped at &HA, which is 10. They are written from the
                     ' highest position down, as each write zeroes the two bytes before its value.
                     If MaxGreenReadingCheckBox.Checked = True Then
-                        Ini.INIWrite(PuttingStatsFile, 0, 4, CInt(&HA), 4, 4, file3)
+                        Ini.INIWrite(PuttingStatsFile, 0, 4, &HA, 4, 4, file3)
                     Else
                         Ini.INIWrite(PuttingStatsFile, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
                     End If
                     If MaxPuttingSwingPlaneCheckBox.Checked = True Then
-                        Ini.INIWrite(PuttingStatsFile, 0, 2, CInt(&HA), 4, 4, file3)
+                        Ini.INIWrite(PuttingStatsFile, 0, 2, &HA, 4, 4, file3)
                     Else
                         Ini.INIWrite(PuttingStatsFile, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
                     End If
                     If MaxChokeCheckBox.Checked = True Then
-                        Ini.INIWrite(PuttingStatsFile, 0, 0, CInt(&HA), 4, 4, file3)
+                        Ini.INIWrite(PuttingStatsFile, 0, 0, &HA, 4, 4, file3)
                     Else
                         Ini.INIWrite(PuttingStatsFile, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
                     End If
 
                     ' The six ShotStatsFile stats are capped at &H64, which is 100.
                     If MaxSwingPlaneCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 32, CInt(&H64), 4, 4, file4)
+                        Ini.INIWrite(ShotStatsFile, 0, 32, &H64, 4, 4, file4)
                     Else
                         Ini.INIWrite(ShotStatsFile, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
                     End If
                     If MaxPowerBoostCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 28, CInt(&H64), 4, 4, file4)
+                        Ini.INIWrite(ShotStatsFile, 0, 28, &H64, 4, 4, file4)
                     Else
                         Ini.INIWrite(ShotStatsFile, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
                     End If
                     If MaxBalanceCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 24, CInt(&H64), 4, 4, file4)
+                        Ini.INIWrite(ShotStatsFile, 0, 24, &H64, 4, 4, file4)
                     Else
                         Ini.INIWrite(ShotStatsFile, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
                     End If
                     If MaxTouchCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 44, CInt(&H64), 4, 4, file4)
+                        Ini.INIWrite(ShotStatsFile, 0, 44, &H64, 4, 4, file4)
                     Else
                         Ini.INIWrite(ShotStatsFile, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
                     End If
                     If MaxFadeCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 36, CInt(&H64), 4, 4, file4)
+                        Ini.INIWrite(ShotStatsFile, 0, 36, &H64, 4, 4, file4)
                     Else
                         Ini.INIWrite(ShotStatsFile, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
                     End If
@@ -202,7 +202,7 @@ Public Class TigerWoodsPGATour12
                         ' Value selection, maximums and positions are the same as in the USB
                         ' branch above.
                         If MaxXPCheckBox.Checked = True Then
-                            Ini.INIWrite(XPFile, 0, 16, CInt(&H98967FL), 4, 4, file1)
+                            Ini.INIWrite(XPFile, 0, 16, &H98967F, 4, 4, file1)
                         Else
                             Ini.INIWrite(XPFile, 0, 16, CInt(XPInput.Text), 4, 4, file1)
                         End If
@@ -210,66 +210,66 @@ Public Class TigerWoodsPGATour12
                         ' The SwingStatsFile writes use the cap 99 and positions 5572, 5570 and 5568,
                         ' matching the loader.
                         If MaxSwingSpeedCheckBox.Checked = True Then
-                            Ini.INIWrite(SwingStatsFile, 0, 5572, CInt(&H63), 4, 4, file2)
+                            Ini.INIWrite(SwingStatsFile, 0, 5572, &H63, 4, 4, file2)
                         Else
                             Ini.INIWrite(SwingStatsFile, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
                         End If
                         If MaxTempoCheckBox.Checked = True Then
-                            Ini.INIWrite(SwingStatsFile, 0, 5570, CInt(&H63), 4, 4, file2)
+                            Ini.INIWrite(SwingStatsFile, 0, 5570, &H63, 4, 4, file2)
                         Else
                             Ini.INIWrite(SwingStatsFile, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
                         End If
                         If MaxFeelCheckBox.Checked = True Then
-                            Ini.INIWrite(SwingStatsFile, 0, 5568, CInt(&H63), 4, 4, file2)
+                            Ini.INIWrite(SwingStatsFile, 0, 5568, &H63, 4, 4, file2)
                         Else
                             Ini.INIWrite(SwingStatsFile, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
                         End If
 
                         ' The PuttingStatsFile writes use the cap 10 and positions 4, 2 and 0.
                         If MaxGreenReadingCheckBox.Checked = True Then
-                            Ini.INIWrite(PuttingStatsFile, 0, 4, CInt(&HA), 4, 4, file3)
+                            Ini.INIWrite(PuttingStatsFile, 0, 4, &HA, 4, 4, file3)
                         Else
                             Ini.INIWrite(PuttingStatsFile, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
                         End If
                         If MaxPuttingSwingPlaneCheckBox.Checked = True Then
-                            Ini.INIWrite(PuttingStatsFile, 0, 2, CInt(&HA), 4, 4, file3)
+                            Ini.INIWrite(PuttingStatsFile, 0, 2, &HA, 4, 4, file3)
                         Else
                             Ini.INIWrite(PuttingStatsFile, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
                         End If
                         If MaxChokeCheckBox.Checked = True Then
-                            Ini.INIWrite(PuttingStatsFile, 0, 0, CInt(&HA), 4, 4, file3)
+                            Ini.INIWrite(PuttingStatsFile, 0, 0, &HA, 4, 4, file3)
                         Else
                             Ini.INIWrite(PuttingStatsFile, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
                         End If
 
                         ' The ShotStatsFile writes use the cap 100 and positions 32, 28, 24, 44, 36 and 40.
                         If MaxSwingPlaneCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 32, CInt(&H64), 4, 4, file4)
+                            Ini.INIWrite(ShotStatsFile, 0, 32, &H64, 4, 4, file4)
                         Else
                             Ini.INIWrite(ShotStatsFile, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
                         End If
                         If MaxPowerBoostCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 28, CInt(&H64), 4, 4, file4)
+                            Ini.INIWrite(ShotStatsFile, 0, 28, &H64, 4, 4, file4)
                         Else
                             Ini.INIWrite(ShotStatsFile, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
                         End If
                         If MaxBalanceCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 24, CInt(&H64), 4, 4, file4)
+                            Ini.INIWrite(ShotStatsFile, 0, 24, &H64, 4, 4, file4)
                         Else
                             Ini.INIWrite(ShotStatsFile, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
                         End If
                         If MaxTouchCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 44, CInt(&H64), 4, 4, file4)
+                            Ini.INIWrite(ShotStatsFile, 0, 44, &H64, 4, 4, file4)
                         Else
                             Ini.INIWrite(ShotStatsFile, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
                         End If
                         If MaxFadeCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 36, CInt(&H64), 4, 4, file4)
+                            Ini.INIWrite(ShotStatsFile, 0, 36, &H64, 4, 4, file4)
                         Else
                             Ini.INIWrite(ShotStatsFile, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
                         End If
                         If MaxDrawCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 40, CInt(&H64), 4, 4, file4)
+                            Ini.INIWrite(ShotStatsFile, 0, 40, &H64, 4, 4, file4)
                         Else
                             Ini.INIWrite(ShotStatsFile, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
                         End If

@@ -47,23 +47,23 @@ Public Class TopSpin4
                     ' LevelFile is a String field, so the chosen number is stored as its decimal
                     ' text and turned back into a number with CInt at the write.
                     If MaxLevelCheckBox.Checked = True Then
-                        LevelFile = CInt(&HFA0)
+                        LevelFile = &HFA0
                     Else
-                        LevelFile = CInt(LevelInput.Value)
+                        LevelFile = LevelInput.Value
                     End If
 
                     If MaxXPCheckBox.Checked = True Then
                         ' The XP maximum is &H989680, which is 10,000,000.
-                        XPFile = CInt(&H989680)
+                        XPFile = &H989680
                     Else
-                        XPFile = CInt(XPInput.Value)
+                        XPFile = XPInput.Value
                     End If
 
                     If MaxAllStarVotesCheckBox.Checked = True Then
                         ' The votes maximum, &H32 (50), is put into the control itself, so the
                         ' single read of AllStarVotesInput.Text below covers both the ticked and
                         ' the typed case.
-                        AllStarVotesInput.Value = CInt(&H32)
+                        AllStarVotesInput.Value = &H32
                     Else
                         AllStarVotesInput.Text = CInt(AllStarVotesInput.Text)
                     End If
@@ -100,19 +100,19 @@ Public Class TopSpin4
                         ' Value selection, maximums and positions are the same as in the USB
                         ' branch above.
                         If MaxLevelCheckBox.Checked = True Then
-                            LevelFile = CInt(&HFA0)
+                            LevelFile = &HFA0
                         Else
-                            LevelFile = CInt(LevelInput.Value)
+                            LevelFile = LevelInput.Value
                         End If
                         If MaxXPCheckBox.Checked = True Then
-                            XPFile = CInt(&H989680)
+                            XPFile = &H989680
 
                         Else
-                            XPFile = CInt(XPInput.Value)
+                            XPFile = XPInput.Value
                         End If
 
                         If MaxAllStarVotesCheckBox.Checked = True Then
-                            AllStarVotesInput.Value = CInt(&H32)
+                            AllStarVotesInput.Value = &H32
                         Else
                             AllStarVotesInput.Text = CInt(AllStarVotesInput.Text)
                         End If

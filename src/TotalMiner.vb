@@ -40,9 +40,9 @@ Public Class TotalMiner
                     ' value pass through the String field GameGPDFinalFile as decimal text before
                     ' CInt converts them at the write.
                     If MaxGoldCheckBox.Checked = True Then
-                        GameGPDFinalFile = CInt(&H174876E7)
+                        GameGPDFinalFile = &H174876E7
                     Else
-                        GameGPDFinalFile = CInt(GoldInput.Value)
+                        GameGPDFinalFile = GoldInput.Value
                     End If
                     Dim file As String() = {GameGPDFilePath}
                     ' The chosen value is written at position 24 with widths 4, 4.
@@ -63,9 +63,9 @@ Public Class TotalMiner
                     ' name, or a package without the entry, Yes does nothing and shows no message.
                     If GameGPDFile = "GameGPD.dat" AndAlso Not PlayerX Is Nothing Then
                         If MaxGoldCheckBox.Checked = True Then
-                            GameGPDFinalFile = CInt(&H174876E7)
+                            GameGPDFinalFile = &H174876E7
                         Else
-                            GameGPDFinalFile = CInt(GoldInput.Value)
+                            GameGPDFinalFile = GoldInput.Value
                         End If
                         Dim file As String() = {GameGPDFilePath}
                         Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(GameGPDFinalFile), 4, 4, file)

@@ -57,24 +57,24 @@ Public Class Transformers2
                         ' Each field has its own cap: &H746784 (7,628,676) here, then &H340553
                         ' (3,409,235), &H747685 (7,632,517) and &H583200 (5,779,968) for the other
                         ' three.
-                        AutocPtsStr = CInt(&H746784)
+                        AutocPtsStr = &H746784
                     Else
-                        AutocPtsStr = CInt(AutoBotsEnergonPointsInput.Value)
+                        AutocPtsStr = AutoBotsEnergonPointsInput.Value
                     End If
                     If MaxAutoBotsCampaignPointsCheckBox.Checked = True Then
-                        AutocmpfirstpStr = CInt(&H340553)
+                        AutocmpfirstpStr = &H340553
                     Else
-                        AutocmpfirstpStr = CInt(AutoBotsCampaignPointsInput.Value)
+                        AutocmpfirstpStr = AutoBotsCampaignPointsInput.Value
                     End If
                     If MaxDeceopticonsEnergonPointsCheckBox.Checked = True Then
-                        DeceocPtsStr = CInt(&H747685)
+                        DeceocPtsStr = &H747685
                     Else
-                        DeceocPtsStr = CInt(DeceopticonsEnergonPointsInput.Value)
+                        DeceocPtsStr = DeceopticonsEnergonPointsInput.Value
                     End If
                     If MaxDeceopticonsCampaignPointsCheckBox.Checked = True Then
-                        DeceocmpPtsStr = CInt(&H583200)
+                        DeceocmpPtsStr = &H583200
                     Else
-                        DeceocmpPtsStr = CInt(DeceopticonsCampaignPointsInput.Value)
+                        DeceocmpPtsStr = DeceopticonsCampaignPointsInput.Value
                     End If
 
                     Dim file As String() = {PlayerStatsFilePath}
@@ -105,24 +105,24 @@ Public Class Transformers2
                     ' save name, or a package without the save, Yes does nothing and shows no message.
                     If PlayerStatsFile = "Transformers 2 - Saved Game" AndAlso Not PlayerX Is Nothing Then
                         If MaxAutoBotsPointsCheckBox.Checked = True Then
-                            AutocPtsStr = CInt(&H746784)
+                            AutocPtsStr = &H746784
                         Else
-                            AutocPtsStr = CInt(AutoBotsEnergonPointsInput.Value)
+                            AutocPtsStr = AutoBotsEnergonPointsInput.Value
                         End If
                         If MaxAutoBotsCampaignPointsCheckBox.Checked = True Then
-                            AutocmpfirstpStr = CInt(&H340553)
+                            AutocmpfirstpStr = &H340553
                         Else
-                            AutocmpfirstpStr = CInt(AutoBotsCampaignPointsInput.Value)
+                            AutocmpfirstpStr = AutoBotsCampaignPointsInput.Value
                         End If
                         If MaxDeceopticonsEnergonPointsCheckBox.Checked = True Then
-                            DeceocPtsStr = CInt(&H747685)
+                            DeceocPtsStr = &H747685
                         Else
-                            DeceocPtsStr = CInt(DeceopticonsEnergonPointsInput.Value)
+                            DeceocPtsStr = DeceopticonsEnergonPointsInput.Value
                         End If
                         If MaxDeceopticonsCampaignPointsCheckBox.Checked = True Then
-                            DeceocmpPtsStr = CInt(&H583200)
+                            DeceocmpPtsStr = &H583200
                         Else
-                            DeceocmpPtsStr = CInt(DeceopticonsCampaignPointsInput.Value)
+                            DeceocmpPtsStr = DeceopticonsCampaignPointsInput.Value
                         End If
 
                         Dim file As String() = {PlayerStatsFilePath}
