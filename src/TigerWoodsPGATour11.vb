@@ -48,7 +48,7 @@ Public Class TigerWoodsPGATour11
                     ' A ticked MaxXPCheckBox overrides whatever is typed and writes &H98967F,
                     ' which is 9,999,999.
                     If MaxXPCheckBox.Checked = True Then
-                        ' The value goes through CInt into Ini.INIWrite at position 12 with widths
+                        ' The value goes into Ini.INIWrite at position 12 with widths
                         ' 4, 4 and the one-element path array.
                         Ini.INIWrite(PlayerStatsFilePath, 0, 12, &H98967F, 4, 4, file)
                     Else

@@ -54,7 +54,7 @@ Public Class TigerWoodsPGATour12
                 PlayerStatsFileStream = thePackage.Files(XPFile).GetFileStream()
                 MainPanel.Enabled = True
             Else
-                ' After this message the reads below still run against the PS paths.
+                ' After this message the reads below still run against the four file paths.
                 MsgBox("Your Profile doesn't contain a XPEARNED.DAT, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
             ' These are the same thirteen reads as in the USB branch, at identical positions. A
@@ -98,7 +98,7 @@ Public Class TigerWoodsPGATour12
                     Dim file4 As String() = {ShotStatsFile}
                     ' The XP maximum is &H98967F, which is 9,999,999.
                     If MaxXPCheckBox.Checked = True Then
-                        ' The value goes through CInt into Ini.INIWrite with the position and the
+                        ' The value goes into Ini.INIWrite with the position and the
                         ' widths 4, 4.
                         Ini.INIWrite(XPFile, 0, 16, &H98967F, 4, 4, file1)
                     Else
@@ -167,7 +167,6 @@ Public Class TigerWoodsPGATour12
                         Ini.INIWrite(ShotStatsFile, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
                     End If
                     If MaxDrawCheckBox.Checked = True Then
-                        ' &H64 is already an Integer literal, so it needs no CInt here.
                         Ini.INIWrite(ShotStatsFile, 0, 40, &H64, 4, 4, file4)
                     Else
                         Ini.INIWrite(ShotStatsFile, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
