@@ -68,17 +68,17 @@ Public Class TopSpin4
                         AllStarVotesInput.Text = CInt(AllStarVotesInput.Text)
                     End If
 
-                    ' value carries the votes and value2 the XP, both taken as Integers from the
+                    ' AllStarVotes and XP are taken as Integers from the
                     ' fields set above.
-                    Dim value As Integer = CInt(AllStarVotesInput.Text)
-                    Dim value2 As Integer = CInt(XPFile)
+                    Dim AllStarVotes As Integer = CInt(AllStarVotesInput.Text)
+                    Dim XP As Integer = CInt(XPFile)
 
                     Dim file As String() = {MainFilePath}
                     Dim file1 As String() = {XPFilePath}
 
                     Ini.INIWrite(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
-                    Ini.INIWrite(XPFilePath, 0, 76, CInt(value2), 4, 4, file1)
-                    Ini.INIWrite(XPFilePath, 0, 72, CInt(value), 4, 4, file1)
+                    Ini.INIWrite(XPFilePath, 0, 76, XP, 4, 4, file1)
+                    Ini.INIWrite(XPFilePath, 0, 72, AllStarVotes, 4, 4, file1)
 
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
@@ -117,16 +117,16 @@ Public Class TopSpin4
                             AllStarVotesInput.Text = CInt(AllStarVotesInput.Text)
                         End If
 
-                        Dim value As Integer = CInt(AllStarVotesInput.Text)
-                        Dim value2 As Integer = CInt(XPFile)
+                        Dim AllStarVotes As Integer = CInt(AllStarVotesInput.Text)
+                        Dim XP As Integer = CInt(XPFile)
 
 
                         Dim file As String() = {MainFilePath}
                         Dim file1 As String() = {XPFilePath}
 
                         Ini.INIWrite(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
-                        Ini.INIWrite(XPFilePath, 0, 76, CInt(value2), 4, 4, file1)
-                        Ini.INIWrite(XPFilePath, 0, 72, CInt(value), 4, 4, file1)
+                        Ini.INIWrite(XPFilePath, 0, 76, XP, 4, 4, file1)
+                        Ini.INIWrite(XPFilePath, 0, 72, AllStarVotes, 4, 4, file1)
 
 
                         ' Both files go back at their old entries' blocks, and a single rebuild

@@ -49,40 +49,40 @@ Public Class Transformers2
                 Case MsgBoxResult.Yes
                     ' Four Integer locals hold the chosen values, each one set from its Max
                     ' checkbox or from its input's Value.
-                    Dim AutocPtsStr As Integer
-                    Dim AutocmpfirstpStr As Integer
-                    Dim DeceocPtsStr As Integer
-                    Dim DeceocmpPtsStr As Integer
+                    Dim AutoBotsEnergonPoints As Integer
+                    Dim AutoBotsCampaignPoints As Integer
+                    Dim DecepticonsEnergonPoints As Integer
+                    Dim DecepticonsCampaignPoints As Integer
                     If MaxAutoBotsPointsCheckBox.Checked = True Then
                         ' Each field has its own cap: &H746784 (7,628,676) here, then &H340553
                         ' (3,409,235), &H747685 (7,632,517) and &H583200 (5,779,968) for the other
                         ' three.
-                        AutocPtsStr = &H746784
+                        AutoBotsEnergonPoints = &H746784
                     Else
-                        AutocPtsStr = AutoBotsEnergonPointsInput.Value
+                        AutoBotsEnergonPoints = AutoBotsEnergonPointsInput.Value
                     End If
                     If MaxAutoBotsCampaignPointsCheckBox.Checked = True Then
-                        AutocmpfirstpStr = &H340553
+                        AutoBotsCampaignPoints = &H340553
                     Else
-                        AutocmpfirstpStr = AutoBotsCampaignPointsInput.Value
+                        AutoBotsCampaignPoints = AutoBotsCampaignPointsInput.Value
                     End If
                     If MaxDeceopticonsEnergonPointsCheckBox.Checked = True Then
-                        DeceocPtsStr = &H747685
+                        DecepticonsEnergonPoints = &H747685
                     Else
-                        DeceocPtsStr = DeceopticonsEnergonPointsInput.Value
+                        DecepticonsEnergonPoints = DeceopticonsEnergonPointsInput.Value
                     End If
                     If MaxDeceopticonsCampaignPointsCheckBox.Checked = True Then
-                        DeceocmpPtsStr = &H583200
+                        DecepticonsCampaignPoints = &H583200
                     Else
-                        DeceocmpPtsStr = DeceopticonsCampaignPointsInput.Value
+                        DecepticonsCampaignPoints = DeceopticonsCampaignPointsInput.Value
                     End If
 
                     Dim file As String() = {PlayerStatsFilePath}
                     ' The writes follow position order 8, 12, 16, 20, each with widths 4, 4.
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(AutocPtsStr), 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(AutocmpfirstpStr), 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(DeceocPtsStr), 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(DeceocmpPtsStr), 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 8, AutoBotsEnergonPoints, 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 12, AutoBotsCampaignPoints, 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 16, DecepticonsEnergonPoints, 4, 4, file)
+                    Ini.INIWrite(PlayerStatsFilePath, 0, 20, DecepticonsCampaignPoints, 4, 4, file)
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
                     MsgBox("Ok then don't save")
@@ -94,10 +94,10 @@ Public Class Transformers2
                 Case MsgBoxResult.Yes
                     ' The same four locals and caps are used as in the USB branch; they are set
                     ' only after the name check below passes.
-                    Dim AutocPtsStr As Integer
-                    Dim AutocmpfirstpStr As Integer
-                    Dim DeceocPtsStr As Integer
-                    Dim DeceocmpPtsStr As Integer
+                    Dim AutoBotsEnergonPoints As Integer
+                    Dim AutoBotsCampaignPoints As Integer
+                    Dim DecepticonsEnergonPoints As Integer
+                    Dim DecepticonsCampaignPoints As Integer
                     ' The entry is fetched before the writes so that its Block can be reused by
                     ' AddFile.
                     Dim PlayerX As FileIO.FileEntry = thePackage.Files(PlayerStatsFile)
@@ -105,31 +105,31 @@ Public Class Transformers2
                     ' save name, or a package without the save, Yes does nothing and shows no message.
                     If PlayerStatsFile = "Transformers 2 - Saved Game" AndAlso Not PlayerX Is Nothing Then
                         If MaxAutoBotsPointsCheckBox.Checked = True Then
-                            AutocPtsStr = &H746784
+                            AutoBotsEnergonPoints = &H746784
                         Else
-                            AutocPtsStr = AutoBotsEnergonPointsInput.Value
+                            AutoBotsEnergonPoints = AutoBotsEnergonPointsInput.Value
                         End If
                         If MaxAutoBotsCampaignPointsCheckBox.Checked = True Then
-                            AutocmpfirstpStr = &H340553
+                            AutoBotsCampaignPoints = &H340553
                         Else
-                            AutocmpfirstpStr = AutoBotsCampaignPointsInput.Value
+                            AutoBotsCampaignPoints = AutoBotsCampaignPointsInput.Value
                         End If
                         If MaxDeceopticonsEnergonPointsCheckBox.Checked = True Then
-                            DeceocPtsStr = &H747685
+                            DecepticonsEnergonPoints = &H747685
                         Else
-                            DeceocPtsStr = DeceopticonsEnergonPointsInput.Value
+                            DecepticonsEnergonPoints = DeceopticonsEnergonPointsInput.Value
                         End If
                         If MaxDeceopticonsCampaignPointsCheckBox.Checked = True Then
-                            DeceocmpPtsStr = &H583200
+                            DecepticonsCampaignPoints = &H583200
                         Else
-                            DeceocmpPtsStr = DeceopticonsCampaignPointsInput.Value
+                            DecepticonsCampaignPoints = DeceopticonsCampaignPointsInput.Value
                         End If
 
                         Dim file As String() = {PlayerStatsFilePath}
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 8, CInt(AutocPtsStr), 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(AutocmpfirstpStr), 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 16, CInt(DeceocPtsStr), 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 20, CInt(DeceocmpPtsStr), 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 8, AutoBotsEnergonPoints, 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, AutoBotsCampaignPoints, 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 16, DecepticonsEnergonPoints, 4, 4, file)
+                        Ini.INIWrite(PlayerStatsFilePath, 0, 20, DecepticonsCampaignPoints, 4, 4, file)
                         ' The file goes back at the old entry's block, and the package is then
                         ' rebuilt once.
                         thePackage.AddFile(PlayerStatsFilePath, PlayerX.Block)
