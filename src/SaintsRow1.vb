@@ -29,7 +29,7 @@ Partial Public Class SaintsRow1
     ''' 3 shotgun, 4 thrown, 5 RPG; it advances only when the awaited ID is found and is reset to 0
     ''' at every load.
     ''' </summary>
-    Dim WeaponAmmoAddress As Integer
+    Dim AmmoScanStep As Integer
 
     ''' <summary>
     ''' These strings receive the display texts of the matching combo items from LoadSaintsRowItems
@@ -182,7 +182,7 @@ Err:
         ' Resetting the counter makes a second load start the ammo scan from the pistol step
         ' again.
         AfterMoney = 0
-        WeaponAmmoAddress = 0
+        AmmoScanStep = 0
 
         ' The stream length is narrowed to Integer and the buffer sized to it exactly; the code
         ' relies on one Read call returning the whole file.
@@ -216,7 +216,7 @@ Err:
             ' Walks fixed 68-byte records starting at &H14481. The last start visited is &H1A311,
             ' because one more step of &H44 would pass &H1A32D, so 357 records are examined.
             For i = &H14481 To &H1A32D Step &H44 'Loop thru for ammo
-                If WeaponAmmoAddress.Equals(&H10) Then
+                If AmmoScanStep.Equals(&H10) Then
                     Exit For
                 End If
                 Dim Is0(&H1) As Byte
@@ -226,33 +226,33 @@ Err:
                 If Is0(0).Equals(&H0) Then
                     'dont check
                 Else
-                    Dim AppendedAmmoList(&H3) As Byte
+                    Dim idBytes(&H3) As Byte
                     Dim AmmoData(-1) As Byte
                     Dim finalBuffer(&H3) As Byte
                     ' The four ID bytes at record offset 2 are stored most-significant first, so
                     ' they are reversed before reading. Bytes 00 00 00 87 become 87 00 00 00, and
                     ' BitConverter reads &H87. AmmoData is padded to eight bytes, but only its
                     ' first four reach finalBuffer.
-                    Array.Copy(Filedata, i + 2, AppendedAmmoList, &H0, &H4)
+                    Array.Copy(Filedata, i + 2, idBytes, &H0, &H4)
                     Array.Resize(AmmoData, &H8)
-                    Array.Reverse(AppendedAmmoList)
-                    Array.Copy(AppendedAmmoList, &H0, AmmoData, &H0, &H4)
+                    Array.Reverse(idBytes)
+                    Array.Copy(idBytes, &H0, AmmoData, &H0, &H4)
                     ' Each branch matches only the ID awaited at the current step. Ammo records
                     ' must therefore appear in the order pistol, rifle, SMG, shotgun, thrown, RPG;
                     ' a record that arrives before its step, or after its step has passed, is not
                     ' shown in the form.
-                    If WeaponAmmoAddress.Equals(&H0) Then
+                    If AmmoScanStep.Equals(&H0) Then
                         'check pistol is available
                         Array.Copy(AmmoData, 0, finalBuffer, &H0, &H4)
-                        Dim ammoCounId As Integer = BitConverter.ToInt32(finalBuffer, 0)
-                        If ammoCounId.Equals(&H87) Then
+                        Dim ammoId As Integer = BitConverter.ToInt32(finalBuffer, 0)
+                        If ammoId.Equals(&H87) Then
                             ' The count is a 16-bit little-endian value at record offset 15.
                             ' ToInt16 reads only the first two bytes of finalBuffer, so 2C 01
                             ' gives 300, and stored values above 32767 appear negative.
                             Array.Copy(Filedata, i + 15, finalBuffer, &H0, &H2)
                             Dim WeaponAmmo As Integer = BitConverter.ToInt16(finalBuffer, 0)
                             PistolAmmoInput.Value = WeaponAmmo
-                            WeaponAmmoAddress = WeaponAmmoAddress + 1
+                            AmmoScanStep = AmmoScanStep + 1
                             ' The count bytes are zeroed only in the in-memory copy; LoadSave
                             ' never writes Filedata back, so the file keeps its counts.
                             Dim di() As Byte = {0, 0}
@@ -261,71 +261,71 @@ Err:
 
                         End If
 
-                    ElseIf WeaponAmmoAddress.Equals(&H1) Then
+                    ElseIf AmmoScanStep.Equals(&H1) Then
                         Array.Copy(AmmoData, 0, finalBuffer, &H0, &H4)
-                        Dim ammoCounId As Integer = BitConverter.ToInt32(finalBuffer, 0)
+                        Dim ammoId As Integer = BitConverter.ToInt32(finalBuffer, 0)
                         'check rifle is available
-                        If ammoCounId.Equals(&H8A) Then
+                        If ammoId.Equals(&H8A) Then
                             Array.Copy(Filedata, i + 15, finalBuffer, 0, &H2)
                             Dim WeaponAmmo As Integer = BitConverter.ToInt16(finalBuffer, 0)
                             RifleAmmoInput.Value = WeaponAmmo
-                            WeaponAmmoAddress = WeaponAmmoAddress + 1
+                            AmmoScanStep = AmmoScanStep + 1
                             Dim di() As Byte = {0, 0}
                             Array.Copy(di, 0, Filedata, i + 15, 2)
                         Else
 
                         End If
-                    ElseIf WeaponAmmoAddress.Equals(&H2) Then
+                    ElseIf AmmoScanStep.Equals(&H2) Then
                         Array.Copy(AmmoData, 0, finalBuffer, &H0, &H4)
-                        Dim ammoCounId As Integer = BitConverter.ToInt32(finalBuffer, 0)
+                        Dim ammoId As Integer = BitConverter.ToInt32(finalBuffer, 0)
                         'check SMG is available
-                        If ammoCounId.Equals(&H8C) Then
+                        If ammoId.Equals(&H8C) Then
                             Array.Copy(Filedata, i + 15, finalBuffer, 0, &H2)
                             Dim WeaponAmmo As Integer = BitConverter.ToInt16(finalBuffer, 0)
                             SMGAmmoInput.Value = WeaponAmmo
-                            WeaponAmmoAddress = WeaponAmmoAddress + 1
+                            AmmoScanStep = AmmoScanStep + 1
                             Dim di() As Byte = {0, 0}
                             Array.Copy(di, 0, Filedata, i + 15, 2)
                         Else
 
                         End If
-                    ElseIf WeaponAmmoAddress.Equals(&H3) Then
+                    ElseIf AmmoScanStep.Equals(&H3) Then
                         Array.Copy(AmmoData, 0, finalBuffer, &H0, &H4)
-                        Dim ammoCounId As Integer = BitConverter.ToInt32(finalBuffer, 0)
+                        Dim ammoId As Integer = BitConverter.ToInt32(finalBuffer, 0)
                         'check shotgun is available
-                        If ammoCounId.Equals(&H8E) Then
+                        If ammoId.Equals(&H8E) Then
                             Array.Copy(Filedata, i + 15, finalBuffer, 0, &H2)
                             Dim WeaponAmmo As Integer = BitConverter.ToInt16(finalBuffer, 0)
                             ShotgunAmmoInput.Value = WeaponAmmo
-                            WeaponAmmoAddress = WeaponAmmoAddress + 1
+                            AmmoScanStep = AmmoScanStep + 1
                             Dim di() As Byte = {0, 0}
                             Array.Copy(di, 0, Filedata, i + 15, 2)
                         Else
 
                         End If
-                    ElseIf WeaponAmmoAddress.Equals(&H4) Then
+                    ElseIf AmmoScanStep.Equals(&H4) Then
                         Array.Copy(AmmoData, 0, finalBuffer, &H0, &H4)
-                        Dim ammoCounId As Integer = BitConverter.ToInt32(finalBuffer, 0)
+                        Dim ammoId As Integer = BitConverter.ToInt32(finalBuffer, 0)
                         'check thrown is available
-                        If ammoCounId.Equals(&H8F) Then
+                        If ammoId.Equals(&H8F) Then
                             Array.Copy(Filedata, i + 15, finalBuffer, 0, &H2)
                             Dim WeaponAmmo As Integer = BitConverter.ToInt16(finalBuffer, 0)
                             ThrownAmmoInput.Value = WeaponAmmo
-                            WeaponAmmoAddress = WeaponAmmoAddress + 1
+                            AmmoScanStep = AmmoScanStep + 1
                             Dim di() As Byte = {0, 0}
                             Array.Copy(di, 0, Filedata, i + 15, 2)
                         Else
 
                         End If
-                    ElseIf WeaponAmmoAddress.Equals(&H5) Then
+                    ElseIf AmmoScanStep.Equals(&H5) Then
                         Array.Copy(AmmoData, 0, finalBuffer, &H0, &H4)
-                        Dim ammoCounId As Integer = BitConverter.ToInt32(finalBuffer, 0)
+                        Dim ammoId As Integer = BitConverter.ToInt32(finalBuffer, 0)
                         'check RPG is available
-                        If ammoCounId.Equals(&H92) Then
+                        If ammoId.Equals(&H92) Then
                             Array.Copy(Filedata, i + 15, finalBuffer, 0, &H2)
                             Dim WeaponAmmo As Integer = BitConverter.ToInt16(finalBuffer, 0)
                             SpecialAmmoInput.Value = WeaponAmmo
-                            WeaponAmmoAddress = WeaponAmmoAddress + 1
+                            AmmoScanStep = AmmoScanStep + 1
                             Dim di() As Byte = {0, 0}
                             Array.Copy(di, 0, Filedata, i + 15, 2)
                         Else
@@ -469,13 +469,12 @@ Err:
             Dim rpgAmmo As Integer = SpecialAmmoInput.Value
 
             'Find Ammos
-            Dim buffersafe3(0 To &H3) As Byte
-            Dim buffersafereversed3(-1) As Byte
-            Dim buffersafe4(-1) As Byte
+            Dim idBytes(0 To &H3) As Byte
+            Dim paddedIdBytes(-1) As Byte
+            Dim countBytes(-1) As Byte
 
-            Dim sendAmmoValue As Integer = 0
-            Dim buffersafe2(0 To &H1) As Byte
-            Dim buffersafe(0 To &H3) As Byte
+            Dim ammoCount As Integer = 0
+            Dim idBuffer(0 To &H3) As Byte
 
             ' This is the same 68-byte record walk as in LoadSave, but without the step order.
             ' Every non-empty record whose ID matches one of the six is patched, so duplicate
@@ -488,63 +487,56 @@ Err:
                     'dont read
                 Else
                     ' Each record starts from freshly zeroed buffers and a zero count.
-                    buffersafe = New Byte(0 To &H3) {}
-                    buffersafe2 = New Byte(0 To &H1) {}
-                    buffersafe3 = New Byte(0 To &H3) {}
-                    buffersafereversed3 = New Byte(-1) {}
-                    buffersafe4 = New Byte(-1) {}
-                    sendAmmoValue = 0
+                    idBuffer = New Byte(0 To &H3) {}
+                    idBytes = New Byte(0 To &H3) {}
+                    paddedIdBytes = New Byte(-1) {}
+                    countBytes = New Byte(-1) {}
+                    ammoCount = 0
 
 
                     ' The ID is decoded exactly as in LoadSave: the four bytes at record offset 2
                     ' are reversed and read as an Int32.
-                    Array.Copy(FileData, i + 2, buffersafe3, 0, &H4)
-                    Array.Resize(buffersafereversed3, &H8)
-                    Array.Reverse(buffersafe3)
-                    Array.Copy(buffersafe3, &H0, buffersafereversed3, &H0, &H4)
-                    Array.Copy(buffersafereversed3, &H0, buffersafe, &H0, &H4)
+                    Array.Copy(FileData, i + 2, idBytes, 0, &H4)
+                    Array.Resize(paddedIdBytes, &H8)
+                    Array.Reverse(idBytes)
+                    Array.Copy(idBytes, &H0, paddedIdBytes, &H0, &H4)
+                    Array.Copy(paddedIdBytes, &H0, idBuffer, &H0, &H4)
 
-                    Dim ammoID As Integer = BitConverter.ToInt32(buffersafe, 0)
+                    Dim ammoID As Integer = BitConverter.ToInt32(idBuffer, 0)
 
                     If ammoID.Equals(&H87) Then
                         'pistol
-                        sendAmmoValue = pistolAmmo
-                        Array.Resize(buffersafe4, &H2)
+                        ammoCount = pistolAmmo
                         ' GetBytes returns four little-endian bytes, and only the low two are
                         ' copied to offset 15, so counts wrap at 65536. For example, 70000
                         ' (&H11170) is written as 70 11 and reads back as 4464.
-                        buffersafe4 = System.BitConverter.GetBytes(sendAmmoValue)
-                        Array.Copy(buffersafe4, 0, FileData, i + 15, 2)
+                        countBytes = System.BitConverter.GetBytes(ammoCount)
+                        Array.Copy(countBytes, 0, FileData, i + 15, 2)
                     ElseIf ammoID.Equals(&H8A) Then
                         'rifle
-                        sendAmmoValue = rifleAmmo
-                        Array.Resize(buffersafe4, &H2)
-                        buffersafe4 = System.BitConverter.GetBytes(sendAmmoValue)
-                        Array.Copy(buffersafe4, 0, FileData, i + 15, 2)
+                        ammoCount = rifleAmmo
+                        countBytes = System.BitConverter.GetBytes(ammoCount)
+                        Array.Copy(countBytes, 0, FileData, i + 15, 2)
                     ElseIf ammoID.Equals(&H8C) Then
                         'smg
-                        sendAmmoValue = smgAmmo
-                        Array.Resize(buffersafe4, &H2)
-                        buffersafe4 = System.BitConverter.GetBytes(sendAmmoValue)
-                        Array.Copy(buffersafe4, 0, FileData, i + 15, 2)
+                        ammoCount = smgAmmo
+                        countBytes = System.BitConverter.GetBytes(ammoCount)
+                        Array.Copy(countBytes, 0, FileData, i + 15, 2)
                     ElseIf ammoID.Equals(&H8E) Then
                         'shotgun
-                        sendAmmoValue = shotgunAmmo
-                        Array.Resize(buffersafe4, &H2)
-                        buffersafe4 = System.BitConverter.GetBytes(sendAmmoValue)
-                        Array.Copy(buffersafe4, 0, FileData, i + 15, 2)
+                        ammoCount = shotgunAmmo
+                        countBytes = System.BitConverter.GetBytes(ammoCount)
+                        Array.Copy(countBytes, 0, FileData, i + 15, 2)
                     ElseIf ammoID.Equals(&H8F) Then
                         'thrown
-                        sendAmmoValue = thrownAmmo
-                        Array.Resize(buffersafe4, &H2)
-                        buffersafe4 = System.BitConverter.GetBytes(sendAmmoValue)
-                        Array.Copy(buffersafe4, 0, FileData, i + 15, 2)
+                        ammoCount = thrownAmmo
+                        countBytes = System.BitConverter.GetBytes(ammoCount)
+                        Array.Copy(countBytes, 0, FileData, i + 15, 2)
                     ElseIf ammoID.Equals(&H92) Then
                         'RPG
-                        sendAmmoValue = rpgAmmo
-                        Array.Resize(buffersafe4, &H2)
-                        buffersafe4 = System.BitConverter.GetBytes(sendAmmoValue)
-                        Array.Copy(buffersafe4, 0, FileData, i + 15, 2)
+                        ammoCount = rpgAmmo
+                        countBytes = System.BitConverter.GetBytes(ammoCount)
+                        Array.Copy(countBytes, 0, FileData, i + 15, 2)
                     Else
 
                     End If
@@ -765,8 +757,6 @@ Err:
         twelve_gauge = twelve_gaugeComboItem.Text
         krystal = krystalComboItem1.Text
         s40oz = ComboItem40oz1.Text
-        hennessy = hennessyComboItem1.Text
-        hennessy = hennessyComboItem1.Text
         sniper_rifle = sniper_rifleComboItem.Text
         m16 = m16ComboItem.Text
         rpg_laser = rpg_laserComboItem.Text
