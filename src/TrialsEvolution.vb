@@ -23,12 +23,7 @@ Public Class TrialsEvolution
             Else
                 MsgBox("Your Profile doesn't contain a GameGPD.dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
-            ' The With block below only sets Bar1.Enabled; nothing inside it uses the declared
-            ' variable's members.
-            Dim something As GamesOldModuleNamespace.GameGPD
-            With CType(something, GamesOldModuleNamespace.GameGPD)
-                Bar1.Enabled = True
-            End With
+            Bar1.Enabled = True
         End If
     End Sub
     Private Sub Save()

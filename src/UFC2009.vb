@@ -22,15 +22,12 @@ Public Class UFC2009
             Else
                 MsgBox("Your Profile doesn't contain a CAREER-UFC2.SAV, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
-            Dim something As GamesOldModuleNamespace.Career_UFC2_SAV
-            With CType(something, GamesOldModuleNamespace.Career_UFC2_SAV)
-                Bar1.Enabled = True
-                ' Each list item carries a number in its Tag: 14 for Fight Money and 1958 for
-                ' Weight Lifted. Nothing here clears the list first, so loading twice lists both
-                ' items twice.
-                StatsListView.Items.Add(New ListViewItem("Fight Money") With {.Tag = 14})
-                StatsListView.Items.Add(New ListViewItem("Weight Lifted") With {.Tag = 1958})
-            End With
+            Bar1.Enabled = True
+            ' Each list item carries a number in its Tag: 14 for Fight Money and 1958 for
+            ' Weight Lifted. Nothing here clears the list first, so loading twice lists both
+            ' items twice.
+            StatsListView.Items.Add(New ListViewItem("Fight Money") With {.Tag = 14})
+            StatsListView.Items.Add(New ListViewItem("Weight Lifted") With {.Tag = 1958})
         End If
     End Sub
     Private Sub Save()

@@ -38,10 +38,4 @@ Namespace GamesOldModuleNamespace
 
     End Module
 
-    Public Class GameGPD
-    End Class
-
-    Public Class Career_UFC2_SAV
-    End Class
-
 End Namespace
