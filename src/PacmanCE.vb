@@ -93,13 +93,13 @@ Public Class PacmanCE
             Dim Pacman1, Pacman2, Pacman3, Pacman4, Pacman5, Pacman6, Pacman7 As Integer
             ' Seven consecutive 4-byte values, 0x108 to 0x124 in the example above, each passed
             ' through Reversebytes before being stored as an Integer.
-            Pacman1 = Reversebytes(MD5.ReadUInt32(oms))
-            Pacman2 = Reversebytes(MD5.ReadUInt32(oms))
-            Pacman3 = Reversebytes(MD5.ReadUInt32(oms))
-            Pacman4 = Reversebytes(MD5.ReadUInt32(oms))
-            Pacman5 = Reversebytes(MD5.ReadUInt32(oms))
-            Pacman6 = Reversebytes(MD5.ReadUInt32(oms))
-            Pacman7 = Reversebytes(MD5.ReadUInt32(oms))
+            Pacman1 = Reversebytes(ByteOrder.ReadUInt32(oms))
+            Pacman2 = Reversebytes(ByteOrder.ReadUInt32(oms))
+            Pacman3 = Reversebytes(ByteOrder.ReadUInt32(oms))
+            Pacman4 = Reversebytes(ByteOrder.ReadUInt32(oms))
+            Pacman5 = Reversebytes(ByteOrder.ReadUInt32(oms))
+            Pacman6 = Reversebytes(ByteOrder.ReadUInt32(oms))
+            Pacman7 = Reversebytes(ByteOrder.ReadUInt32(oms))
             oms.Close()
 
             Extra1Input.Value = Pacman1

@@ -4,7 +4,7 @@ Option Compare Text
 ''' Reads four bytes of a stream as one number and turns the order of a number's four bytes, so a
 ''' number the save stores big-endian reads as Reversebytes(ReadUInt32(stream)).
 ''' </summary>
-Module MD5
+Module ByteOrder
 
     ''' <summary>
     ''' The next four bytes of the stream, the first one lowest; past the end it throws.
