@@ -40,11 +40,10 @@ Public Class PacmanCE
 
 
     Private Sub Open_Click(sender As Object, e As EventArgs) Handles Open.Click 'opens the file
-        Dim oms As FileStream = Nothing
+        Dim AccountStream As FileStream = Nothing
         Try
             If FileFromUSB = True Then 'Checks if the file is from USB
-                Dim stfs = New CloseIO.STFSCLOSEIO(PlayerPath)
-                Player = New STFSPackage(stfs)
+                Player = New STFSPackage(New CloseIO.STFSCLOSEIO(PlayerPath))
                 Player.ExtractAll(My.Settings.dir & "\Data\TempFolder\game")
                 If Not Directory.Exists(My.Settings.dir & "backups") Then
                     Directory.CreateDirectory(My.Settings.dir & "backups")
@@ -56,8 +55,7 @@ Public Class PacmanCE
                 ' Later opens in this form therefore take the FileIO branch.
                 FileFromUSB = False
             Else
-                Dim stfs = New FileIO.FileIO(PlayerPath)
-                Player = New STFSPackage(stfs)
+                Player = New STFSPackage(New FileIO.FileIO(PlayerPath))
                 Player.ExtractAll(My.Settings.dir & "\Data\TempFolder\game")
                 If Not Directory.Exists(My.Settings.dir & "backups") Then
                     Directory.CreateDirectory(My.Settings.dir & "backups")
@@ -70,37 +68,36 @@ Public Class PacmanCE
             ' If the folder holds no files, extms(0) throws and the Catch below reports it;
             ' otherwise only the first file returned is read.
             Dim extms As String() = Directory.GetFiles(My.Settings.dir & "Data\TempFolder\game\Accounts")
-            Dim ext As String = extms(0)
-            oms = New FileStream(ext, FileMode.Open)
+            AccountStream = New FileStream(extms(0), FileMode.Open)
             Dim check As Boolean = False
             Dim read As Integer = 0
             ' Scans forward from 0x89 for the first byte equal to 128, then skips 0x77 bytes past
             ' it: a marker at 0x90 leaves the stream at 0x91, so the values start at 0x108.
-            oms.Seek(&H89, SeekOrigin.Begin)
+            AccountStream.Seek(&H89, SeekOrigin.Begin)
             While check = False
-                read = oms.ReadByte
+                read = AccountStream.ReadByte
                 ' Reaching the end with no marker closes the stream and throws, so the Catch shows
                 ' the message and clears the temp folder.
                 If read = -1 Then
-                    oms.Close()
+                    AccountStream.Close()
                     Throw New EndOfStreamException()
                 End If
                 If read = 128 Then
-                    oms.Seek(&H77, SeekOrigin.Current)
+                    AccountStream.Seek(&H77, SeekOrigin.Current)
                     check = True
                 End If
             End While
             Dim Pacman1, Pacman2, Pacman3, Pacman4, Pacman5, Pacman6, Pacman7 As Integer
             ' Seven consecutive 4-byte values, 0x108 to 0x124 in the example above, each passed
             ' through Reversebytes before being stored as an Integer.
-            Pacman1 = Reversebytes(ByteOrder.ReadUInt32(oms))
-            Pacman2 = Reversebytes(ByteOrder.ReadUInt32(oms))
-            Pacman3 = Reversebytes(ByteOrder.ReadUInt32(oms))
-            Pacman4 = Reversebytes(ByteOrder.ReadUInt32(oms))
-            Pacman5 = Reversebytes(ByteOrder.ReadUInt32(oms))
-            Pacman6 = Reversebytes(ByteOrder.ReadUInt32(oms))
-            Pacman7 = Reversebytes(ByteOrder.ReadUInt32(oms))
-            oms.Close()
+            Pacman1 = Reversebytes(ByteOrder.ReadUInt32(AccountStream))
+            Pacman2 = Reversebytes(ByteOrder.ReadUInt32(AccountStream))
+            Pacman3 = Reversebytes(ByteOrder.ReadUInt32(AccountStream))
+            Pacman4 = Reversebytes(ByteOrder.ReadUInt32(AccountStream))
+            Pacman5 = Reversebytes(ByteOrder.ReadUInt32(AccountStream))
+            Pacman6 = Reversebytes(ByteOrder.ReadUInt32(AccountStream))
+            Pacman7 = Reversebytes(ByteOrder.ReadUInt32(AccountStream))
+            AccountStream.Close()
 
             Extra1Input.Value = Pacman1
             Extra2Input.Value = Pacman2
@@ -112,7 +109,7 @@ Public Class PacmanCE
         Catch ex As Exception
             ' Any failure in extraction, backup or reading lands here; the Accounts file is closed,
             ' and the recursive delete removes the whole extracted package along with TempFolder.
-            oms?.Close()
+            AccountStream?.Close()
             MsgBox(ex.Message, MsgBoxStyle.ApplicationModal)
             If Directory.Exists(My.Settings.dir & "Data\TempFolder") Then
                 Directory.Delete(My.Settings.dir & "Data\TempFolder\", True)
