@@ -25,11 +25,9 @@ Public Class GearsofWar2
         Default Public ReadOnly Property SameSave(ByVal xFilePath As String) As Boolean
             Get
                 Dim oWriter As New PackageX.PackageXX.WriterX(New IO.MemoryStream)
-                Dim iCount As Integer = 0
                 ' Checkpoints must not be Nothing here. Each checkpoint is written in its file's
                 ' order: FirstPartOfFile, the players, then EndOfFile.
                 For Each oCheckpoint As Checkpoint In Checkpoints
-                    iCount += 1
                     oWriter.WriteBytes(oCheckpoint.FirstPartOfFile)
                     ' BitConverter gives host-order bytes, which are reversed before writing. For
                     ' example, three players gives 03 00 00 00, reversed to 00 00 00 03. Every

@@ -37,7 +37,6 @@ Partial Class SaintsRow3
         ''' parameters share the field names, so Me. is needed to reach the fields.
         ''' </summary>
         Sub New(ByVal GamePlayCheatID As GamePlayCheatsIDs, ByVal RealMD5 As String, ByVal FixedMD5 As String, ByVal isCommented As Boolean, ByVal isHeader As Boolean, ByVal isChecked As Boolean, ByVal isJustActivate As Boolean, ByVal isJustHide As Boolean)
-            MyBase.New()
             Me.GamePlayCheatID = GamePlayCheatID
             Me.RealMD5 = RealMD5
             Me.FixedMD5 = FixedMD5
@@ -49,7 +48,6 @@ Partial Class SaintsRow3
             _CheatType = Type.GamePlay
         End Sub
         Sub New(ByVal WorldCheatID As WorldCheatsIDs, ByVal RealMD5 As String, ByVal FixedMD5 As String, ByVal isCommented As Boolean, ByVal isHeader As Boolean, ByVal isChecked As Boolean, ByVal isJustActivate As Boolean, ByVal isJustHide As Boolean)
-            MyBase.New()
             Me.WorldCheatID = WorldCheatID
             Me.RealMD5 = RealMD5
             Me.FixedMD5 = FixedMD5
@@ -61,7 +59,6 @@ Partial Class SaintsRow3
             _CheatType = Type.World
         End Sub
         Sub New(ByVal VehicleCheatID As VehicleCheatsIDs, ByVal RealMD5 As String, ByVal FixedMD5 As String, ByVal isCommented As Boolean, ByVal isHeader As Boolean, ByVal isChecked As Boolean, ByVal isJustActivate As Boolean, ByVal isJustHide As Boolean)
-            MyBase.New()
             Me.VehicleCheatID = VehicleCheatID
             Me.RealMD5 = RealMD5
             Me.FixedMD5 = FixedMD5
@@ -73,7 +70,6 @@ Partial Class SaintsRow3
             Me.isJustHide = isJustHide
         End Sub
         Sub New(ByVal WeaponCheatID As WeaponCheatsIDs, ByVal RealMD5 As String, ByVal FixedMD5 As String, ByVal isCommented As Boolean, ByVal isHeader As Boolean, ByVal isChecked As Boolean, ByVal isJustActivate As Boolean, ByVal isJustHide As Boolean)
-            MyBase.New()
             Me.WeaponCheatID = WeaponCheatID
             Me.RealMD5 = RealMD5
             Me.FixedMD5 = FixedMD5
@@ -85,7 +81,6 @@ Partial Class SaintsRow3
             Me.isJustHide = isJustHide
         End Sub
         Sub New(ByVal WeatherCheatID As WeatherCheatsIDs, ByVal RealMD5 As String, ByVal FixedMD5 As String, ByVal isCommented As Boolean, ByVal isHeader As Boolean, ByVal isChecked As Boolean, ByVal isJustActivate As Boolean, ByVal isJustHide As Boolean)
-            MyBase.New()
             Me.WeatherCheatID = WeatherCheatID
             Me.RealMD5 = RealMD5
             Me.FixedMD5 = FixedMD5

@@ -34,9 +34,9 @@ Partial Class SaintsRow3
         ''' </summary>
         Friend _IsVehicleData As Boolean
         Friend _IsVehicleNotUnlocked As Boolean
-        Friend _VehiclePerformanceData As Integer
+        Friend _FileDataLength As Integer
         Friend _BaseData As Object
-        Friend _VehicleFileSize As Long
+        Friend _MaxFileDataLength As Long
         Friend _Index As Integer
         Friend _Data As Byte()
 
@@ -167,12 +167,12 @@ Partial Class SaintsRow3
             End Set
         End Property
         ''' <summary>
-        ''' Has no setter; it returns whatever was put in the Friend field _VehiclePerformanceData,
+        ''' Has no setter; it returns whatever was put in the Friend field _FileDataLength,
         ''' which is 0 until then.
         ''' </summary>
         ReadOnly Property FileDataLength() As Integer
             Get
-                Return _VehiclePerformanceData
+                Return _FileDataLength
             End Get
         End Property
         ReadOnly Property IsVehicleData() As Boolean
@@ -181,11 +181,11 @@ Partial Class SaintsRow3
             End Get
         End Property
         ''' <summary>
-        ''' Returns the Long _VehicleFileSize, whereas FileDataLength is an Integer.
+        ''' Returns the Long _MaxFileDataLength, whereas FileDataLength is an Integer.
         ''' </summary>
         ReadOnly Property MaxFileDataLength() As Long
             Get
-                Return _VehicleFileSize
+                Return _MaxFileDataLength
             End Get
         End Property
         ReadOnly Property ID() As VehicleIDs
