@@ -19,9 +19,9 @@ Public Class TigerWoodsPGATour11
         Bar1.Enabled = True
         If FileFromUSB Then
             MainPanel.Enabled = True
-            ' The text Ini.ReadINIString returns for the four bytes at position 12 is parsed as
+            ' The text SaveBytes.ReadHex returns for the four bytes at position 12 is parsed as
             ' hexadecimal; "000003E8", for example, shows as 1000 in XPInput.
-            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
+            XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 12, 4), 16)
             Bar1.Enabled = True
         Else
             ' The entry is looked up by PlayerStatsFromPackage, and only when it exists is its
@@ -34,7 +34,7 @@ Public Class TigerWoodsPGATour11
             End If
             ' This read uses PlayerStatsFilePath, not the stream fetched above, and it runs even
             ' after the missing-file message.
-            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
+            XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 12, 4), 16)
         End If
     End Sub
     ''' <summary>
@@ -48,11 +48,11 @@ Public Class TigerWoodsPGATour11
                     ' A ticked MaxXPCheckBox overrides whatever is typed and writes &H98967F,
                     ' which is 9,999,999.
                     If MaxXPCheckBox.Checked = True Then
-                        ' The value goes into Ini.INIWrite at position 12 with widths
+                        ' The value goes into SaveBytes.WriteNumber at position 12 with widths
                         ' 4, 4 and the one-element path array.
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, &H98967F, 4, 4, file)
+                        SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 12, &H98967F, 4, 4, file)
                     Else
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
+                        SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
                     End If
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
@@ -72,9 +72,9 @@ Public Class TigerWoodsPGATour11
                     If PlayerStatsFromPackage = "pgatour11.dat" AndAlso Not PlayerX Is Nothing Then
                         Dim file As String() = {PlayerStatsFilePath}
                         If MaxXPCheckBox.Checked = True Then
-                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, &H98967F, 4, 4, file)
+                            SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 12, &H98967F, 4, 4, file)
                         Else
-                            Ini.INIWrite(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
+                            SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 12, CInt(XPInput.Text), 4, 4, file)
                         End If
                         ' The edited file replaces the package entry at the old entry's block, and
                         ' RebuildPackage runs only after that.

@@ -20,32 +20,32 @@ Public Class TigerWoodsPGATour12
         Bar1.Enabled = True
         If FileFromUSB Then
             MainPanel.Enabled = True
-            ' The text Ini.ReadINIString returns is parsed as hexadecimal, whole for XP and the ShotStatsFile
+            ' The text SaveBytes.ReadHex returns is parsed as hexadecimal, whole for XP and the ShotStatsFile
             ' values, which are four bytes each; "00000063" shows as 99.
-            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFile, 0, 16, 4), 16)
+            XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFile, 0, 16, 4), 16)
 
             ' The SwingStatsFile values sit at positions 5568, 5570 and 5572, two apart, and are read here
             ' from the highest down, each from the last four characters of the text; Save writes
             ' them at the same positions.
-            SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(SwingStatsFile, 0, 5572, 4), 4), 16)
-            TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(SwingStatsFile, 0, 5570, 4), 4), 16)
-            FeelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(SwingStatsFile, 0, 5568, 4), 4), 16)
+            SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(SwingStatsFile, 0, 5572, 4), 4), 16)
+            TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(SwingStatsFile, 0, 5570, 4), 4), 16)
+            FeelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(SwingStatsFile, 0, 5568, 4), 4), 16)
 
 
             ' The PuttingStatsFile values sit at positions 0, 2 and 4, again two apart.
-            PuttingSwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PuttingStatsFile, 0, 2, 4), 4), 16)
-            ChokeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PuttingStatsFile, 0, 0, 4), 4), 16)
-            GreenReadingInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PuttingStatsFile, 0, 4, 4), 4), 16)
+            PuttingSwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(PuttingStatsFile, 0, 2, 4), 4), 16)
+            ChokeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(PuttingStatsFile, 0, 0, 4), 4), 16)
+            GreenReadingInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(PuttingStatsFile, 0, 4, 4), 4), 16)
 
 
             ' The ShotStatsFile values run from position 24 to 44 in steps of four: Balance 24, PowerBoost
             ' 28, SwingPlane 32, Fade 36, Draw 40 and Touch 44.
-            BalanceInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 24, 4), 16)
-            SwingPlaneInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 32, 4), 16)
-            PowerBoostInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 28, 4), 16)
-            FadeInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 36, 4), 16)
-            DrawInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 40, 4), 16)
-            TouchInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 44, 4), 16)
+            BalanceInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 24, 4), 16)
+            SwingPlaneInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 32, 4), 16)
+            PowerBoostInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 28, 4), 16)
+            FadeInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 36, 4), 16)
+            DrawInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 40, 4), 16)
+            TouchInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 44, 4), 16)
 
             Bar1.Enabled = True
         Else
@@ -60,30 +60,30 @@ Public Class TigerWoodsPGATour12
             ' These are the same thirteen reads as in the USB branch, at identical positions. A
             ' change to one position must be made here, in the USB branch and in both Save
             ' branches.
-            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFile, 0, 16, 4), 16)
+            XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFile, 0, 16, 4), 16)
 
-            SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(SwingStatsFile, 0, 5572, 4), 4), 16)
-            TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(SwingStatsFile, 0, 5570, 4), 4), 16)
-            FeelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(SwingStatsFile, 0, 5568, 4), 4), 16)
-
-
-            PuttingSwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PuttingStatsFile, 0, 2, 4), 4), 16)
-            ChokeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PuttingStatsFile, 0, 0, 4), 4), 16)
-            GreenReadingInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(Ini.ReadINIString(PuttingStatsFile, 0, 4, 4), 4), 16)
+            SwingSpeedInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(SwingStatsFile, 0, 5572, 4), 4), 16)
+            TempoInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(SwingStatsFile, 0, 5570, 4), 4), 16)
+            FeelInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(SwingStatsFile, 0, 5568, 4), 4), 16)
 
 
-            BalanceInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 24, 4), 16)
-            SwingPlaneInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 32, 4), 16)
-            PowerBoostInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 28, 4), 16)
-            FadeInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 36, 4), 16)
-            DrawInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 40, 4), 16)
-            TouchInput.Text = Convert.ToInt32(Ini.ReadINIString(ShotStatsFile, 0, 44, 4), 16)
+            PuttingSwingPlaneInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(PuttingStatsFile, 0, 2, 4), 4), 16)
+            ChokeInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(PuttingStatsFile, 0, 0, 4), 4), 16)
+            GreenReadingInput.Text = Convert.ToInt32(Microsoft.VisualBasic.Right(SaveBytes.ReadHex(PuttingStatsFile, 0, 4, 4), 4), 16)
+
+
+            BalanceInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 24, 4), 16)
+            SwingPlaneInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 32, 4), 16)
+            PowerBoostInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 28, 4), 16)
+            FadeInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 36, 4), 16)
+            DrawInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 40, 4), 16)
+            TouchInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 44, 4), 16)
         End If
     End Sub
     ''' <summary>
     ''' After Yes, all thirteen values are written whether or not they changed, so an untouched
     ''' input is written back with whatever it shows. Each file path is wrapped in its own
-    ''' one-element array that is passed as the last argument of Ini.INIWrite.
+    ''' one-element array that is passed as the last argument of SaveBytes.WriteNumber.
     ''' </summary>
     Private Sub Save()
         ' No and Cancel in either branch only show a message and write nothing.
@@ -98,78 +98,78 @@ Public Class TigerWoodsPGATour12
                     Dim file4 As String() = {ShotStatsFile}
                     ' The XP maximum is &H98967F, which is 9,999,999.
                     If MaxXPCheckBox.Checked = True Then
-                        ' The value goes into Ini.INIWrite with the position and the
+                        ' The value goes into SaveBytes.WriteNumber with the position and the
                         ' widths 4, 4.
-                        Ini.INIWrite(XPFile, 0, 16, &H98967F, 4, 4, file1)
+                        SaveBytes.WriteNumber(XPFile, 0, 16, &H98967F, 4, 4, file1)
                     Else
-                        Ini.INIWrite(XPFile, 0, 16, CInt(XPInput.Text), 4, 4, file1)
+                        SaveBytes.WriteNumber(XPFile, 0, 16, CInt(XPInput.Text), 4, 4, file1)
                     End If
 
                     ' The three SwingStatsFile stats are capped at &H63, which is 99.
                     If MaxSwingSpeedCheckBox.Checked = True Then
-                        Ini.INIWrite(SwingStatsFile, 0, 5572, &H63, 4, 4, file2)
+                        SaveBytes.WriteNumber(SwingStatsFile, 0, 5572, &H63, 4, 4, file2)
                     Else
-                        Ini.INIWrite(SwingStatsFile, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
+                        SaveBytes.WriteNumber(SwingStatsFile, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
                     End If
                     If MaxTempoCheckBox.Checked = True Then
-                        Ini.INIWrite(SwingStatsFile, 0, 5570, &H63, 4, 4, file2)
+                        SaveBytes.WriteNumber(SwingStatsFile, 0, 5570, &H63, 4, 4, file2)
                     Else
-                        Ini.INIWrite(SwingStatsFile, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
+                        SaveBytes.WriteNumber(SwingStatsFile, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
                     End If
                     If MaxFeelCheckBox.Checked = True Then
-                        Ini.INIWrite(SwingStatsFile, 0, 5568, &H63, 4, 4, file2)
+                        SaveBytes.WriteNumber(SwingStatsFile, 0, 5568, &H63, 4, 4, file2)
                     Else
-                        Ini.INIWrite(SwingStatsFile, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
+                        SaveBytes.WriteNumber(SwingStatsFile, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
                     End If
 
                     ' The three PuttingStatsFile stats are capped at &HA, which is 10. They are written from the
                     ' highest position down, as each write zeroes the two bytes before its value.
                     If MaxGreenReadingCheckBox.Checked = True Then
-                        Ini.INIWrite(PuttingStatsFile, 0, 4, &HA, 4, 4, file3)
+                        SaveBytes.WriteNumber(PuttingStatsFile, 0, 4, &HA, 4, 4, file3)
                     Else
-                        Ini.INIWrite(PuttingStatsFile, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
+                        SaveBytes.WriteNumber(PuttingStatsFile, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
                     End If
                     If MaxPuttingSwingPlaneCheckBox.Checked = True Then
-                        Ini.INIWrite(PuttingStatsFile, 0, 2, &HA, 4, 4, file3)
+                        SaveBytes.WriteNumber(PuttingStatsFile, 0, 2, &HA, 4, 4, file3)
                     Else
-                        Ini.INIWrite(PuttingStatsFile, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
+                        SaveBytes.WriteNumber(PuttingStatsFile, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
                     End If
                     If MaxChokeCheckBox.Checked = True Then
-                        Ini.INIWrite(PuttingStatsFile, 0, 0, &HA, 4, 4, file3)
+                        SaveBytes.WriteNumber(PuttingStatsFile, 0, 0, &HA, 4, 4, file3)
                     Else
-                        Ini.INIWrite(PuttingStatsFile, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
+                        SaveBytes.WriteNumber(PuttingStatsFile, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
                     End If
 
                     ' The six ShotStatsFile stats are capped at &H64, which is 100.
                     If MaxSwingPlaneCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 32, &H64, 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 32, &H64, 4, 4, file4)
                     Else
-                        Ini.INIWrite(ShotStatsFile, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
                     End If
                     If MaxPowerBoostCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 28, &H64, 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 28, &H64, 4, 4, file4)
                     Else
-                        Ini.INIWrite(ShotStatsFile, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
                     End If
                     If MaxBalanceCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 24, &H64, 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 24, &H64, 4, 4, file4)
                     Else
-                        Ini.INIWrite(ShotStatsFile, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
                     End If
                     If MaxTouchCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 44, &H64, 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 44, &H64, 4, 4, file4)
                     Else
-                        Ini.INIWrite(ShotStatsFile, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
                     End If
                     If MaxFadeCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 36, &H64, 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 36, &H64, 4, 4, file4)
                     Else
-                        Ini.INIWrite(ShotStatsFile, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
                     End If
                     If MaxDrawCheckBox.Checked = True Then
-                        Ini.INIWrite(ShotStatsFile, 0, 40, &H64, 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 40, &H64, 4, 4, file4)
                     Else
-                        Ini.INIWrite(ShotStatsFile, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
+                        SaveBytes.WriteNumber(ShotStatsFile, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
                     End If
                     ' This is reached only after all thirteen writes. If any write throws, the
                     ' message is skipped, and the writes already done stay in the files.
@@ -201,76 +201,76 @@ Public Class TigerWoodsPGATour12
                         ' Value selection, maximums and positions are the same as in the USB
                         ' branch above.
                         If MaxXPCheckBox.Checked = True Then
-                            Ini.INIWrite(XPFile, 0, 16, &H98967F, 4, 4, file1)
+                            SaveBytes.WriteNumber(XPFile, 0, 16, &H98967F, 4, 4, file1)
                         Else
-                            Ini.INIWrite(XPFile, 0, 16, CInt(XPInput.Text), 4, 4, file1)
+                            SaveBytes.WriteNumber(XPFile, 0, 16, CInt(XPInput.Text), 4, 4, file1)
                         End If
 
                         ' The SwingStatsFile writes use the cap 99 and positions 5572, 5570 and 5568,
                         ' matching the loader.
                         If MaxSwingSpeedCheckBox.Checked = True Then
-                            Ini.INIWrite(SwingStatsFile, 0, 5572, &H63, 4, 4, file2)
+                            SaveBytes.WriteNumber(SwingStatsFile, 0, 5572, &H63, 4, 4, file2)
                         Else
-                            Ini.INIWrite(SwingStatsFile, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
+                            SaveBytes.WriteNumber(SwingStatsFile, 0, 5572, CInt(SwingSpeedInput.Text), 4, 4, file2)
                         End If
                         If MaxTempoCheckBox.Checked = True Then
-                            Ini.INIWrite(SwingStatsFile, 0, 5570, &H63, 4, 4, file2)
+                            SaveBytes.WriteNumber(SwingStatsFile, 0, 5570, &H63, 4, 4, file2)
                         Else
-                            Ini.INIWrite(SwingStatsFile, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
+                            SaveBytes.WriteNumber(SwingStatsFile, 0, 5570, CInt(TempoInput.Text), 4, 4, file2)
                         End If
                         If MaxFeelCheckBox.Checked = True Then
-                            Ini.INIWrite(SwingStatsFile, 0, 5568, &H63, 4, 4, file2)
+                            SaveBytes.WriteNumber(SwingStatsFile, 0, 5568, &H63, 4, 4, file2)
                         Else
-                            Ini.INIWrite(SwingStatsFile, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
+                            SaveBytes.WriteNumber(SwingStatsFile, 0, 5568, CInt(FeelInput.Text), 4, 4, file2)
                         End If
 
                         ' The PuttingStatsFile writes use the cap 10 and positions 4, 2 and 0.
                         If MaxGreenReadingCheckBox.Checked = True Then
-                            Ini.INIWrite(PuttingStatsFile, 0, 4, &HA, 4, 4, file3)
+                            SaveBytes.WriteNumber(PuttingStatsFile, 0, 4, &HA, 4, 4, file3)
                         Else
-                            Ini.INIWrite(PuttingStatsFile, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
+                            SaveBytes.WriteNumber(PuttingStatsFile, 0, 4, CInt(GreenReadingInput.Text), 4, 4, file3)
                         End If
                         If MaxPuttingSwingPlaneCheckBox.Checked = True Then
-                            Ini.INIWrite(PuttingStatsFile, 0, 2, &HA, 4, 4, file3)
+                            SaveBytes.WriteNumber(PuttingStatsFile, 0, 2, &HA, 4, 4, file3)
                         Else
-                            Ini.INIWrite(PuttingStatsFile, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
+                            SaveBytes.WriteNumber(PuttingStatsFile, 0, 2, CInt(PuttingSwingPlaneInput.Text), 4, 4, file3)
                         End If
                         If MaxChokeCheckBox.Checked = True Then
-                            Ini.INIWrite(PuttingStatsFile, 0, 0, &HA, 4, 4, file3)
+                            SaveBytes.WriteNumber(PuttingStatsFile, 0, 0, &HA, 4, 4, file3)
                         Else
-                            Ini.INIWrite(PuttingStatsFile, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
+                            SaveBytes.WriteNumber(PuttingStatsFile, 0, 0, CInt(ChokeInput.Text), 4, 4, file3)
                         End If
 
                         ' The ShotStatsFile writes use the cap 100 and positions 32, 28, 24, 44, 36 and 40.
                         If MaxSwingPlaneCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 32, &H64, 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 32, &H64, 4, 4, file4)
                         Else
-                            Ini.INIWrite(ShotStatsFile, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 32, CInt(SwingPlaneInput.Text), 4, 4, file4)
                         End If
                         If MaxPowerBoostCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 28, &H64, 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 28, &H64, 4, 4, file4)
                         Else
-                            Ini.INIWrite(ShotStatsFile, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 28, CInt(PowerBoostInput.Text), 4, 4, file4)
                         End If
                         If MaxBalanceCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 24, &H64, 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 24, &H64, 4, 4, file4)
                         Else
-                            Ini.INIWrite(ShotStatsFile, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 24, CInt(BalanceInput.Text), 4, 4, file4)
                         End If
                         If MaxTouchCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 44, &H64, 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 44, &H64, 4, 4, file4)
                         Else
-                            Ini.INIWrite(ShotStatsFile, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 44, CInt(TouchInput.Text), 4, 4, file4)
                         End If
                         If MaxFadeCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 36, &H64, 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 36, &H64, 4, 4, file4)
                         Else
-                            Ini.INIWrite(ShotStatsFile, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 36, CInt(FadeInput.Text), 4, 4, file4)
                         End If
                         If MaxDrawCheckBox.Checked = True Then
-                            Ini.INIWrite(ShotStatsFile, 0, 40, &H64, 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 40, &H64, 4, 4, file4)
                         Else
-                            Ini.INIWrite(ShotStatsFile, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
+                            SaveBytes.WriteNumber(ShotStatsFile, 0, 40, CInt(DrawInput.Text), 4, 4, file4)
                         End If
 
                         ' Each edited file replaces its entry at the old block, and a single

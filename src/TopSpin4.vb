@@ -19,9 +19,9 @@ Public Class TopSpin4
 
             ' The whole four-byte value in the returned text is parsed as hexadecimal; "00000FA0"
             ' shows as 4000, which is the level maximum used in Save.
-            LevelInput.Text = Convert.ToInt32(Ini.ReadINIString(MainFilePath, 0, 8, 4), 16)
-            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 76, 4), 16)
-            AllStarVotesInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 72, 4), 16)
+            LevelInput.Text = Convert.ToInt32(SaveBytes.ReadHex(MainFilePath, 0, 8, 4), 16)
+            XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFilePath, 0, 76, 4), 16)
+            AllStarVotesInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFilePath, 0, 72, 4), 16)
 
 
             Bar1.Enabled = True
@@ -35,9 +35,9 @@ Public Class TopSpin4
                 MsgBox("Your Profile doesn't contain a .dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
 
-            LevelInput.Text = Convert.ToInt32(Ini.ReadINIString(MainFilePath, 0, 8, 4), 16)
-            XPInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 76, 4), 16)
-            AllStarVotesInput.Text = Convert.ToInt32(Ini.ReadINIString(XPFilePath, 0, 72, 4), 16)
+            LevelInput.Text = Convert.ToInt32(SaveBytes.ReadHex(MainFilePath, 0, 8, 4), 16)
+            XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFilePath, 0, 76, 4), 16)
+            AllStarVotesInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFilePath, 0, 72, 4), 16)
         End If
     End Sub
     Private Sub Save()
@@ -76,9 +76,9 @@ Public Class TopSpin4
                     Dim file As String() = {MainFilePath}
                     Dim file1 As String() = {XPFilePath}
 
-                    Ini.INIWrite(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
-                    Ini.INIWrite(XPFilePath, 0, 76, XP, 4, 4, file1)
-                    Ini.INIWrite(XPFilePath, 0, 72, AllStarVotes, 4, 4, file1)
+                    SaveBytes.WriteNumber(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
+                    SaveBytes.WriteNumber(XPFilePath, 0, 76, XP, 4, 4, file1)
+                    SaveBytes.WriteNumber(XPFilePath, 0, 72, AllStarVotes, 4, 4, file1)
 
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
@@ -124,9 +124,9 @@ Public Class TopSpin4
                         Dim file As String() = {MainFilePath}
                         Dim file1 As String() = {XPFilePath}
 
-                        Ini.INIWrite(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
-                        Ini.INIWrite(XPFilePath, 0, 76, XP, 4, 4, file1)
-                        Ini.INIWrite(XPFilePath, 0, 72, AllStarVotes, 4, 4, file1)
+                        SaveBytes.WriteNumber(MainFilePath, 0, 8, CInt(LevelFile), 4, 4, file)
+                        SaveBytes.WriteNumber(XPFilePath, 0, 76, XP, 4, 4, file1)
+                        SaveBytes.WriteNumber(XPFilePath, 0, 72, AllStarVotes, 4, 4, file1)
 
 
                         ' Both files go back at their old entries' blocks, and a single rebuild

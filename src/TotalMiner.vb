@@ -16,7 +16,7 @@ Public Class TotalMiner
             MainPanel.Enabled = True
             ' The whole four-byte value in the returned text is parsed as hexadecimal; "00002710"
             ' shows as 10000.
-            GoldInput.Text = Convert.ToInt32(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 16)
+            GoldInput.Text = Convert.ToInt32(SaveBytes.ReadHex(GameGPDFilePath, 0, 24, 4), 16)
             Bar1.Enabled = True
         Else
             ' Only the presence of GameGPDFile decides whether the panel unlocks; the read below
@@ -28,7 +28,7 @@ Public Class TotalMiner
                 MsgBox("Your Profile doesn't contain a GameGPD.dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
 
-            GoldInput.Text = Convert.ToInt32(Ini.ReadINIString(GameGPDFilePath, 0, 24, 4), 16)
+            GoldInput.Text = Convert.ToInt32(SaveBytes.ReadHex(GameGPDFilePath, 0, 24, 4), 16)
         End If
 
     End Sub
@@ -46,7 +46,7 @@ Public Class TotalMiner
                     End If
                     Dim file As String() = {GameGPDFilePath}
                     ' The chosen value is written at position 24 with widths 4, 4.
-                    Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(GameGPDFinalFile), 4, 4, file)
+                    SaveBytes.WriteNumber(GameGPDFilePath, 0, 24, CInt(GameGPDFinalFile), 4, 4, file)
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
                     MsgBox("Ok then don't save")
@@ -68,7 +68,7 @@ Public Class TotalMiner
                             GameGPDFinalFile = GoldInput.Value
                         End If
                         Dim file As String() = {GameGPDFilePath}
-                        Ini.INIWrite(GameGPDFilePath, 0, 24, CInt(GameGPDFinalFile), 4, 4, file)
+                        SaveBytes.WriteNumber(GameGPDFilePath, 0, 24, CInt(GameGPDFinalFile), 4, 4, file)
                         ' The edited file replaces the entry at its old block, and the package is
                         ' then rebuilt.
                         thePackage.AddFile(GameGPDFilePath, PlayerX.Block)

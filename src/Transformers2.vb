@@ -18,10 +18,10 @@ Public Class Transformers2
             MainPanel.Enabled = True
             ' The whole four-byte value in the returned text is parsed as hexadecimal; "00000064"
             ' shows as 100.
-            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 16)
-            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
-            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 16)
-            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 16)
+            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 8, 4), 16)
+            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 12, 4), 16)
+            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 16, 4), 16)
+            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 20, 4), 16)
             Bar1.Enabled = True
         Else
             ' The entry is looked up by PlayerStatsFile, and its stream is kept only when the
@@ -36,10 +36,10 @@ Public Class Transformers2
                 MsgBox("Your Profile doesn't contain a Save Game File, so there's no stats to modify.", MsgBoxStyle.Critical)
             End If
             ' These reads use PlayerStatsFilePath and run whether or not the entry was found.
-            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 8, 4), 16)
-            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 12, 4), 16)
-            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 16, 4), 16)
-            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(Ini.ReadINIString(PlayerStatsFilePath, 0, 20, 4), 16)
+            AutoBotsEnergonPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 8, 4), 16)
+            AutoBotsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 12, 4), 16)
+            DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 16, 4), 16)
+            DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 20, 4), 16)
             Bar1.Enabled = True
         End If
     End Sub
@@ -79,10 +79,10 @@ Public Class Transformers2
 
                     Dim file As String() = {PlayerStatsFilePath}
                     ' The writes follow position order 8, 12, 16, 20, each with widths 4, 4.
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 8, AutoBotsEnergonPoints, 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 12, AutoBotsCampaignPoints, 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 16, DecepticonsEnergonPoints, 4, 4, file)
-                    Ini.INIWrite(PlayerStatsFilePath, 0, 20, DecepticonsCampaignPoints, 4, 4, file)
+                    SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 8, AutoBotsEnergonPoints, 4, 4, file)
+                    SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 12, AutoBotsCampaignPoints, 4, 4, file)
+                    SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 16, DecepticonsEnergonPoints, 4, 4, file)
+                    SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 20, DecepticonsCampaignPoints, 4, 4, file)
                     MsgBox("Done, all the files in the USB Device was modified")
                 Case MsgBoxResult.No
                     MsgBox("Ok then don't save")
@@ -126,10 +126,10 @@ Public Class Transformers2
                         End If
 
                         Dim file As String() = {PlayerStatsFilePath}
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 8, AutoBotsEnergonPoints, 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 12, AutoBotsCampaignPoints, 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 16, DecepticonsEnergonPoints, 4, 4, file)
-                        Ini.INIWrite(PlayerStatsFilePath, 0, 20, DecepticonsCampaignPoints, 4, 4, file)
+                        SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 8, AutoBotsEnergonPoints, 4, 4, file)
+                        SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 12, AutoBotsCampaignPoints, 4, 4, file)
+                        SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 16, DecepticonsEnergonPoints, 4, 4, file)
+                        SaveBytes.WriteNumber(PlayerStatsFilePath, 0, 20, DecepticonsCampaignPoints, 4, 4, file)
                         ' The file goes back at the old entry's block, and the package is then
                         ' rebuilt once.
                         thePackage.AddFile(PlayerStatsFilePath, PlayerX.Block)

@@ -5,12 +5,12 @@ Namespace GamesOldModuleNamespace
 
     ''' <summary>
     ''' Reads and writes the numbers of a save file at byte positions, as the stats editors see
-    ''' them: ReadINIString gives the bytes at a position as hex text ("00002710"), and INIWrite
-    ''' puts a number there as big-endian bytes, so that ReadINIString then gives it back.
+    ''' them: ReadHex gives the bytes at a position as hex text ("00002710"), and WriteNumber
+    ''' puts a number there as big-endian bytes, so that ReadHex then gives it back.
     ''' </summary>
-    Public Module Ini
+    Public Module SaveBytes
 
-        Public Function ReadINIString(ByVal FilePath As String, ByVal Offset As Long, ByVal Position As Long, ByVal Length As Integer) As String
+        Public Function ReadHex(ByVal FilePath As String, ByVal Offset As Long, ByVal Position As Long, ByVal Length As Integer) As String
             Dim Data(Length - 1) As Byte
             Using Reader As New FileStream(FilePath, FileMode.Open, FileAccess.Read)
                 Reader.Position = Offset + Position
@@ -23,7 +23,7 @@ Namespace GamesOldModuleNamespace
         ''' Writes the last ValueLength bytes of Value, big-endian and right-aligned in a field of
         ''' Length bytes, at Offset + Position of each file in Files.
         ''' </summary>
-        Public Sub INIWrite(ByVal FilePath As String, ByVal Offset As Long, ByVal Position As Long, ByVal Value As Long, ByVal Length As Integer, ByVal ValueLength As Integer, ByVal Files As String())
+        Public Sub WriteNumber(ByVal FilePath As String, ByVal Offset As Long, ByVal Position As Long, ByVal Value As Long, ByVal Length As Integer, ByVal ValueLength As Integer, ByVal Files As String())
             Dim ValueBytes As Byte() = BitConverter.GetBytes(Value)
             Array.Reverse(ValueBytes)
             Dim Data(Length - 1) As Byte
