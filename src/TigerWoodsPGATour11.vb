@@ -22,7 +22,6 @@ Public Class TigerWoodsPGATour11
             ' The text SaveBytes.ReadHex returns for the four bytes at position 12 is parsed as
             ' hexadecimal; "000003E8", for example, shows as 1000 in XPInput.
             XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 12, 4), 16)
-            Bar1.Enabled = True
         Else
             ' The entry is looked up by PlayerStatsFromPackage, and only when it exists is its
             ' stream kept in PlayerStatsFileStream and the edit panel unlocked.

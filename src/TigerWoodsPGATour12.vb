@@ -46,8 +46,6 @@ Public Class TigerWoodsPGATour12
             FadeInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 36, 4), 16)
             DrawInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 40, 4), 16)
             TouchInput.Text = Convert.ToInt32(SaveBytes.ReadHex(ShotStatsFile, 0, 44, 4), 16)
-
-            Bar1.Enabled = True
         Else
             ' Only XPFile is checked for presence; the other three files are read below without any check.
             If Not thePackage.Files(XPFile) Is Nothing Then

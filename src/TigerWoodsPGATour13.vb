@@ -23,9 +23,6 @@ Public Class TigerWoodsPGATour13
 
                 MsgBox("Your Profile doesn't contain a .dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
-            ' The toolbar is already enabled at the top of the method, so this line does not
-            ' change the outcome.
-            Bar1.Enabled = True
         End If
     End Sub
     Private Sub Save()

@@ -22,9 +22,6 @@ Public Class TopSpin4
             LevelInput.Text = Convert.ToInt32(SaveBytes.ReadHex(MainFilePath, 0, 8, 4), 16)
             XPInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFilePath, 0, 76, 4), 16)
             AllStarVotesInput.Text = Convert.ToInt32(SaveBytes.ReadHex(XPFilePath, 0, 72, 4), 16)
-
-
-            Bar1.Enabled = True
         Else
             ' Only MainFile is checked for presence; the reads below run either way.
             If Not thePackage.Files(MainFile) Is Nothing Then

@@ -17,7 +17,6 @@ Public Class TotalMiner
             ' The whole four-byte value in the returned text is parsed as hexadecimal; "00002710"
             ' shows as 10000.
             GoldInput.Text = Convert.ToInt32(SaveBytes.ReadHex(GameGPDFilePath, 0, 24, 4), 16)
-            Bar1.Enabled = True
         Else
             ' Only the presence of GameGPDFile decides whether the panel unlocks; the read below
             ' runs either way.

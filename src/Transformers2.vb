@@ -22,7 +22,6 @@ Public Class Transformers2
             AutoBotsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 12, 4), 16)
             DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 16, 4), 16)
             DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 20, 4), 16)
-            Bar1.Enabled = True
         Else
             ' The entry is looked up by PlayerStatsFile, and its stream is kept only when the
             ' entry exists.
@@ -40,7 +39,6 @@ Public Class Transformers2
             AutoBotsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 12, 4), 16)
             DeceopticonsEnergonPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 16, 4), 16)
             DeceopticonsCampaignPointsInput.Text = Convert.ToInt32(SaveBytes.ReadHex(PlayerStatsFilePath, 0, 20, 4), 16)
-            Bar1.Enabled = True
         End If
     End Sub
     Private Sub Save()
