@@ -3,7 +3,7 @@ Imports System.Drawing
 Imports System.Reflection
 
 ''' <summary>
-''' Job 6: the Forza Motorsport 3 screenshot editor, opened from the main window on
+''' The Forza Motorsport 3 screenshot editor, opened from the main window on
 ''' tests/Data/fm3-screenshots.bin.gz, a make_stfs.py package holding Screenshot1 (a red 4x4 PNG)
 ''' and Screenshot2 (a blue one).
 ''' </summary>

@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Jobs 3 and 4: Pac-Man CE opened from the main window on a package, and the package explorer its
+''' Pac-Man CE opened from the main window on a package, and the package explorer its
 ''' Package Explorer button opens. tests/Data/pacman.bin.gz (made by make_stfs.py) holds save.dat and
 ''' Accounts/E000ABCD: the 0x80 marker at 0x90, then from 0x108 the seven values 1, 22, 333, 4444,
 ''' 55555, 666666 and 7777777, big-endian. pacman-nomarker.bin.gz is the same without the marker.

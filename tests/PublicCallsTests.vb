@@ -2,7 +2,7 @@ Option Compare Text
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Jobs 8, 9 and 10: the public calls of the Gears of War 2, Saints Row The Third and Modern
+''' The public calls of the Gears of War 2, Saints Row The Third and Modern
 ''' Warfare 3 records.
 ''' </summary>
 Public Class PublicCallsTests

@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Job 2: the Saints Row save editor, opened from the main window. Weapon codes below are the CRC-32
+''' The Saints Row save editor, opened from the main window. Weapon codes below are the CRC-32
 ''' (zlib) of the game's names, most-significant byte first: knife BA409828, glock 4BFB1852, ak47
 ''' E5CB3D43, mac10 8E0F96E0, twelve_gauge A5A63E50, rpg_launcher CDE8F025, molotov B9D35120,
 ''' baseball_bat 4A24DDF3, magnum 24095A1C.

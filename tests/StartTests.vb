@@ -2,7 +2,7 @@ Option Compare Text
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 1 and 7: the program's start, its list of editors, and the Gamer Tag Viewer opened from it.
+''' The program's start, its list of editors, and the Gamer Tag Viewer opened from it.
 ''' </summary>
 Public Class StartTests
 

@@ -2,7 +2,7 @@ Option Compare Text
 Imports PackageX.FileSystems.STFS
 
 ''' <summary>
-''' Job 5, first half: Total Miner and Tiger Woods PGA Tour 11, 12 and 13, each opened from the main
+''' Total Miner and Tiger Woods PGA Tour 11, 12 and 13, each opened from the main
 ''' window on a plain file and on a package, its values shown, saved with Yes and read back.
 ''' Data/stats-editors-1.bin.gz is a CON package (make_stfs.py) holding, in the two bytes the editors
 ''' read for each position: GameGPD.dat gold 500; pgatour11.dat XP 1000; XPEARNED.DAT XP 2000;

@@ -2,7 +2,7 @@ Option Compare Text
 Imports PackageX.FileSystems.STFS
 
 ''' <summary>
-''' Job 5, second half: Top Spin 4, Transformers 2, Trials Evolution and UFC 2009, each opened from
+''' Top Spin 4, Transformers 2, Trials Evolution and UFC 2009, each opened from
 ''' the main window, given a plain file and then a package (tests/Data/stats-editors2.bin.gz, made
 ''' with make_stfs.py: XPEarned.dat, Stats.dat, "Transformers 2 - Saved Game", GameGPD.dat and
 ''' CAREER-UFC2.SAV), shown and saved with Yes.

@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Issue 3: STFS packages read, changed and rebuilt through PackageX. The packages were made by
+''' STFS packages read, changed and rebuilt through PackageX. The packages were made by
 ''' make_stfs.py and are kept gzipped in tests/Data: stfs-con.bin.gz holds one.txt (one block),
 ''' multi.bin (5000 bytes, two blocks) and Accounts/save.dat; stfs-live.bin.gz holds one.txt and
 ''' Accounts/save.dat.
