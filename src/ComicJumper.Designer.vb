@@ -23,7 +23,7 @@ Partial Class ComicJumper
     Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
     Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem

@@ -7,7 +7,7 @@ Partial Class Crackdown2
     Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents LabelItem4 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents SaveName As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents AgentUnlockAll As DevComponents.DotNetBar.ButtonX

@@ -5,7 +5,7 @@ Partial Class CrashOfTheTitans
     Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem

@@ -2,7 +2,7 @@
 Partial Class CustomProfile
     Inherits DevComponents.DotNetBar.Office2007Form
 
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
     Friend WithEvents ConsoleIDTextBox As DevComponents.DotNetBar.Controls.TextBoxX

@@ -9,7 +9,7 @@ Partial Class DDLA
     Friend IsGamerscore As Boolean
     Friend DataPath As String
     Friend DoPackageReload As Boolean
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents ValueInput As DevComponents.Editors.IntegerInput
     Friend WithEvents SetAllToCurrentValueButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem

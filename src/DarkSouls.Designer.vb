@@ -13,7 +13,7 @@ Partial Class DarkSouls
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
     Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx

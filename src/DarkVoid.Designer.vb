@@ -4,7 +4,7 @@ Partial Class DarkVoid
 
     Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar

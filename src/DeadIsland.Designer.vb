@@ -13,7 +13,7 @@ Partial Class DeadIsland
     Friend WithEvents MainPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents CloseFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader

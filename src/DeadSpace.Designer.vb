@@ -8,7 +8,7 @@ Partial Class DeadSpace
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
     Friend WithEvents CreditsInput As DevComponents.Editors.IntegerInput
     Friend WithEvents MaxCreditsCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX

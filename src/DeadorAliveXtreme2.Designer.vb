@@ -6,7 +6,7 @@ Partial Class DeadorAliveXtreme2
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents LabelItem4 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents PackageExplorerButton As DevComponents.DotNetBar.ButtonItem
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents SaveFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents OpenFileButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar

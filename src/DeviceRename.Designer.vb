@@ -4,7 +4,7 @@ Partial Class DeviceRename
 
     Friend WithEvents RenameButton As DevComponents.DotNetBar.ButtonX
     Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
-    Friend ComponentFactory As System.ComponentModel.IContainer
+    Friend components As System.ComponentModel.IContainer
     Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents RenameTextBox As DevComponents.DotNetBar.Controls.TextBoxX
 End Class

@@ -2,7 +2,7 @@ Imports System.IO, System.Security.Cryptography, System.Text, DevComponents.DotN
 Partial Public Class Halo3GPD
     Inherits Office2007Form
 
-#Region "Properties"
+#Region "Enums"
 
     ''' <summary>
     ''' The values are explicit and run from 0 to 4 with no gaps, so casting an Integer in that

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class HaloODSTGPD
     Inherits DevComponents.DotNetBar.Office2007Form
 
-#Region "File Data"
+#Region "Combo Items"
     ''' <summary>
     ''' Declares the combo-box entries for the window's drop-down lists as WithEvents fields, so
     ''' Handles clauses can bind their events.

@@ -76,7 +76,7 @@ Public Class PackageExplorer
         Next
     End Sub
 
-#Region " GPD Loaders "
+#Region " Package Types "
 
     ''' <summary>
     ''' The members are given explicit numbers from 0 to 3, so each kind keeps a fixed integer value

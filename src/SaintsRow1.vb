@@ -186,9 +186,9 @@ Err:
 
         ' The stream length is narrowed to Integer and the buffer sized to it exactly; the code
         ' relies on one Read call returning the whole file.
-        Dim filelenght As Integer = FileStream.Length
-        Dim Filedata(filelenght - 1) As Byte
-        FileStream.Read(Filedata, 0, filelenght)
+        Dim fileLength As Integer = FileStream.Length
+        Dim Filedata(fileLength - 1) As Byte
+        FileStream.Read(Filedata, 0, fileLength)
 
         Dim Magic(&H3) As Byte
         ' The header is checked again because LoadSave is Public and reads the file on its own; on
