@@ -23,7 +23,6 @@ Public Class TrialsEvolution
             Else
                 MsgBox("Your Profile doesn't contain a GameGPD.dat, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
-            Bar1.Enabled = True
         End If
     End Sub
     Private Sub Save()

@@ -22,7 +22,6 @@ Public Class UFC2009
             Else
                 MsgBox("Your Profile doesn't contain a CAREER-UFC2.SAV, so there's no Player Stats to edit.", MsgBoxStyle.Critical)
             End If
-            Bar1.Enabled = True
             ' Each list item carries a number in its Tag: 14 for Fight Money and 1958 for
             ' Weight Lifted. Nothing here clears the list first, so loading twice lists both
             ' items twice.
